@@ -1,0 +1,364 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAccountsIncome
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.cmbPaymentMode = New System.Windows.Forms.ComboBox()
+        Me.btnSelectAccount = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.btnSave = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.btnClose = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.txtDescription = New System.Windows.Forms.TextBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.txtAmount = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.txtChequeNo = New System.Windows.Forms.TextBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.txtAccountName = New System.Windows.Forms.TextBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.txtAccountNo = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtMonth = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txtDate = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtReceiptNo = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'cmbPaymentMode
+        '
+        Me.cmbPaymentMode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbPaymentMode.FormattingEnabled = True
+        Me.cmbPaymentMode.Items.AddRange(New Object() {"Cheque", "Cash", "Credit/Debit Card"})
+        Me.cmbPaymentMode.Location = New System.Drawing.Point(147, 233)
+        Me.cmbPaymentMode.Name = "cmbPaymentMode"
+        Me.cmbPaymentMode.Size = New System.Drawing.Size(150, 21)
+        Me.cmbPaymentMode.TabIndex = 54
+        Me.cmbPaymentMode.Visible = False
+        '
+        'btnSelectAccount
+        '
+        Me.btnSelectAccount.AnimationOpacityChange = 0.1R
+        Me.btnSelectAccount.BackColor = System.Drawing.Color.Transparent
+        Me.btnSelectAccount.ButtonText = "..."
+        Me.btnSelectAccount.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnSelectAccount.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnSelectAccount.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnSelectAccount.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnSelectAccount.ControlOpacity = 255
+        Me.btnSelectAccount.CornerRadius = 8
+        Me.btnSelectAccount.DrawHoverOverIcon = False
+        Me.btnSelectAccount.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnSelectAccount.ForeColor = System.Drawing.Color.White
+        Me.btnSelectAccount.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnSelectAccount.Icon = Nothing
+        Me.btnSelectAccount.IsAnimated = True
+        Me.btnSelectAccount.Location = New System.Drawing.Point(272, 98)
+        Me.btnSelectAccount.MaximumGlowOpacity = 0.8R
+        Me.btnSelectAccount.Name = "btnSelectAccount"
+        Me.btnSelectAccount.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectAccount.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectAccount.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectAccount.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectAccount.Size = New System.Drawing.Size(25, 21)
+        Me.btnSelectAccount.StartMenuIndex = 0
+        Me.btnSelectAccount.TabIndex = 53
+        Me.btnSelectAccount.TextCentered = True
+        Me.btnSelectAccount.TextDistanceFromBorder = 5
+        Me.btnSelectAccount.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.TextAndThenIcon
+        '
+        'btnSave
+        '
+        Me.btnSave.AnimationOpacityChange = 0.1R
+        Me.btnSave.BackColor = System.Drawing.Color.Transparent
+        Me.btnSave.ButtonText = "Save"
+        Me.btnSave.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnSave.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnSave.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnSave.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnSave.ControlOpacity = 255
+        Me.btnSave.CornerRadius = 8
+        Me.btnSave.DrawHoverOverIcon = False
+        Me.btnSave.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnSave.ForeColor = System.Drawing.Color.White
+        Me.btnSave.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnSave.Icon = Nothing
+        Me.btnSave.IsAnimated = True
+        Me.btnSave.Location = New System.Drawing.Point(339, 223)
+        Me.btnSave.MaximumGlowOpacity = 0.8R
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSave.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSave.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSave.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSave.Size = New System.Drawing.Size(100, 31)
+        Me.btnSave.StartMenuIndex = 0
+        Me.btnSave.TabIndex = 52
+        Me.btnSave.TextCentered = True
+        Me.btnSave.TextDistanceFromBorder = 5
+        Me.btnSave.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.TextAndThenIcon
+        '
+        'btnClose
+        '
+        Me.btnClose.AnimationOpacityChange = 0.1R
+        Me.btnClose.BackColor = System.Drawing.Color.Transparent
+        Me.btnClose.ButtonText = "Close"
+        Me.btnClose.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnClose.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnClose.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnClose.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnClose.ControlOpacity = 255
+        Me.btnClose.CornerRadius = 8
+        Me.btnClose.DrawHoverOverIcon = False
+        Me.btnClose.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnClose.Icon = Nothing
+        Me.btnClose.IsAnimated = True
+        Me.btnClose.Location = New System.Drawing.Point(445, 223)
+        Me.btnClose.MaximumGlowOpacity = 0.8R
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.Size = New System.Drawing.Size(100, 31)
+        Me.btnClose.StartMenuIndex = 0
+        Me.btnClose.TabIndex = 51
+        Me.btnClose.TextCentered = True
+        Me.btnClose.TextDistanceFromBorder = 5
+        Me.btnClose.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.TextAndThenIcon
+        '
+        'txtDescription
+        '
+        Me.txtDescription.Location = New System.Drawing.Point(395, 128)
+        Me.txtDescription.Multiline = True
+        Me.txtDescription.Name = "txtDescription"
+        Me.txtDescription.Size = New System.Drawing.Size(150, 45)
+        Me.txtDescription.TabIndex = 50
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(310, 131)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(80, 13)
+        Me.Label12.TabIndex = 49
+        Me.Label12.Text = "Description :"
+        '
+        'txtAmount
+        '
+        Me.txtAmount.Location = New System.Drawing.Point(147, 153)
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Size = New System.Drawing.Size(150, 21)
+        Me.txtAmount.TabIndex = 48
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(81, 156)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(60, 13)
+        Me.Label11.TabIndex = 47
+        Me.Label11.Text = "Amount :"
+        '
+        'txtChequeNo
+        '
+        Me.txtChequeNo.Location = New System.Drawing.Point(147, 180)
+        Me.txtChequeNo.Name = "txtChequeNo"
+        Me.txtChequeNo.Size = New System.Drawing.Size(150, 21)
+        Me.txtChequeNo.TabIndex = 46
+        Me.txtChequeNo.Visible = False
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(62, 183)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(79, 13)
+        Me.Label9.TabIndex = 45
+        Me.Label9.Text = "Cheque No :"
+        Me.Label9.Visible = False
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(41, 155)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(100, 13)
+        Me.Label7.TabIndex = 42
+        Me.Label7.Text = "Payment Mode :"
+        Me.Label7.Visible = False
+        '
+        'txtAccountName
+        '
+        Me.txtAccountName.Location = New System.Drawing.Point(147, 125)
+        Me.txtAccountName.Name = "txtAccountName"
+        Me.txtAccountName.Size = New System.Drawing.Size(150, 21)
+        Me.txtAccountName.TabIndex = 41
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(43, 128)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(98, 13)
+        Me.Label6.TabIndex = 40
+        Me.Label6.Text = "Account Name :"
+        '
+        'txtAccountNo
+        '
+        Me.txtAccountNo.Location = New System.Drawing.Point(147, 98)
+        Me.txtAccountNo.Name = "txtAccountNo"
+        Me.txtAccountNo.Size = New System.Drawing.Size(119, 21)
+        Me.txtAccountNo.TabIndex = 39
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(61, 101)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(80, 13)
+        Me.Label5.TabIndex = 38
+        Me.Label5.Text = "Account No :"
+        '
+        'txtMonth
+        '
+        Me.txtMonth.Location = New System.Drawing.Point(395, 98)
+        Me.txtMonth.Name = "txtMonth"
+        Me.txtMonth.Size = New System.Drawing.Size(150, 21)
+        Me.txtMonth.TabIndex = 37
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(339, 101)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(50, 13)
+        Me.Label4.TabIndex = 36
+        Me.Label4.Text = "Month :"
+        '
+        'txtDate
+        '
+        Me.txtDate.Location = New System.Drawing.Point(395, 71)
+        Me.txtDate.Name = "txtDate"
+        Me.txtDate.Size = New System.Drawing.Size(150, 21)
+        Me.txtDate.TabIndex = 35
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(346, 74)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(43, 13)
+        Me.Label3.TabIndex = 34
+        Me.Label3.Text = "Date :"
+        '
+        'txtReceiptNo
+        '
+        Me.txtReceiptNo.Location = New System.Drawing.Point(147, 71)
+        Me.txtReceiptNo.Name = "txtReceiptNo"
+        Me.txtReceiptNo.Size = New System.Drawing.Size(150, 21)
+        Me.txtReceiptNo.TabIndex = 33
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(59, 74)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(82, 13)
+        Me.Label2.TabIndex = 32
+        Me.Label2.Text = "Voucher No :"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(27, 22)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(169, 18)
+        Me.Label1.TabIndex = 31
+        Me.Label1.Text = "Add Income Details"
+        '
+        'frmAccountsIncome
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
+        Me.ClientSize = New System.Drawing.Size(578, 297)
+        Me.Controls.Add(Me.cmbPaymentMode)
+        Me.Controls.Add(Me.btnSelectAccount)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.txtDescription)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.txtAmount)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.txtChequeNo)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.txtAccountName)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.txtAccountNo)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.txtMonth)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.txtDate)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtReceiptNo)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "frmAccountsIncome"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Add Income Details.."
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents cmbPaymentMode As System.Windows.Forms.ComboBox
+    Friend WithEvents btnSelectAccount As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents btnSave As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents btnClose As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents txtDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtChequeNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtAccountName As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtAccountNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtMonth As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtDate As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtReceiptNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,439 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmReportsDamageStock
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmReportsDamageStock))
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.dtpTo = New System.Windows.Forms.DateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.dtpFrom = New System.Windows.Forms.DateTimePicker
+        Me.CloudStartMenuButton2 = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.btnSales = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.dtpdate = New System.Windows.Forms.DateTimePicker
+        Me.CloudStartMenuButton1 = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+        Me.btnClose = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.txtItemName = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.CloudStartMenuButton3 = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.ToolStrip4 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.ToolStrip4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(24, 32)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(185, 18)
+        Me.Label8.TabIndex = 26
+        Me.Label8.Text = "Damage Stock Report"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.Label3)
+        Me.GroupBox3.Controls.Add(Me.dtpTo)
+        Me.GroupBox3.Controls.Add(Me.Label2)
+        Me.GroupBox3.Controls.Add(Me.dtpFrom)
+        Me.GroupBox3.Controls.Add(Me.CloudStartMenuButton2)
+        Me.GroupBox3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox3.Location = New System.Drawing.Point(24, 224)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(417, 97)
+        Me.GroupBox3.TabIndex = 25
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "Total Damage Stock between Date"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(10, 63)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(61, 13)
+        Me.Label3.TabIndex = 12
+        Me.Label3.Text = "To Date :"
+        '
+        'dtpTo
+        '
+        Me.dtpTo.CustomFormat = "yyyy/MM/dd"
+        Me.dtpTo.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpTo.Location = New System.Drawing.Point(96, 63)
+        Me.dtpTo.Name = "dtpTo"
+        Me.dtpTo.Size = New System.Drawing.Size(124, 21)
+        Me.dtpTo.TabIndex = 11
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(10, 36)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(76, 13)
+        Me.Label2.TabIndex = 10
+        Me.Label2.Text = "From Date :"
+        '
+        'dtpFrom
+        '
+        Me.dtpFrom.CustomFormat = "yyyy/MM/dd"
+        Me.dtpFrom.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpFrom.Location = New System.Drawing.Point(96, 36)
+        Me.dtpFrom.Name = "dtpFrom"
+        Me.dtpFrom.Size = New System.Drawing.Size(124, 21)
+        Me.dtpFrom.TabIndex = 9
+        '
+        'CloudStartMenuButton2
+        '
+        Me.CloudStartMenuButton2.AnimationOpacityChange = 0.1
+        Me.CloudStartMenuButton2.BackColor = System.Drawing.Color.Transparent
+        Me.CloudStartMenuButton2.ButtonText = "Show"
+        Me.CloudStartMenuButton2.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.CloudStartMenuButton2.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.CloudStartMenuButton2.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.CloudStartMenuButton2.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.CloudStartMenuButton2.ControlOpacity = CType(255, Byte)
+        Me.CloudStartMenuButton2.CornerRadius = 8
+        Me.CloudStartMenuButton2.DrawHoverOverIcon = False
+        Me.CloudStartMenuButton2.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.CloudStartMenuButton2.ForeColor = System.Drawing.Color.White
+        Me.CloudStartMenuButton2.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.CloudStartMenuButton2.Icon = Nothing
+        Me.CloudStartMenuButton2.IsAnimated = True
+        Me.CloudStartMenuButton2.Location = New System.Drawing.Point(252, 36)
+        Me.CloudStartMenuButton2.MaximumGlowOpacity = 0.8
+        Me.CloudStartMenuButton2.Name = "CloudStartMenuButton2"
+        Me.CloudStartMenuButton2.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton2.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton2.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton2.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton2.Size = New System.Drawing.Size(89, 30)
+        Me.CloudStartMenuButton2.StartMenuIndex = 0
+        Me.CloudStartMenuButton2.TabIndex = 6
+        Me.CloudStartMenuButton2.TextCentered = True
+        Me.CloudStartMenuButton2.TextDistanceFromBorder = 5
+        Me.CloudStartMenuButton2.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Text_left
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.btnSales)
+        Me.GroupBox1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(24, 75)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(417, 65)
+        Me.GroupBox1.TabIndex = 23
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Total Damage Stock"
+        '
+        'btnSales
+        '
+        Me.btnSales.AnimationOpacityChange = 0.1
+        Me.btnSales.BackColor = System.Drawing.Color.Transparent
+        Me.btnSales.ButtonText = "Show"
+        Me.btnSales.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnSales.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnSales.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnSales.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnSales.ControlOpacity = CType(255, Byte)
+        Me.btnSales.CornerRadius = 8
+        Me.btnSales.DrawHoverOverIcon = False
+        Me.btnSales.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnSales.ForeColor = System.Drawing.Color.White
+        Me.btnSales.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnSales.Icon = Nothing
+        Me.btnSales.IsAnimated = True
+        Me.btnSales.Location = New System.Drawing.Point(252, 20)
+        Me.btnSales.MaximumGlowOpacity = 0.8
+        Me.btnSales.Name = "btnSales"
+        Me.btnSales.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSales.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSales.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSales.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSales.Size = New System.Drawing.Size(89, 30)
+        Me.btnSales.StartMenuIndex = 0
+        Me.btnSales.TabIndex = 6
+        Me.btnSales.TextCentered = True
+        Me.btnSales.TextDistanceFromBorder = 5
+        Me.btnSales.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Text_left
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.Label1)
+        Me.GroupBox2.Controls.Add(Me.dtpdate)
+        Me.GroupBox2.Controls.Add(Me.CloudStartMenuButton1)
+        Me.GroupBox2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.Location = New System.Drawing.Point(24, 146)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(417, 72)
+        Me.GroupBox2.TabIndex = 27
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Total Damage Stock By Date"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(11, 36)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(43, 13)
+        Me.Label1.TabIndex = 8
+        Me.Label1.Text = "Date :"
+        '
+        'dtpdate
+        '
+        Me.dtpdate.CustomFormat = "yyyy/MM/dd"
+        Me.dtpdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpdate.Location = New System.Drawing.Point(97, 36)
+        Me.dtpdate.Name = "dtpdate"
+        Me.dtpdate.Size = New System.Drawing.Size(124, 21)
+        Me.dtpdate.TabIndex = 7
+        '
+        'CloudStartMenuButton1
+        '
+        Me.CloudStartMenuButton1.AnimationOpacityChange = 0.1
+        Me.CloudStartMenuButton1.BackColor = System.Drawing.Color.Transparent
+        Me.CloudStartMenuButton1.ButtonText = "Show"
+        Me.CloudStartMenuButton1.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.CloudStartMenuButton1.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.CloudStartMenuButton1.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.CloudStartMenuButton1.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.CloudStartMenuButton1.ControlOpacity = CType(255, Byte)
+        Me.CloudStartMenuButton1.CornerRadius = 8
+        Me.CloudStartMenuButton1.DrawHoverOverIcon = False
+        Me.CloudStartMenuButton1.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.CloudStartMenuButton1.ForeColor = System.Drawing.Color.White
+        Me.CloudStartMenuButton1.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.CloudStartMenuButton1.Icon = Nothing
+        Me.CloudStartMenuButton1.IsAnimated = True
+        Me.CloudStartMenuButton1.Location = New System.Drawing.Point(252, 27)
+        Me.CloudStartMenuButton1.MaximumGlowOpacity = 0.8
+        Me.CloudStartMenuButton1.Name = "CloudStartMenuButton1"
+        Me.CloudStartMenuButton1.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton1.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton1.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton1.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton1.Size = New System.Drawing.Size(89, 30)
+        Me.CloudStartMenuButton1.StartMenuIndex = 0
+        Me.CloudStartMenuButton1.TabIndex = 6
+        Me.CloudStartMenuButton1.TextCentered = True
+        Me.CloudStartMenuButton1.TextDistanceFromBorder = 5
+        Me.CloudStartMenuButton1.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Text_left
+        '
+        'btnClose
+        '
+        Me.btnClose.AnimationOpacityChange = 0.1
+        Me.btnClose.BackColor = System.Drawing.Color.Transparent
+        Me.btnClose.ButtonText = "Close"
+        Me.btnClose.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnClose.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnClose.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnClose.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnClose.ControlOpacity = CType(255, Byte)
+        Me.btnClose.CornerRadius = 8
+        Me.btnClose.DrawHoverOverIcon = False
+        Me.btnClose.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnClose.Icon = Nothing
+        Me.btnClose.IsAnimated = True
+        Me.btnClose.Location = New System.Drawing.Point(276, 32)
+        Me.btnClose.MaximumGlowOpacity = 0.8
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.Size = New System.Drawing.Size(89, 30)
+        Me.btnClose.StartMenuIndex = 0
+        Me.btnClose.TabIndex = 10
+        Me.btnClose.TextCentered = True
+        Me.btnClose.TextDistanceFromBorder = 5
+        Me.btnClose.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Text_left
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.txtItemName)
+        Me.GroupBox4.Controls.Add(Me.Label4)
+        Me.GroupBox4.Controls.Add(Me.CloudStartMenuButton3)
+        Me.GroupBox4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox4.Location = New System.Drawing.Point(24, 327)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(398, 72)
+        Me.GroupBox4.TabIndex = 28
+        Me.GroupBox4.TabStop = False
+        '
+        'txtItemName
+        '
+        Me.txtItemName.Location = New System.Drawing.Point(97, 33)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(128, 21)
+        Me.txtItemName.TabIndex = 9
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(11, 36)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(71, 13)
+        Me.Label4.TabIndex = 8
+        Me.Label4.Text = "Item Name"
+        '
+        'CloudStartMenuButton3
+        '
+        Me.CloudStartMenuButton3.AnimationOpacityChange = 0.1
+        Me.CloudStartMenuButton3.BackColor = System.Drawing.Color.Transparent
+        Me.CloudStartMenuButton3.ButtonText = "Show"
+        Me.CloudStartMenuButton3.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.CloudStartMenuButton3.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.CloudStartMenuButton3.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.CloudStartMenuButton3.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.CloudStartMenuButton3.ControlOpacity = CType(255, Byte)
+        Me.CloudStartMenuButton3.CornerRadius = 8
+        Me.CloudStartMenuButton3.DrawHoverOverIcon = False
+        Me.CloudStartMenuButton3.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.CloudStartMenuButton3.ForeColor = System.Drawing.Color.White
+        Me.CloudStartMenuButton3.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.CloudStartMenuButton3.Icon = Nothing
+        Me.CloudStartMenuButton3.IsAnimated = True
+        Me.CloudStartMenuButton3.Location = New System.Drawing.Point(252, 33)
+        Me.CloudStartMenuButton3.MaximumGlowOpacity = 0.8
+        Me.CloudStartMenuButton3.Name = "CloudStartMenuButton3"
+        Me.CloudStartMenuButton3.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton3.NormalColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton3.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton3.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CloudStartMenuButton3.Size = New System.Drawing.Size(89, 30)
+        Me.CloudStartMenuButton3.StartMenuIndex = 0
+        Me.CloudStartMenuButton3.TabIndex = 6
+        Me.CloudStartMenuButton3.TextCentered = True
+        Me.CloudStartMenuButton3.TextDistanceFromBorder = 5
+        Me.CloudStartMenuButton3.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Text_left
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.CrystalReportViewer1)
+        Me.Panel1.Controls.Add(Me.ToolStrip4)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(753, 468)
+        Me.Panel1.TabIndex = 30
+        '
+        'ToolStrip4
+        '
+        Me.ToolStrip4.BackColor = System.Drawing.Color.White
+        Me.ToolStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton3})
+        Me.ToolStrip4.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip4.Name = "ToolStrip4"
+        Me.ToolStrip4.Size = New System.Drawing.Size(753, 41)
+        Me.ToolStrip4.TabIndex = 31
+        Me.ToolStrip4.Text = "ToolStrip4"
+        '
+        'ToolStripButton3
+        '
+        Me.ToolStripButton3.Font = New System.Drawing.Font("Cambria", 11.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripButton3.ForeColor = System.Drawing.Color.White
+        Me.ToolStripButton3.Image = CType(resources.GetObject("ToolStripButton3.Image"), System.Drawing.Image)
+        Me.ToolStripButton3.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton3.Name = "ToolStripButton3"
+        Me.ToolStripButton3.Size = New System.Drawing.Size(128, 38)
+        Me.ToolStripButton3.Text = "Close"
+        Me.ToolStripButton3.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.DisplayGroupTree = False
+        Me.CrystalReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 41)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.SelectionFormula = ""
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(753, 427)
+        Me.CrystalReportViewer1.TabIndex = 32
+        Me.CrystalReportViewer1.ViewTimeSelectionFormula = ""
+        '
+        'frmReportsDamageStock
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.ButtonFace
+        Me.ClientSize = New System.Drawing.Size(753, 468)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Name = "frmReportsDamageStock"
+        Me.Text = "Reports Damage Stock"
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ToolStrip4.ResumeLayout(False)
+        Me.ToolStrip4.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents dtpTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dtpFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CloudStartMenuButton2 As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSales As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtpdate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CloudStartMenuButton1 As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents btnClose As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents CloudStartMenuButton3 As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+End Class
