@@ -12,7 +12,7 @@ Public Class frmAccountMaster
     ''' One connection is shared by every handler and is not closed here, so each handler opens it
     ''' only when its state is Closed.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by any click on the grid and cleared after a delete; Delete and Print Selected act only
@@ -180,10 +180,7 @@ Public Class frmAccountMaster
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
 
-            Dim ConnStr = ("Provider=Microsoft.Jet.Sql.4.0;" _
-            & ("Data Source=|DataDirectory|\GalriRexPro.mdb;" _
-            & "Persist Security Info=True;" _
-            & "Jet Sql:Database Password=<db-password>"))
+            Dim ConnStr = My.Settings.BravaZaConnectionString
 
             Dim sqlConn As New SqlConnection(ConnStr)
             sqlConn.Open()    'Open a database connection
@@ -209,10 +206,7 @@ Public Class frmAccountMaster
     Private Sub PrintSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintSelectedToolStripMenuItem.Click
         Try
             If Flag = True Then
-                Dim ConnStr = ("Provider=Microsoft.Jet.Sql.4.0;" _
-                & ("Data Source=|DataDirectory|\GalriRexPro.mdb;" _
-                & "Persist Security Info=True;" _
-                & "Jet Sql:Database Password=<db-password>"))
+                Dim ConnStr = My.Settings.BravaZaConnectionString
 
                 Dim sqlConn As New SqlConnection(ConnStr)
                 sqlConn.Open()    'Open a database connection

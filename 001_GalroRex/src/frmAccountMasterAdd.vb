@@ -1,7 +1,7 @@
 Imports System.Data
 Imports System.Data.SqlClient
 Public Class frmAccountMasterAdd
-    Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
 

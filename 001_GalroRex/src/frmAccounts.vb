@@ -4,7 +4,7 @@ Public Class frmAccounts
     ''' Shared by the handlers below. Each one opens it only when it is closed and leaves it open
     ''' afterwards.
     ''' </summary>
-    Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by a click on the grid and cleared after a delete. Delete and Print Selected both refuse
@@ -249,7 +249,7 @@ Public Class frmAccounts
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
 
-            Dim connect As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connect As String = My.Settings.BravaZaConnectionString
             Dim ConnApos As New System.Data.SqlClient.SqlConnection(connect)
             ConnApos.Open()
 
@@ -290,7 +290,7 @@ Public Class frmAccounts
         Try
             If Flag = True Then
 
-                Dim connect As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim connect As String = My.Settings.BravaZaConnectionString
                 Dim ConnApos As New System.Data.SqlClient.SqlConnection(connect)
                 ConnApos.Open()
                 Dim Ind As Integer

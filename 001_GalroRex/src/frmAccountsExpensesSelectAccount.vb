@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 ''' Lists expense accounts so one can be picked into the expenses entry form.
 ''' </summary>
 Public Class frmAccountsExpensesSelectAccount
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
 
     Dim str As String
     Dim Flag As Boolean

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class frmAccountsIncome
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Public Sub clearAllFields()         '//This Procedure Is For Clearing All Fields!
         On Error Resume Next

@@ -9,7 +9,7 @@ Public Class frmDamageStock
     ''' <summary>
     ''' Shared by add and delete; each opens it only when it is closed.
     ''' </summary>
-    Private conn As SqlConnection = New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Private conn As SqlConnection = New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by any click on the grid and cleared after a delete. Delete and Print Selected refuse to
@@ -138,7 +138,7 @@ Public Class frmDamageStock
         Try
 
 
-            Dim strconString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconString As String = My.Settings.BravaZaConnectionString
             Dim conString As New SqlConnection
 
             conString.ConnectionString = strconString
@@ -185,7 +185,7 @@ Public Class frmDamageStock
 
                 Dim row = dgrdItems.CurrentRow.Index
 
-                Dim strconStringx As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconStringx As String = My.Settings.BravaZaConnectionString
                 Dim conStringx As New SqlConnection
                 conStringx.ConnectionString = strconStringx
                 conStringx.Open()

@@ -3,7 +3,7 @@ Public Class frmDamageStockAdd
     ''' <summary>
     ''' One connection is shared by all handlers. Each one opens it only if it is closed.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
     ''' <summary>

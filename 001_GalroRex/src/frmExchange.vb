@@ -21,7 +21,7 @@ Public Class frmExchange
     ''' One connection is shared by the whole form. Each handler opens it only if it is closed, and
     ''' several close it after writing.
     ''' </summary>
-    Dim conn As New System.Data.SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New System.Data.SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub txtSalesNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSalesNo.KeyPress
         'Load Records

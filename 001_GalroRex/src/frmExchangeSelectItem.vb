@@ -7,7 +7,7 @@ Public Class frmExchangeSelectItem
     ''' All four searches share this one connection. It is opened on the first search and stays
     ''' open, so each handler opens it only while it is Closed.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmExchangeSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads every item into the bound data set. The first search replaces the grid's

@@ -4,7 +4,7 @@ Public Class frmItems
     ''' One connection is shared by every handler and stays open between them. Each handler opens it
     ''' only when it is Closed, because opening an already open SqlConnection throws.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     'Creating a new SQL connection called conn to connect to the database
     Dim str As String
     'Declares str as a string
@@ -278,7 +278,7 @@ Public Class frmItems
             Dim dsCustomers As SqlDataAdapter
             Dim sqlSelect As String
 
-            Dim conStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conStr As String = My.Settings.BravaZaConnectionString
             ' A separate connection is used here, so the shared conn keeps its state.
             Myconnection = New SqlConnection(conStr)
             Myconnection.Open()
@@ -321,7 +321,7 @@ Public Class frmItems
                 Dim dsCustomers As SqlDataAdapter
                 Dim sqlSelect As String
 
-                Dim conStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim conStr As String = My.Settings.BravaZaConnectionString
                 Myconnection = New SqlConnection(conStr)
                 Myconnection.Open()
 

@@ -5,7 +5,7 @@ Public Class frmPurchase
     ''' Shared by the add, delete, show-all and search handlers. Each one opens it only when it is
     ''' closed, so it stays open between calls.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by any click on the grid and never cleared. Delete and Print Selected refuse to run
@@ -202,7 +202,7 @@ Public Class frmPurchase
             Dim strConnString As String
             ' Printing uses its own connection, opened and closed within this handler, separate
             ' from the shared one.
-            strConnString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            strConnString = My.Settings.BravaZaConnectionString
             Dim objConn As New SqlConnection(strConnString)
             objConn.Open()
             Dim query As String
@@ -243,7 +243,7 @@ Public Class frmPurchase
                 ind = dgrdItems.CurrentRow.Index
                 ''''''''''Open Data Connection
                 Dim strConnString As String
-                strConnString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                strConnString = My.Settings.BravaZaConnectionString
                 Dim objConn As New SqlConnection(strConnString)
                 objConn.Open()
                 Dim query As String

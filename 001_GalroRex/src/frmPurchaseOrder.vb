@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Public Class frmPurchaseOrder
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
 
@@ -170,7 +170,7 @@ Public Class frmPurchaseOrder
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
 
-            Dim strr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strr As String = My.Settings.BravaZaConnectionString
             ' Printing uses its own connection, so the shared connection's open or closed state is
             ' left as it was.
             Dim connn As SqlConnection = New SqlConnection(strr)
@@ -213,7 +213,7 @@ Public Class frmPurchaseOrder
             If Flag = True Then
                 Dim n As Integer
                 n = dgrdItems.CurrentRow.Index
-                Dim strr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strr As String = My.Settings.BravaZaConnectionString
                 Dim connn As SqlConnection = New SqlConnection(strr)
                 connn.Open()
                 'I used a dataset for CrystalReportViewer  

@@ -7,7 +7,7 @@ Public Class frmPurchaseOrderAdd
     ''' One connection is shared by every handler here. Each handler opens it only if closed, and
     ''' only a confirmed save closes it again.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
    

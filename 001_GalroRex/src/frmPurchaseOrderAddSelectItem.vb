@@ -5,7 +5,7 @@ Public Class frmPurchaseOrderAddSelectItem
     ''' One connection serves every search; it is opened on first use and left open so later
     ''' searches reuse it.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmPurchaseOrderAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Loads every item through the bound table adapter; the first search replaces this binding

@@ -4,7 +4,7 @@ Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.Shared
 
 Public Class frmPurchaseReturn
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
 
@@ -222,7 +222,7 @@ Public Class frmPurchaseReturn
         Try
             'create connection string
             Dim strConn As String
-            strConn = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            strConn = My.Settings.BravaZaConnectionString
 
             ' This local connection hides the class-level one and is opened and closed within this
             ' handler.
@@ -273,7 +273,7 @@ Public Class frmPurchaseReturn
             Try
                 'create connection string
                 Dim strConn As String
-                strConn = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                strConn = My.Settings.BravaZaConnectionString
 
                 Dim conn As New SqlConnection(strConn)
                 'Open Connection

@@ -7,7 +7,7 @@ Public Class frmPurchaseReturnAddSelectItem
     ''' <summary>
     ''' Opened by the first filter keystroke and then left open, so later searches reuse it.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by any click on the grid and never reset, so Select refuses until the grid has been

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Public Class frmPurchaseReturnAddSelectVendor
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmPurchaseReturnAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load

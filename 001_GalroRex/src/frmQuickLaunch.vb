@@ -6,7 +6,7 @@ Imports System.Net.Mail
 ''' first Timer1 tick fills the store details, the business totals and the chart.
 ''' </summary>
 Public Class frmQuickLaunch
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Flag As Boolean
     Private Sub frmQuickLaunch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -10,7 +10,7 @@ Public Class frmReportsAccounts
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
-            Dim conString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conString As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(conString)
             conn.Open()
 
@@ -48,7 +48,7 @@ Public Class frmReportsAccounts
 
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
-            Dim conString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conString As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(conString)
             conn.Open()
 
@@ -80,7 +80,7 @@ Public Class frmReportsAccounts
 
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         Try
-            Dim conString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conString As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(conString)
             conn.Open()
 
@@ -112,7 +112,7 @@ Public Class frmReportsAccounts
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
-            Dim conString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conString As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(conString)
             conn.Open()
 
@@ -145,7 +145,7 @@ Public Class frmReportsAccounts
 
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         Try
-            Dim conString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conString As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(conString)
             conn.Open()
 

@@ -16,7 +16,7 @@ Public Class frmReportsDamageStock
             Dim rpt As rptDamageStockAll
             ' Each handler opens its own connection to the local SQL Express instance, with the
             ' database file attached from the data directory.
-            Dim connectionString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connectionString As String = My.Settings.BravaZaConnectionString
 
             Try
                 cn = New SqlClient.SqlConnection(connectionString)
@@ -59,7 +59,7 @@ Public Class frmReportsDamageStock
             Dim ds As DataSet
             Dim strSQL As String
             Dim rpt As rptDamageStockAll
-            Dim connectionString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connectionString As String = My.Settings.BravaZaConnectionString
 
             Try
                 cn = New SqlClient.SqlConnection(connectionString)
@@ -102,7 +102,7 @@ Public Class frmReportsDamageStock
             Dim ds As DataSet
             Dim strSQL As String
             Dim rpt As rptDamageStockAll
-            Dim connectionString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connectionString As String = My.Settings.BravaZaConnectionString
 
             cn = New SqlClient.SqlConnection(connectionString)
             cn.Open()
@@ -163,7 +163,7 @@ Public Class frmReportsDamageStock
             Dim ds As DataSet
             Dim strSQL As String
             Dim rpt As rptDamageStockItem
-            Dim connectionString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connectionString As String = My.Settings.BravaZaConnectionString
 
             cn = New SqlClient.SqlConnection(connectionString)
             cn.Open()
@@ -208,7 +208,7 @@ Public Class frmReportsDamageStock
                 Dim ds As DataSet
                 Dim strSQL As String
                 Dim rpt As rptDamageStockItem
-                Dim connectionString As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim connectionString As String = My.Settings.BravaZaConnectionString
 
                 cn = New SqlClient.SqlConnection(connectionString)
                 cn.Open()

@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 ''' StoreInfo row for the heading, then binds it to the viewer in Panel1.
 ''' </summary>
 Public Class frmReportsItem
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
     Private Sub btnSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales.Click
@@ -12,7 +12,7 @@ Public Class frmReportsItem
         Try
 
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 
@@ -52,7 +52,7 @@ Public Class frmReportsItem
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 
@@ -90,7 +90,7 @@ Public Class frmReportsItem
             Try
 
                 Dim str As String
-                str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                str = My.Settings.BravaZaConnectionString
                 Dim conn As New SqlConnection(str)
                 conn.Open()
 
@@ -124,7 +124,7 @@ Public Class frmReportsItem
         Try
 
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 
@@ -171,7 +171,7 @@ Public Class frmReportsItem
         Try
 
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 
@@ -211,7 +211,7 @@ Public Class frmReportsItem
         Try
 
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 
@@ -244,7 +244,7 @@ Public Class frmReportsItem
         Try
 
             Dim str As String
-            str = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            str = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(str)
             conn.Open()
 

@@ -4,7 +4,7 @@ Public Class frmReportsPurchase
         Try
             ' Every handler builds its own connection to the attached local BravaZa.mdf. A change
             ' to this string must be repeated in each handler.
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             Dim sqlQuery As String = "SELECT * FROM Purchase ORDER BY PurchaseNo ASC"
@@ -43,7 +43,7 @@ Public Class frmReportsPurchase
 
         Try
 
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             Dim sqlQuery As String = "SELECT * FROM Purchase Where PurchaseDate=@PurchaseDate ORDER BY PurchaseNo ASC"
@@ -71,7 +71,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
 
         Try
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             ' BETWEEN includes both end dates. If From is later than To, no rows come back.
@@ -100,7 +100,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
 
         Try
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             ' A prefix match on the item name. Empty text lists all items, and a typed % or _ acts
@@ -129,7 +129,7 @@ Public Class frmReportsPurchase
         ' Enter in the item box runs the same query and report as the item Show button.
         If Asc(e.KeyChar) = 13 Then
             Try
-                Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim connStr As String = My.Settings.BravaZaConnectionString
                 Dim conn As New SqlConnection(connStr)
                 conn.Open()
                 Dim sqlQuery As String = "SELECT * FROM PurchaseItem Where ItemName LIKE @ItemName + '%'"
@@ -160,7 +160,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
 
         Try
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             ' A prefix match on VendorName, so empty text returns every purchase with a vendor
@@ -204,7 +204,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
 
         Try
-            Dim connStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim connStr As String = My.Settings.BravaZaConnectionString
             Dim conn As New SqlConnection(connStr)
             conn.Open()
             ' A prefix match, so "12" also finds "120" and "1234". Empty text matches every row

@@ -20,7 +20,7 @@ Public Class frmReportsPurchaseReturn
             Dim scon As New System.Data.SqlClient.SqlConnection
             ' The connection string is repeated in every handler, so a change to the database file
             ' must be made in each one.
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
             Dim select1 As String = "SELECT * FROM PurchaseReturn ORDER BY PurchaseReturnNo ASC"
@@ -58,7 +58,7 @@ Public Class frmReportsPurchaseReturn
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim scon As New System.Data.SqlClient.SqlConnection
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
             Dim select1 As String = "SELECT * FROM PurchaseReturn Where ReturnDate=@ReturnDate ORDER BY PurchaseReturnNo ASC"
@@ -92,7 +92,7 @@ Public Class frmReportsPurchaseReturn
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
             Dim scon As New System.Data.SqlClient.SqlConnection
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
             ' BETWEEN includes both ends, so returns on the From day and on the To day are both
@@ -127,7 +127,7 @@ Public Class frmReportsPurchaseReturn
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim scon As New System.Data.SqlClient.SqlConnection
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
             Dim select1 As String = "SELECT * FROM PurchaseReturnItem Where ItemName LIKE @ItemName"
@@ -164,7 +164,7 @@ Public Class frmReportsPurchaseReturn
         If Asc(e.KeyChar) = Keys.Enter Then
             Try
                 Dim scon As New System.Data.SqlClient.SqlConnection
-                scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                scon.ConnectionString = My.Settings.BravaZaConnectionString
                 scon.Open()
 
                 Dim select1 As String = "SELECT * FROM PurchaseReturnItem Where ItemName LIKE @ItemName"
@@ -200,7 +200,7 @@ Public Class frmReportsPurchaseReturn
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         Try
             Dim scon As New System.Data.SqlClient.SqlConnection
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
             Dim select1 As String = "SELECT * FROM PurchaseReturn Where VendorName LIKE @VendorName"
@@ -233,7 +233,7 @@ Public Class frmReportsPurchaseReturn
         Try
 
             Dim scon As New System.Data.SqlClient.SqlConnection
-            scon.ConnectionString = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            scon.ConnectionString = My.Settings.BravaZaConnectionString
             scon.Open()
 
 

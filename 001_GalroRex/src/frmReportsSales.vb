@@ -23,7 +23,7 @@ Public Class frmReportsSales
 
                 ' Every handler declares its own copy of this connection string. A change to the
                 ' server or database file has to be repeated in each of them.
-                Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
                 Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -84,7 +84,7 @@ Public Class frmReportsSales
 
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -127,7 +127,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -174,7 +174,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -241,7 +241,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -286,7 +286,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -333,7 +333,7 @@ Public Class frmReportsSales
 
             Try
 
-                Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
                 Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -383,7 +383,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         Try
 
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -432,7 +432,7 @@ Public Class frmReportsSales
 
             Try
 
-                Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
                 Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -483,7 +483,7 @@ Public Class frmReportsSales
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click
 
         Try
-            Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
             Dim cnn2 As New SqlConnection(strconnstring)
 
@@ -539,7 +539,7 @@ Public Class frmReportsSales
 
             Try
 
-                Const strconnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
                 Dim cnn2 As New SqlConnection(strconnstring)
 

@@ -10,7 +10,7 @@ Public Class frmReportsVendorPayment
 
     Private Sub btnSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales.Click
         Try
-            Dim str As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
             Dim con = New SqlConnection(str)
 
@@ -46,7 +46,7 @@ Public Class frmReportsVendorPayment
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
-            Dim str As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
             Dim con = New SqlConnection(str)
 
@@ -80,7 +80,7 @@ Public Class frmReportsVendorPayment
     End Sub
 
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
-        Dim str As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+        Dim str As String = My.Settings.BravaZaConnectionString
         Dim qryVendorPayment As String
         Dim qryPurchase As String
         Dim qryPurchaseReturn As String
@@ -125,7 +125,7 @@ Public Class frmReportsVendorPayment
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
-            Dim str As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
             Dim con = New SqlConnection(str)
 

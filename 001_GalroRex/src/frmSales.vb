@@ -5,7 +5,7 @@ Public Class frmSales
     ''' One shared connection is opened on first use and left open. Every handler opens it only when
     ''' it is Closed.
     ''' </summary>
-    Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
 
@@ -189,7 +189,7 @@ Public Class frmSales
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim strcon As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strcon As String = My.Settings.BravaZaConnectionString
             Dim cn As SqlClient.SqlConnection = New SqlClient.SqlConnection(strcon)
             cn.Open()
             Dim strsql As String = "SELECT * FROM Sales ORDER BY SalesNo ASC"
@@ -224,7 +224,7 @@ Public Class frmSales
             If Flag = True Then
                 Dim i As Integer
                 i = dgrdItems.CurrentRow.Index
-                Dim strconn As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconn As String = My.Settings.BravaZaConnectionString
                 Dim cn As New SqlClient.SqlConnection(strconn)
                 cn.Open()
                 Dim strSql As String = "SELECT * FROM Sales where SalesNo=@SalesNo"

@@ -4,7 +4,7 @@ Public Class frmSalesAdd
     ''' Every handler shares this connection and opens it only if it is closed. Some paths leave it
     ''' open on purpose, so a handler must not assume a closed state.
     ''' </summary>
-    Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
     Dim Total As Integer
@@ -345,7 +345,7 @@ Public Class frmSalesAdd
                 dgrdItems.Rows.Clear()
                 conn.Close()
                 ' The report data is read on a separate connection, closed after printing.
-                Dim myConnstring As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim myConnstring As String = My.Settings.BravaZaConnectionString
                 Dim Sqlconn As SqlClient.SqlConnection = New SqlClient.SqlConnection(myConnstring)
 
                 Sqlconn.Open()

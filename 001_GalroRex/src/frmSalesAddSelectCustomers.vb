@@ -5,7 +5,7 @@ Public Class frmSalesAddSelectCustomers
         Me.CustomerTableAdapter.Fill(Me.BravaZaDataSet.Customer)
 
     End Sub
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub txtISBN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtISBN.Click
 

@@ -3,7 +3,7 @@ Imports System.Data.SQLClient
 
 Public Class frmUserAdd
 
-    Private conn As New SQLConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Private conn As New SQLConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
     Sub clearAllFields()

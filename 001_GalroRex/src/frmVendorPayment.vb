@@ -9,7 +9,7 @@ Public Class frmVendorPayment
     ''' One connection is shared by every handler here. Each opens it only when it is closed and
     ''' then leaves it open.
     ''' </summary>
-    Dim conn As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by a click on the grid and cleared after a delete. Delete and Print Selected both refuse
@@ -200,7 +200,7 @@ Public Class frmVendorPayment
 
         Try
 
-            Dim strconnection As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim strconnection As String = My.Settings.BravaZaConnectionString
             ' The report uses its own connection, separate from the shared one, and closes it once
             ' the report is shown.
             Dim connec As New SqlClient.SqlConnection(strconnection)
@@ -247,7 +247,7 @@ Public Class frmVendorPayment
         Try
             If Flag = True Then
 
-                Dim strconnection As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim strconnection As String = My.Settings.BravaZaConnectionString
                 Dim connec As New SqlClient.SqlConnection(strconnection)
                 connec.Open()
                 Dim selected As Integer

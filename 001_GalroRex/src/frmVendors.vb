@@ -7,7 +7,7 @@ Public Class frmVendors
     ''' One connection shared by the grid handlers. Each handler opens it only when it is closed,
     ''' because opening an already open connection throws, and no shown handler closes it.
     ''' </summary>
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
     ''' Set by the first click on the grid and never cleared here. Delete and Print Selected refuse
@@ -151,7 +151,7 @@ Public Class frmVendors
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             ' Printing uses its own connection, separate from conn.
-            Dim conStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+            Dim conStr As String = My.Settings.BravaZaConnectionString
             Dim con As SqlConnection = New SqlConnection(conStr)
             con.Open()
 
@@ -189,7 +189,7 @@ Public Class frmVendors
             If Flag = True Then
                 Dim i As Integer
                 i = dgrdVendors.CurrentRow.Index
-                Dim conStr As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
+                Dim conStr As String = My.Settings.BravaZaConnectionString
                 Dim con As SqlConnection = New SqlConnection(conStr)
                 con.Open()
 

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Public Class frmVendorsPaymentAdd
-    Dim conn As New System.Data.SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New System.Data.SqlClient.SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Dim Flag As Boolean
 #Region "clearAllFields"

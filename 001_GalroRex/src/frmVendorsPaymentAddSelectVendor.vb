@@ -3,7 +3,7 @@ Imports System.Data.Sql
 Imports System.Data.SqlClient
 Public Class frmVendorsPaymentAddSelectVendor
 
-    Dim conn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\BravaZa.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True")
+    Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmVendorsPaymentAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)

@@ -3,10 +3,10 @@ Public Class Form1
         Try
             ' Does nothing when the folder already exists, so each backup overwrites the previous
             ' one.
-            IO.Directory.CreateDirectory("D:\TorteNor Inventory Backup")
+            IO.Directory.CreateDirectory(My.Settings.BackupFolder)
             Dim p As String = My.Application.Info.DirectoryPath
-            FileCopy(p & "\BravaZa.mdf", "D:\TorteNor Inventory Backup\BravaZa_Backup.mdf")
-            FileCopy(p & "\BravaZa_log.ldf", "D:\TorteNor Inventory Backup\BravaZa_log_Backup.ldf")
+            FileCopy(IO.Path.Combine(p, "BravaZa.mdf"), IO.Path.Combine(My.Settings.BackupFolder, "BravaZa_Backup.mdf"))
+            FileCopy(IO.Path.Combine(p, "BravaZa_log.ldf"), IO.Path.Combine(My.Settings.BackupFolder, "BravaZa_log_Backup.ldf"))
             ' After this message, End stops the process at once.
             MsgBox("Backup Successfully Created", MsgBoxStyle.Information)
             End
@@ -23,8 +23,8 @@ Public Class Form1
                                 , MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.OK Then
                 ' Each copy overwrites its target; if the log copy fails, the data file has
                 ' already been replaced.
-                FileCopy("D:\TorteNor Inventory Backup\BravaZa_Backup.mdf", p & "\BravaZa.mdf")
-                FileCopy("D:\TorteNor Inventory Backup\BravaZa_log_Backup.ldf", p & "\BravaZa_log.ldf")
+                FileCopy(IO.Path.Combine(My.Settings.BackupFolder, "BravaZa_Backup.mdf"), IO.Path.Combine(p, "BravaZa.mdf"))
+                FileCopy(IO.Path.Combine(My.Settings.BackupFolder, "BravaZa_log_Backup.ldf"), IO.Path.Combine(p, "BravaZa_log.ldf"))
                 MsgBox("Database Restoration Successfully Completed.. The Applicatuion Will Now Restart", MsgBoxStyle.Information)
                 Application.Restart()
             End If

@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("D:\TorteNor Inventory Backup")> _
+        Public ReadOnly Property BackupFolder() As String
+            Get
+                Return CType(Me("BackupFolder"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
