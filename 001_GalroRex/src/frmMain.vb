@@ -1,0 +1,44 @@
+''' <summary>
+''' The main window, shown after login. It holds the logged-in user's name and the store's
+''' contact details that other forms read, opens the dashboard, and has a menu entry for each
+''' screen that nothing else opens. Closing it ends the program.
+''' </summary>
+Public Class frmMain
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        frmQuickLaunch.Show()
+    End Sub
+
+    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Application.Exit()
+    End Sub
+
+    Private Sub mnuDashboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDashboard.Click
+        frmQuickLaunch.Show()
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
+    ' Catalogue
+
+    ' Customers and vendors
+
+    ' Buying
+
+    ' Selling
+
+    ' Accounts and users
+
+    ' Reports
+
+    ' Help
+    Private Sub mnuLicenseInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLicenseInfo.Click
+        frmLicenseInfo.Show()
+    End Sub
+
+    Private Sub mnuUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUpdates.Click
+        frmUpdates.Show()
+    End Sub
+End Class
