@@ -2,30 +2,11 @@ Option Strict Off
 Option Explicit On
 
 Imports GalroRex
-Namespace Global.GalriRex_Inventory
 Partial Public Class BravaZaDataSet
     Inherits Global.System.Data.DataSet
     
     Partial Public Class PurchaseDataTable
         Inherits Global.System.Data.TypedTableBase(Of PurchaseRow)
-        
-        Private columnPurchaseNo As Global.System.Data.DataColumn
-        
-        Private columnPurchaseDate As Global.System.Data.DataColumn
-        
-        Private columnVendorNo As Global.System.Data.DataColumn
-        
-        Private columnVendorName As Global.System.Data.DataColumn
-        
-        Private columnAddress As Global.System.Data.DataColumn
-        
-        Private columnAmount As Global.System.Data.DataColumn
-        
-        Private columnMisc As Global.System.Data.DataColumn
-        
-        Private columnDiscount As Global.System.Data.DataColumn
-        
-        Private columnTotalAmount As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Sub AddPurchaseRow(ByVal row As PurchaseRow)
@@ -513,13 +494,6 @@ Partial Public Class BravaZaDataSet
     Partial Public Class AccountMasterDataTable
         Inherits Global.System.Data.TypedTableBase(Of AccountMasterRow)
         
-        Private columnAccountNo As Global.System.Data.DataColumn
-        
-        Private columnAccountName As Global.System.Data.DataColumn
-        
-        Private columnDescription As Global.System.Data.DataColumn
-        
     End Class
     
 End Class
-End Namespace
