@@ -26,6 +26,7 @@ Public Class BackupRestoreTests
     Private Sub StartTool()
         Tool = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(ProgramFolder, "TorteNor Inventory Backup.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = ProgramFolder})
         WaitForWindow("Backup And Restore")
+        Threading.Thread.Sleep(1000)
     End Sub
 
     Private Shared Function XDo(args As String) As String
@@ -49,11 +50,16 @@ Public Class BackupRestoreTests
         XDo("mousemove --window " & formId & " " & x & " " & y & " click 1")
     End Sub
 
+    ''' <summary>Presses the keys in the window until that window is gone.</summary>
     Private Sub PressIn(title As String, keys As String)
         Dim id = WaitForWindow(title)
-        Threading.Thread.Sleep(300)
-        XDo("windowactivate --sync " & id)
-        XDo("key --window " & id & " " & keys)
+        For i = 1 To 10
+            Threading.Thread.Sleep(300)
+            XDo("windowfocus --sync " & id)
+            XDo("key " & keys)
+            Threading.Thread.Sleep(500)
+            If Tool.HasExited OrElse Not XDo("search --onlyvisible --pid " & Tool.Id & " --name """ & title & """").Contains(id) Then Return
+        Next
     End Sub
 
     Private Sub WriteDatabase(data As String, log As String)
