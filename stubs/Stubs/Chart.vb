@@ -66,6 +66,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Series As New SeriesCollection
         Public Property Palette As ChartColorPalette
 
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw, True)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
