@@ -1,6 +1,6 @@
 ''' <summary>
-''' Base of the screen tests: each test gets the SQL Server stand-in on 127.0.0.1:1433 (the
-''' connection setting's default) over a fresh data folder made from the shipped schema, and
+''' Base of the screen tests: each test gets the SQL Server stand-in on a free port of 127.0.0.1,
+''' with the connection setting pointed at it, over a fresh data folder made from the shipped schema, and
 ''' leaves no form open behind it. The tests share one collection, so they run one at a time.
 ''' </summary>
 <Collection("Shop")>
@@ -8,6 +8,7 @@ Public MustInherit Class ShopTest
     Implements IDisposable
 
     Private Shared Server As Process
+    Private Shared ReadOnly Setting As String = GalroRex.My.MySettings.Default.BravaZaConnectionString
     Protected ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "shop-test-" & Guid.NewGuid().ToString("N"))
 
     Protected Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(New Uri(GetType(ShopTest).Assembly.CodeBase).LocalPath), "..", "..", "..", "..", ".."))
@@ -16,7 +17,12 @@ Public MustInherit Class ShopTest
         Directory.CreateDirectory(DataFolder)
         File.Copy(Path.Combine(Root, "001_GalroRex", "src", "BravaZa.sql"), Path.Combine(DataFolder, "BravaZa.sql"))
         Dim dll = Directory.GetFiles(Path.Combine(Root, "stubs", "SqlServer", "bin"), "SqlServer.dll", SearchOption.AllDirectories).First()
-        Server = Process.Start(New ProcessStartInfo("dotnet", """" & dll & """ """ & DataFolder & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        GalroRex.My.MySettings.Default("BravaZaConnectionString") = Setting.Replace("127.0.0.1,1433", "127.0.0.1," & port)
+        Server = Process.Start(New ProcessStartInfo("dotnet", """" & dll & """ """ & DataFolder & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Do
             Dim line = Server.StandardOutput.ReadLine()
             If line Is Nothing Then Throw New InvalidOperationException("The SQL Server stand-in did not start")
