@@ -49,6 +49,17 @@ Public MustInherit Class ShopTest
         Return dt
     End Function
 
+    ''' <summary>Runs an SQL statement straight on the database (@p0, @p1 ... take the values), to record what a test needs first.</summary>
+    Protected Sub Execute(sql As String, ParamArray values() As Object)
+        Using conn As New SqlClient.SqlConnection(GalroRex.My.MySettings.Default.BravaZaConnectionString), cmd As New SqlClient.SqlCommand(sql, conn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         ' Dispose, not Close: closing frmMain ends the program.
         Run(Sub()
