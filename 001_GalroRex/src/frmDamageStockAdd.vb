@@ -47,11 +47,11 @@ Public Class frmDamageStockAdd
                 If ds.Rows.Count = 0 Then
                     MsgBox("No Items Exist With This ISBN!", MsgBoxStyle.Critical)
                 Else
-                    ' Columns are read by position (8 name, 11 quantity, 9 cost price), so this
+                    ' Columns are read by position (2 name, 9 quantity, 7 cost price), so this
                     ' depends on the column order of the Items table.
-                    txtMedicineName.Text = ds.Rows(0).Item(8)
-                    txtQtyInStock.Text = ds.Rows(0).Item(11)
-                    txtCostPrice.Text = ds.Rows(0).Item(9)
+                    txtMedicineName.Text = ds.Rows(0).Item(2)
+                    txtQtyInStock.Text = ds.Rows(0).Item(9)
+                    txtCostPrice.Text = ds.Rows(0).Item(7)
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)

@@ -223,9 +223,9 @@ Public Class frmExchange
                     End If
                     str = "Update SalesItem set Qty=@Qty,ItemAmount=@ItemAmount where SalesItemNo=@SalesItemNo and ItemNo=@ItemNo"
                     Dim cmd2 As New SqlCommand(str, conn)
-                    ' The line keeps the sold quantity minus the exchange quantity.
+                    ' The line keeps the sold quantity minus the exchange quantity, at the same price.
                     cmd2.Parameters.AddWithValue("@Qty", txtExchangeTotal.Text)
-                    cmd2.Parameters.AddWithValue("@ItemAmount", txtItemAmount.Text)
+                    cmd2.Parameters.AddWithValue("@ItemAmount", Val(txtExchangeTotal.Text) * Val(txtSalePrice.Text))
                     cmd2.Parameters.AddWithValue("@SalesItemNo", txtSalesNo.Text)
                     cmd2.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                     cmd2.ExecuteReader()
@@ -387,13 +387,14 @@ Public Class frmExchange
                 If dt.Rows.Count = 0 Then
                     MsgBox("No Item Exists With This Item No ", MsgBoxStyle.Critical)
                 Else
-                    ' Items columns are read by position here.
+                    ' Items columns are read by position here, as the item picker reads them:
+                    ' 0 ItemNo, 2 ItemName, 7 CostPrice, 8 SellingPrice, 9 Quantity, 3 Standard.
                     txtItemNo.Text = dt.Rows(0).Item(0)
-                    txtMedicineName.Text = dt.Rows(0).Item(8)
-                    txtCostPrice.Text = dt.Rows(0).Item(9)
-                    txtSalePrice.Text = dt.Rows(0).Item(10)
-                    txtQtyInStock.Text = dt.Rows(0).Item(11)
-                    txtAuthor.Text = dt.Rows(0).Item(2)
+                    txtMedicineName.Text = dt.Rows(0).Item(2)
+                    txtCostPrice.Text = dt.Rows(0).Item(7)
+                    txtSalePrice.Text = dt.Rows(0).Item(8)
+                    txtQtyInStock.Text = dt.Rows(0).Item(9)
+                    txtAuthor.Text = dt.Rows(0).Item(3)
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -427,7 +428,8 @@ Public Class frmExchange
                 conn.Close()
                 MsgBox("Exchange Successfull!", MsgBoxStyle.Information)
                 clearAllFields()
-                dgrdItems.Rows.Clear()
+                ' The grid is bound to the loaded SalesItem table, so it is emptied by unbinding it.
+                dgrdItems.DataSource = Nothing
                 Me.Close()
             Else
                 MsgBox("Modification Process Cancelled By User", MsgBoxStyle.Exclamation)

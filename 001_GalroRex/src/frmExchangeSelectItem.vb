@@ -146,8 +146,7 @@ Public Class frmExchangeSelectItem
                 frmExchange.txtCostPrice.Text = dgrdItems.Item(7, currentrowindex).Value
                 frmExchange.txtSalePrice.Text = dgrdItems.Item(8, currentrowindex).Value
                 frmExchange.txtQtyInStock.Text = dgrdItems.Item(9, currentrowindex).Value
-                ' Index 6 is the Author column.
-                frmExchange.txtAuthor.Text = dgrdItems.Item(6, currentrowindex).Value
+                frmExchange.txtAuthor.Text = dgrdItems.Item(3, currentrowindex).Value
                 Flag = False
                 Me.Close()
             Else

@@ -28,6 +28,17 @@ Public Class frmMain
     ' Buying
 
     ' Selling
+    Private Sub mnuSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSales.Click
+        frmSales.Show()
+    End Sub
+
+    Private Sub mnuExchange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExchange.Click
+        frmExchange.Show()
+    End Sub
+
+    Private Sub mnuDamagedStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDamagedStock.Click
+        frmDamageStock.Show()
+    End Sub
 
     ' Accounts and users
 
