@@ -46,14 +46,15 @@ Public Class frmSalesAdd
                     MsgBox("No Item Exists With This ISBN ", MsgBoxStyle.Critical)
                 Else
                     ' Fields are read by column position, as the item picker reads them: 0 item
-                    ' no, 2 name, 7 cost, 8 sale price, 9 quantity, 1 category ("--" for a set).
-                    ' Reordering Items columns breaks this.
+                    ' no, 2 name, 7 cost, 8 sale price, 9 quantity, 1 category ("--" for a set),
+                    ' 3 standard. Reordering Items columns breaks this.
                     txtItemNo.Text = dt.Rows(0).Item(0)
                     txtMedicineName.Text = dt.Rows(0).Item(2)
                     txtCostPrice.Text = dt.Rows(0).Item(7)
                     txtSalePrice.Text = dt.Rows(0).Item(8)
                     txtQtyInStock.Text = dt.Rows(0).Item(9)
                     txtAuthor.Text = dt.Rows(0).Item(1)
+                    txtStd.Text = dt.Rows(0).Item(3)
 
                 End If
             Catch ex As Exception
