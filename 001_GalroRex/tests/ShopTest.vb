@@ -61,10 +61,15 @@ Public MustInherit Class ShopTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Dispose, not Close: closing frmMain ends the program.
+        ' Dispose, not Close: closing frmMain ends the program. A dialog closed after ShowDialog is
+        ' only hidden and no longer open, yet stays the default instance (with a connection to this
+        ' test's server), so the default instances go too.
         Run(Sub()
                 For Each f In Application.OpenForms.Cast(Of Form).ToList()
                     f.Dispose()
+                Next
+                For Each field In GetType(GalroRex.My.MyProject.MyForms).GetFields()
+                    TryCast(field.GetValue(Forms), Form)?.Dispose()
                 Next
             End Sub)
         Server.Kill()
