@@ -72,6 +72,15 @@ Friend Module OnUiThread
         Throw New TimeoutException("No such form was shown; open: " & OpenForms())
     End Function
 
+    ''' <summary>Waits until check, run on the UI thread, holds.</summary>
+    Public Sub WaitUntil(check As Func(Of Boolean))
+        For i = 1 To 300
+            If Ui(check) Then Return
+            Threading.Thread.Sleep(100)
+        Next
+        Throw New TimeoutException("The screen never got there; open: " & OpenForms())
+    End Sub
+
     ''' <summary>Waits for a form of type T to be shown, and returns it.</summary>
     Public Function WaitFor(Of T As Form)() As T
         Return CType(WaitFor(Function(f) TypeOf f Is T), T)
