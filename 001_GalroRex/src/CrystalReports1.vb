@@ -2,7 +2,7 @@
 ''' Report class tied to the embedded vendor payment layout. Every property setter here ignores
 ''' assignment, so these values stay fixed.
 ''' </summary>
-Public Class rptVendorPaymentDetail3
+Public Class rptVendorPaymentDetail
     Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Public Overrides Property ResourceName() As String
@@ -131,7 +131,7 @@ Public Class CachedrptVendorPaymentDetail3
     ''' Builds a fresh report on every call.
     ''' </summary>
     Public Overridable Function CreateReport() As Global.CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rpt As rptVendorPaymentDetail3 = New rptVendorPaymentDetail3()
+        Dim rpt As rptVendorPaymentDetail = New rptVendorPaymentDetail()
         ' Passes this component's site on so the report joins the same container.
         rpt.Site = Me.Site
         Return rpt
