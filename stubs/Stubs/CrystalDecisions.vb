@@ -95,8 +95,10 @@ Namespace CrystalDecisions.Windows.Forms
                 Dim tabs As New TabControl With {.Dock = DockStyle.Fill}
                 For Each table As DataTable In report.DataSource.Tables
                     Dim page As New TabPage(table.TableName) With {.Name = table.TableName}
+                    ' Its own BindingContext fills the rows at once, also while the form is hidden.
                     Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True,
-                        .AllowUserToAddRows = False, .AllowUserToDeleteRows = False}
+                        .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
+                        .BindingContext = New BindingContext}
                     page.Controls.Add(grid)
                     tabs.TabPages.Add(page)
                     grid.DataSource = table
