@@ -26,7 +26,7 @@ Public Class frmAccountMasterEdit
                 cmd.Parameters.AddWithValue("@Description", txtDescription.Text)
                 ' The row to update is matched by the account number in the text box.
                 cmd.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 MsgBox("Record Updated Successfully!", MsgBoxStyle.Information)
                 ' Refills the account list on the default frmAccountMaster instance so it shows
                 ' the edited row.

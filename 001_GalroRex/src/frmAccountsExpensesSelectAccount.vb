@@ -19,6 +19,10 @@ Public Class frmAccountsExpensesSelectAccount
 
     End Sub
 
+    Private Sub dgrdAccountMaster_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.Click
+        Flag = True
+    End Sub
+
     Private Sub dgrdAccountMaster_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.DoubleClick
         Try
             Dim i As Integer

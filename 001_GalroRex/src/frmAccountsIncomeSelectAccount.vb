@@ -15,6 +15,10 @@ Public Class frmAccountsIncomeSelectAccount
 
     End Sub
 
+    Private Sub dgrdAccountMaster_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.Click
+        Flag = True
+    End Sub
+
     Private Sub dgrdAccountMaster_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.DoubleClick
         Try
             ' Columns 0 and 1 are AccountNo and AccountName by designer order. With no rows

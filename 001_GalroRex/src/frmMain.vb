@@ -30,6 +30,21 @@ Public Class frmMain
     ' Selling
 
     ' Accounts and users
+    Private Sub mnuAccountHeads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAccountHeads.Click
+        frmAccountMaster.Show()
+    End Sub
+
+    Private Sub mnuAccounts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAccounts.Click
+        frmAccounts.Show()
+    End Sub
+
+    Private Sub mnuVendorPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVendorPayments.Click
+        frmVendorPayment.Show()
+    End Sub
+
+    Private Sub mnuUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUsers.Click
+        frmUserAccount.Show()
+    End Sub
 
     ' Reports
 
