@@ -24,6 +24,9 @@ Public Class frmMain
     ' Catalogue
 
     ' Customers and vendors
+    Private Sub mnuCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCustomers.Click
+        frmCustomers.Show()
+    End Sub
 
     ' Buying
 

@@ -1,0 +1,113 @@
+Public Class CustomersAndVendorsTests
+    Inherits ShopTest
+
+    ' The program's own INSERTs (frmCustomersAdd, frmVendorsAdd).
+    Private Sub AddStudent(no As String, name As String, std As String, phone As String)
+        Execute("Insert Into Customer Values(@p0,@p1,@p2,@p3)", no, name, std, phone)
+    End Sub
+
+    Private Sub AddVendor(no As String, name As String, address As String, city As String, phone As String, amount As Decimal)
+        Execute("Insert Into Vendor Values(@p0,@p1,@p2,@p3,@p4,@p5)", no, name, address, city, phone, amount)
+    End Sub
+
+    ''' <summary>Clicks (or double-clicks) a grid row as a person does with the mouse.</summary>
+    Private Shared Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Dim handler = GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        handler.Invoke(grid, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StudentsAreListedAndShowAllSortsThem()
+        AddStudent("10002", "Nimal", "5", "0771")
+        AddStudent("10001", "Kamal", "4", "0772")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuCustomers.PerformClick())
+        Dim listed = Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 1))
+        Assert.Equal(2, listed.Length)
+        Assert.Contains("Kamal", listed)
+        Run(Sub() Forms.frmCustomers.btnShowAll.PerformClick())
+        Assert.Equal({"10001", "10002"}, Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 0)))
+    End Sub
+
+    <Fact>
+    Public Sub StudentsAreFoundByNumberNameAndStandard()
+        AddStudent("10001", "Kamal", "4", "0771")
+        AddStudent("10002", "Nimal", "5", "0772")
+        AddStudent("20001", "Kumari", "5", "0773")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuCustomers.PerformClick())
+        Dim grid = Ui(Function() Forms.frmCustomers.dgrdCustomers)
+        Run(Sub() Forms.frmCustomers.txtItemNo.Text = "100")
+        Assert.Equal({"10001", "10002"}, Ui(Function() Column(grid, 0)))
+        Run(Sub() Forms.frmCustomers.txtSalesDate.Text = "K")
+        Assert.Equal({"Kamal", "Kumari"}, Ui(Function() Column(grid, 1)))
+        Run(Sub() Forms.frmCustomers.txtCity.Text = "5")
+        Assert.Equal({"Nimal", "Kumari"}, Ui(Function() Column(grid, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub AddingAStudentTakesTheNextNumberAndSavesIt()
+        AddStudent("10041", "Kamal", "4", "0771")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuCustomers.PerformClick())
+        Dim adding = Start(Sub() Forms.frmCustomers.btnAddNew.PerformClick())
+        Dim dialog = WaitFor(Of frmCustomersAdd)()
+        Assert.Equal("10042", Ui(Function() dialog.txtCustomerNo.Text))
+        Run(Sub()
+                dialog.txtName.Text = "Nimal"
+                dialog.txtCity.Text = "6"
+                dialog.txtPhoneNo.Text = "0779"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Assert.Contains("Save", Answer("Yes"))
+        Answer("OK")
+        Wait(saving)
+        Wait(adding)
+        Dim row = Query("Select StudentName, Std, PhoneNo from Customer where StudentNo='10042'").Rows(0)
+        Assert.Equal({"Nimal", "6", "0779"}, row.ItemArray.Select(Function(v) CStr(v)).ToArray())
+        Assert.Contains("Nimal", Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub EditingAStudentUpdatesItsRow()
+        AddStudent("10001", "Kamal", "4", "0771")
+        AddStudent("10002", "Nimal", "5", "0772")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuCustomers.PerformClick())
+        Dim editing = Start(Sub() ClickRow(Forms.frmCustomers.dgrdCustomers, 1, True))
+        Dim dialog = WaitFor(Of frmCustomersEdit)()
+        Assert.Equal({"10002", "Nimal", "5", "0772"}, Ui(Function() {dialog.txtCustomerNo.Text, dialog.txtName.Text, dialog.txtCity.Text, dialog.txtPhoneNo.Text}))
+        Run(Sub()
+                dialog.txtName.Text = "Nimal Perera"
+                dialog.txtCity.Text = "6"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Assert.Contains("Update", Answer("Yes"))
+        Answer("OK")
+        Wait(saving)
+        Wait(editing)
+        Assert.Equal(1, Query("Select * from Customer where StudentNo='10002' and StudentName='Nimal Perera' and Std='6'").Rows.Count)
+        Assert.Equal(1, Query("Select * from Customer where StudentName='Kamal'").Rows.Count)
+        Assert.Contains("Nimal Perera", Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAStudentRemovesTheClickedRow()
+        AddStudent("10001", "Kamal", "4", "0771")
+        AddStudent("10002", "Nimal", "5", "0772")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuCustomers.PerformClick())
+        Run(Sub() ClickRow(Forms.frmCustomers.dgrdCustomers, 0))
+        Dim deleting = Start(Sub() Forms.frmCustomers.btnDelete.PerformClick())
+        Assert.Contains("Kamal", Answer("Yes"))
+        Answer("OK")
+        Wait(deleting)
+        Assert.Equal(0, Query("Select * from Customer where StudentNo='10001'").Rows.Count)
+        Assert.Equal({"Nimal"}, Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 1)))
+    End Sub
+End Class
