@@ -28,6 +28,10 @@ Public Class frmMain
         frmCustomers.Show()
     End Sub
 
+    Private Sub mnuVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVendors.Click
+        frmVendors.Show()
+    End Sub
+
     ' Buying
 
     ' Selling

@@ -21,6 +21,12 @@ Public Class CustomersAndVendorsTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
     End Function
 
+    ''' <summary>The rows of one table as the report viewer shows them.</summary>
+    Private Shared Function Shown(viewer As Control, table As String, index As Integer) As String()
+        Dim tabs = CType(viewer.Controls(0), TabControl)
+        Return Column(CType(tabs.TabPages(table).Controls(0), DataGridView), index)
+    End Function
+
     <Fact>
     Public Sub StudentsAreListedAndShowAllSortsThem()
         AddStudent("10002", "Nimal", "5", "0771")
@@ -109,5 +115,121 @@ Public Class CustomersAndVendorsTests
         Wait(deleting)
         Assert.Equal(0, Query("Select * from Customer where StudentNo='10001'").Rows.Count)
         Assert.Equal({"Nimal"}, Ui(Function() Column(Forms.frmCustomers.dgrdCustomers, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub VendorsAreListedAndShowAllSortsThem()
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 250D)
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Dim listed = Ui(Function() Column(Forms.frmVendors.dgrdVendors, 1))
+        Assert.Equal(2, listed.Length)
+        Assert.Contains("Sarasavi", listed)
+        Run(Sub() Forms.frmVendors.btnShowAll.PerformClick())
+        Assert.Equal({"10001", "10002"}, Ui(Function() Column(Forms.frmVendors.dgrdVendors, 0)))
+    End Sub
+
+    <Fact>
+    Public Sub VendorsAreFoundByNumberNameAndCity()
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 0D)
+        AddVendor("20001", "Gunasena", "8 Hill St", "Kandy", "0812", 0D)
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Dim grid = Ui(Function() Forms.frmVendors.dgrdVendors)
+        Run(Sub() Forms.frmVendors.txtVendorNo.Text = "100")
+        Assert.Equal({"10001", "10002"}, Ui(Function() Column(grid, 0)))
+        Run(Sub() Forms.frmVendors.txtVendorName.Text = "G")
+        Assert.Equal({"Godage", "Gunasena"}, Ui(Function() Column(grid, 1)))
+        Run(Sub() Forms.frmVendors.txtCity.Text = "Kan")
+        Assert.Equal({"Sarasavi", "Gunasena"}, Ui(Function() Column(grid, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub AddingAVendorTakesTheNextNumberAndOwesNothing()
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Dim adding = Start(Sub() Forms.frmVendors.btnAddNew.PerformClick())
+        Dim dialog = WaitFor(Of frmVendorsAdd)()
+        Assert.Equal("10001", Ui(Function() dialog.txtVendorNo.Text))
+        Run(Sub()
+                dialog.txtName.Text = "Godage"
+                dialog.txtAddress.Text = "5 Lake Rd"
+                dialog.txtCity.Text = "Colombo"
+                dialog.txtPhoneNo.Text = "0112"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Assert.Contains("Save", Answer("Yes"))
+        Answer("OK")
+        Wait(saving)
+        Wait(adding)
+        Dim row = Query("Select VendorName, Address, City, PhoneNo, Amount from Vendor where VendorNo='10001'").Rows(0)
+        Assert.Equal({"Godage", "5 Lake Rd", "Colombo", "0112"}, row.ItemArray.Take(4).Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal(0D, CDec(row("Amount")))
+        Assert.Contains("Godage", Ui(Function() Column(Forms.frmVendors.dgrdVendors, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub EditingAVendorUpdatesItsDetailsAndKeepsWhatIsOwed()
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 250D)
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Dim editing = Start(Sub() ClickRow(Forms.frmVendors.dgrdVendors, 1, True))
+        Dim dialog = WaitFor(Of frmVendorsEdit)()
+        Assert.Equal({"10002", "Sarasavi", "12 Main St", "Kandy", "0811"}, Ui(Function() {dialog.txtVendorNo.Text, dialog.txtName.Text, dialog.txtAddress.Text, dialog.txtCity.Text, dialog.txtPhoneNo.Text}))
+        Assert.Equal(250D, Ui(Function() CDec(dialog.txtAmount.Text)))
+        Run(Sub()
+                dialog.txtAddress.Text = "40 Peradeniya Rd"
+                dialog.txtPhoneNo.Text = "0819"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Assert.Contains("Update", Answer("Yes"))
+        Answer("OK")
+        Wait(saving)
+        Wait(editing)
+        Assert.Equal(1, Query("Select * from Vendor where VendorNo='10002' and VendorName='Sarasavi' and Address='40 Peradeniya Rd' and PhoneNo='0819' and Amount=250").Rows.Count)
+        Assert.Equal(1, Query("Select * from Vendor where VendorNo='10001' and Address='5 Lake Rd'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAVendorRemovesTheClickedRow()
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 0D)
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Run(Sub() ClickRow(Forms.frmVendors.dgrdVendors, 1))
+        Dim deleting = Start(Sub() Forms.frmVendors.btnDelete.PerformClick())
+        Assert.Contains("Sarasavi", Answer("Yes"))
+        Answer("OK")
+        Wait(deleting)
+        Assert.Equal(0, Query("Select * from Vendor where VendorNo='10002'").Rows.Count)
+        Assert.Equal({"Godage"}, Ui(Function() Column(Forms.frmVendors.dgrdVendors, 1)))
+    End Sub
+
+    <Fact>
+    Public Sub PrintAllShowsEveryVendorInTheViewer()
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 250D)
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        LogIn()
+        ' The dashboard shows the store's name on its first tick; the report picks the store by it.
+        WaitFor(Function(f) TypeOf f Is frmQuickLaunch AndAlso CType(f, frmQuickLaunch).lblCompanyName.Text = "Book Store")
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Run(Sub() Forms.frmVendors.PrintAllToolStripMenuItem.PerformClick())
+        Assert.True(Ui(Function() Forms.frmVendors.Panel1.Visible))
+        Assert.Equal({"10001", "10002"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
+        Assert.Equal({"Book Store"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "StoreInfo", 0)))
+    End Sub
+
+    <Fact>
+    Public Sub PrintSelectedShowsTheClickedVendorInTheViewer()
+        AddVendor("10001", "Godage", "5 Lake Rd", "Colombo", "0112", 0D)
+        AddVendor("10002", "Sarasavi", "12 Main St", "Kandy", "0811", 250D)
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
+        Run(Sub() ClickRow(Forms.frmVendors.dgrdVendors, 1))
+        Run(Sub() Forms.frmVendors.PrintSelectedToolStripMenuItem.PerformClick())
+        Assert.Equal({"10002"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
     End Sub
 End Class
