@@ -24,6 +24,13 @@ Public Class frmMain
     ' Catalogue
 
     ' Customers and vendors
+    Private Sub mnuCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCustomers.Click
+        frmCustomers.Show()
+    End Sub
+
+    Private Sub mnuVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVendors.Click
+        frmVendors.Show()
+    End Sub
 
     ' Buying
 
