@@ -54,6 +54,33 @@ Public Class frmMain
     End Sub
 
     ' Reports
+    Private Sub mnuReportsAccounts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsAccounts.Click
+        frmReportsAccounts.Show()
+    End Sub
+
+    Private Sub mnuReportsDamageStock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsDamageStock.Click
+        frmReportsDamageStock.Show()
+    End Sub
+
+    Private Sub mnuReportsItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsItems.Click
+        frmReportsItem.Show()
+    End Sub
+
+    Private Sub mnuReportsPurchases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsPurchases.Click
+        frmReportsPurchase.Show()
+    End Sub
+
+    Private Sub mnuReportsPurchaseReturns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsPurchaseReturns.Click
+        frmReportsPurchaseReturn.Show()
+    End Sub
+
+    Private Sub mnuReportsSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsSales.Click
+        frmReportsSales.Show()
+    End Sub
+
+    Private Sub mnuReportsVendorPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReportsVendorPayments.Click
+        frmReportsVendorPayment.Show()
+    End Sub
 
     ' Help
     Private Sub mnuLicenseInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLicenseInfo.Click
