@@ -22,6 +22,21 @@ Public Class frmMain
     End Sub
 
     ' Catalogue
+    Private Sub mnuItemTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemTypes.Click
+        frmItemTypes.Show()
+    End Sub
+
+    Private Sub mnuItemSets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemSets.Click
+        frmItemSet.Show()
+    End Sub
+
+    Private Sub mnuAuthors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthors.Click
+        frmAuthor.Show()
+    End Sub
+
+    Private Sub mnuPublishers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPublishers.Click
+        frmPublisher.Show()
+    End Sub
 
     ' Customers and vendors
 
