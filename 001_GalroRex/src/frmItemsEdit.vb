@@ -14,9 +14,17 @@ Public Class frmItemsEdit
     End Sub
 
     Private Sub frmItemsEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Filling the bound tables moves each box to the first row, so the values frmItems set
+        ' are put back afterwards.
+        Dim itemType As String = cmbItemTypes.Text
+        Dim publisher As String = cmbPublisher.Text
+        Dim author As String = cmbCompany.Text
         Me.AuthorTableAdapter.Fill(Me.BravaZaDataSet.Author)
         Me.PublisherTableAdapter.Fill(Me.BravaZaDataSet.Publisher)
         Me.CategoryTableAdapter.Fill(Me.BravaZaDataSet.Category)
+        cmbItemTypes.Text = itemType
+        cmbPublisher.Text = publisher
+        cmbCompany.Text = author
 
     End Sub
 

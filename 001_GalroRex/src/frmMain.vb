@@ -22,6 +22,10 @@ Public Class frmMain
     End Sub
 
     ' Catalogue
+    Private Sub mnuItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItems.Click
+        frmItems.Show()
+    End Sub
+
     Private Sub mnuItemTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemTypes.Click
         frmItemTypes.Show()
     End Sub

@@ -227,6 +227,150 @@ Public Class CatalogueTests
         Assert.Equal("Acorn Press", Query("Select * from Publisher").Rows.Cast(Of DataRow).Single()("Publisher"))
     End Sub
 
+    ' Items
+
+    ''' <summary>Records an item with the INSERT that frmItemsAdd uses.</summary>
+    Private Sub AddItem(no As String, category As String, name As String, standard As String, publisher As String, author As String)
+        Execute("Insert Into Items values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11)", no, category, name, standard, "--", publisher, author, "80", "100", "10", "800", "--")
+    End Sub
+
+    ''' <summary>The item numbers the report viewer on frmItems shows; call it on the UI thread.</summary>
+    Private Shared Function Reported() As String()
+        Dim tabs = Forms.frmItems.CrystalReportViewer1.Controls.OfType(Of TabControl).Single()
+        Dim grid = tabs.TabPages("Items").Controls.OfType(Of DataGridView).Single()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("ItemNo").Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ItemsAreListedWithoutTheItemSets()
+        AddItem("10001", "Books", "Maths 5", "5", "Acorn Press", "Ann Reed")
+        AddItem("10002", "--", "Class 5 Set", "5", "--", "--")
+        AddItem("10003", "Uniforms", "Shirt", "6", "--", "--")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Assert.Equal({"10001", "10003"}, Ui(Function() Column(Forms.frmItems.dgrdItems, 0)))
+    End Sub
+
+    <Fact>
+    Public Sub ItemsAreSearchedByNumberNameAuthorPublisherStandardAndCategory()
+        AddItem("10001", "Books", "Maths 5", "5", "Acorn Press", "Ann Reed")
+        AddItem("10012", "Uniforms", "Shirt", "6", "Birch Books", "Bob Hill")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Dim boxes = Ui(Function() New ToolStripTextBox() {Forms.frmItems.txtItemNo, Forms.frmItems.txtName, Forms.frmItems.txtBatchNo, Forms.frmItems.txtPublisher, Forms.frmItems.txtYear, Forms.frmItems.txtCategory})
+        Dim typed = {"1001", "Shi", "Ann", "Birch", "5", "Uni"}
+        Dim found = {"10012", "10012", "10001", "10012", "10001", "10012"}
+        For i = 0 To boxes.Length - 1
+            Dim box = boxes(i), text = typed(i)
+            Run(Sub() box.Text = text)
+            Assert.Equal({found(i)}, Ui(Function() Column(Forms.frmItems.dgrdItems, 0)))
+            Run(Sub() box.Text = "")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AddingAnItemSavesItUnderTheNextNumber()
+        Execute("Insert Into Category Values(@p0,@p1,@p2)", "10001", "Books", "Text books")
+        AddItem("10001", "Books", "Maths 5", "5", "Acorn Press", "Ann Reed")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Dim adding = Start(Sub() Forms.frmItems.btnAddNew.PerformClick())
+        Dim dialog = WaitFor(Of frmItemsAdd)()
+        Run(Sub()
+                Assert.Equal("10002", dialog.txtItemNo.Text)
+                dialog.cmbItemTypes.Text = "Books"
+                dialog.txtName.Text = "English 5"
+                dialog.txtStd.Text = "5"
+                dialog.cmbPublisher.Text = "Acorn Press"
+                dialog.cmbCompany.Text = "Bob Hill"
+                dialog.txtCostPrice.Text = "40"
+                dialog.txtSellingPrice.Text = "50"
+                dialog.txtQtyAvailable.Text = "3"
+            End Sub)
+        Save(dialog.btnSave)
+        Wait(adding)
+        Dim row = Query("Select * from Items where ItemNo='10002'").Rows(0)
+        Assert.Equal({"Books", "English 5", "5", "--", "Acorn Press", "Bob Hill", "3"}, {row("ItemCategory"), row("ItemName"), row("Standard"), row("Size"), row("Publisher"), row("Author"), row("Quantity")})
+        Assert.Equal(120D, CDec(row("StockValue")))
+    End Sub
+
+    <Fact>
+    Public Sub TheTrialStopsTheSixthItemAndOffersActivation()
+        For i = 1 To 5
+            AddItem(CStr(10000 + i), "Books", "Book " & i, "5", "Acorn Press", "Ann Reed")
+        Next
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Dim adding = Start(Sub() Forms.frmItems.btnAddNew.PerformClick())
+        Assert.Contains("Cannot Add More Than 5 Items in Trial Version", Answer("OK"))
+        Dim activate = WaitFor(Of frmActivate)()
+        Run(Sub() activate.Close())
+        Wait(adding)
+        Assert.False(Ui(Function() Application.OpenForms.OfType(Of frmItemsAdd).Any()))
+        Assert.Equal(5, Query("Select * from Items").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EditingAnItemKeepsItsOwnAuthorAndPublisher()
+        Execute("Insert Into Category Values(@p0,@p1,@p2)", "10001", "Books", "Text books")
+        Execute("Insert Into Author Values(@p0,@p1,@p2)", "10001", "Ann Reed", "Leeds")
+        Execute("Insert Into Author Values(@p0,@p1,@p2)", "10002", "Bob Hill", "York")
+        Execute("Insert Into Publisher Values(@p0,@p1,@p2,@p3,@p4,@p5)", "10001", "Acorn Press", "1 High St", "Leeds", "0111", "UK")
+        Execute("Insert Into Publisher Values(@p0,@p1,@p2,@p3,@p4,@p5)", "10002", "Birch Books", "2 Low St", "York", "0222", "UK")
+        AddItem("10001", "Books", "Maths 5", "5", "Birch Books", "Bob Hill")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Dim editing = Start(Sub() Press(Forms.frmItems.dgrdItems, 0, twice:=True))
+        Dim dialog = WaitFor(Of frmItemsEdit)()
+        Run(Sub()
+                Assert.Equal({"Books", "Bob Hill", "Birch Books"}, {dialog.cmbItemTypes.Text, dialog.cmbCompany.Text, dialog.cmbPublisher.Text})
+                dialog.txtName.Text = "Maths Five"
+                dialog.txtQtyAvailable.Text = "4"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Answer("Yes")
+        Assert.Contains("Updated Successfully", Answer("OK"))
+        Wait(saving)
+        Wait(editing)
+        Dim row = Query("Select * from Items where ItemNo='10001'").Rows(0)
+        Assert.Equal({"Maths Five", "Bob Hill", "Birch Books", "4"}, {row("ItemName"), row("Author"), row("Publisher"), row("Quantity")})
+        Assert.Equal(320D, CDec(row("StockValue")))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingAnItemRemovesTheChosenRow()
+        AddItem("10001", "Books", "Maths 5", "5", "Acorn Press", "Ann Reed")
+        AddItem("10002", "Books", "English 5", "5", "Acorn Press", "Bob Hill")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Dim deleting = Start(Sub()
+                                 Press(Forms.frmItems.dgrdItems, 1)
+                                 Forms.frmItems.btnDelete.PerformClick()
+                             End Sub)
+        Assert.Contains("English 5", Answer("Yes"))
+        Answer("OK")
+        Wait(deleting)
+        Assert.Equal("10001", Query("Select * from Items").Rows.Cast(Of DataRow).Single()("ItemNo"))
+    End Sub
+
+    <Fact>
+    Public Sub PrintAllAndPrintSelectedShowTheItemsInTheReportViewer()
+        AddItem("10001", "Books", "Maths 5", "5", "Acorn Press", "Ann Reed")
+        AddItem("10002", "--", "Class 5 Set", "5", "--", "--")
+        AddItem("10003", "Books", "English 5", "5", "Acorn Press", "Bob Hill")
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuItems.PerformClick())
+        Run(Sub() Forms.frmItems.PrintAllToolStripMenuItem.PerformClick())
+        Assert.True(Ui(Function() Forms.frmItems.Panel1.Visible))
+        Assert.Equal({"10001", "10002", "10003"}, Ui(Function() Reported()))
+        Run(Sub()
+                Forms.frmItems.ToolStripButton3.PerformClick()
+                Press(Forms.frmItems.dgrdItems, 1)
+                Forms.frmItems.PrintSelectedToolStripMenuItem.PerformClick()
+            End Sub)
+        Assert.Equal({"10003"}, Ui(Function() Reported()))
+    End Sub
+
     ' Item sets
 
     <Fact>
