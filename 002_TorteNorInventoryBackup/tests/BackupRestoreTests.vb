@@ -47,7 +47,8 @@ Public Class BackupRestoreTests
     End Function
 
     Private Sub ClickButton(formId As String, x As Integer, y As Integer)
-        XDo("mousemove --window " & formId & " " & x & " " & y & " click 1")
+        XDo("windowraise " & formId)
+        XDo("mousemove --sync --window " & formId & " " & x & " " & y & " click 1")
     End Sub
 
     ''' <summary>Presses the keys in the window until that window is gone.</summary>
