@@ -26,6 +26,17 @@ Public Class frmMain
     ' Customers and vendors
 
     ' Buying
+    Private Sub mnuPurchases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPurchases.Click
+        frmPurchase.Show()
+    End Sub
+
+    Private Sub mnuPurchaseOrders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPurchaseOrders.Click
+        frmPurchaseOrder.Show()
+    End Sub
+
+    Private Sub mnuPurchaseReturns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPurchaseReturns.Click
+        frmPurchaseReturn.Show()
+    End Sub
 
     ' Selling
 

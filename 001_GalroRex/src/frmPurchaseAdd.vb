@@ -45,11 +45,11 @@ Public Class frmPurchaseAdd
                     MsgBox("No Item Exists with This ISBN", vbCritical + vbOKOnly)
                     Exit Sub
                 Else
-                    ' Columns are read by position: 8 is the name, 11 the quantity, 9 the price.
+                    ' Columns are read by position: 2 is the name, 9 the quantity, 7 the cost price.
                     ' Only the first matching row is used.
-                    txtMedicineName.Text = table.Rows(0)(8)
-                    txtQtyInStock.Text = table.Rows(0)(11)
-                    txtSalePrice.Text = table.Rows(0)(9)
+                    txtMedicineName.Text = table.Rows(0)(2)
+                    txtQtyInStock.Text = table.Rows(0)(9)
+                    txtSalePrice.Text = table.Rows(0)(7)
                     txtSaleQty.Select()
                 End If
             Catch ex As Exception

@@ -98,10 +98,10 @@ Public Class frmPurchaseOrderAdd
                 If dt.Rows.Count = 0 Then
                     MsgBox("No Item Exists with This ISBN", MsgBoxStyle.Critical)
                 Else
-                    ' Items columns 8, 2 and 7 are read by position.
-                    txtMedicineName.Text = dt.Rows(0).Item(8)
-                    txtQtyInStock.Text = dt.Rows(0).Item(2)
-                    txtPublisher.Text = dt.Rows(0).Item(7)
+                    ' Items columns are read by position: 2 ItemName, 6 Author, 5 Publisher.
+                    txtMedicineName.Text = dt.Rows(0).Item(2)
+                    txtQtyInStock.Text = dt.Rows(0).Item(6)
+                    txtPublisher.Text = dt.Rows(0).Item(5)
                     txtSaleQty.Select()
                 End If
 
