@@ -22,8 +22,34 @@ Public Class frmMain
     End Sub
 
     ' Catalogue
+    Private Sub mnuItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItems.Click
+        frmItems.Show()
+    End Sub
+
+    Private Sub mnuItemTypes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemTypes.Click
+        frmItemTypes.Show()
+    End Sub
+
+    Private Sub mnuItemSets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemSets.Click
+        frmItemSet.Show()
+    End Sub
+
+    Private Sub mnuAuthors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAuthors.Click
+        frmAuthor.Show()
+    End Sub
+
+    Private Sub mnuPublishers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPublishers.Click
+        frmPublisher.Show()
+    End Sub
 
     ' Customers and vendors
+    Private Sub mnuCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCustomers.Click
+        frmCustomers.Show()
+    End Sub
+
+    Private Sub mnuVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVendors.Click
+        frmVendors.Show()
+    End Sub
 
     ' Buying
     Private Sub mnuPurchases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPurchases.Click
@@ -41,6 +67,21 @@ Public Class frmMain
     ' Selling
 
     ' Accounts and users
+    Private Sub mnuAccountHeads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAccountHeads.Click
+        frmAccountMaster.Show()
+    End Sub
+
+    Private Sub mnuAccounts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAccounts.Click
+        frmAccounts.Show()
+    End Sub
+
+    Private Sub mnuVendorPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVendorPayments.Click
+        frmVendorPayment.Show()
+    End Sub
+
+    Private Sub mnuUsers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUsers.Click
+        frmUserAccount.Show()
+    End Sub
 
     ' Reports
 
