@@ -40,6 +40,12 @@ Namespace CloudToolkitN6.Windows.Vista
             End Set
         End Property
 
+        ''' <summary>Mono leaves out a caption that doesn't fit inside the border, so a small button draws it over its whole face.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Height < Font.Height + 8 Then TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
         Public Property AnimationOpacityChange As Double
         Public Property ClickedColors_1 As Color
         Public Property ClickedColors_2 As Color
