@@ -23,30 +23,13 @@ Public Class AccountsAndUsersTests
         Execute("Insert Into UserAccount values (@p0,@p1,@p2,@p3,@p4)", name, first, last, "User", "pw")
     End Sub
 
-    ''' <summary>Clicks (or double-clicks) a grid row as a person does with the mouse.</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Dim handler = GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        handler.Invoke(grid, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Shared Function RowOf(grid As DataGridView, column As Integer, value As String) As Integer
         Return grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(column).Value) = value).Index
-    End Function
-
-    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
     End Function
 
     ''' <summary>A row's values as text, amounts without trailing zeros.</summary>
     Private Shared Function Texts(row As DataRow) As String()
         Return row.ItemArray.Select(Function(v) If(TypeOf v Is Decimal, CDec(v).ToString("0.##"), CStr(v))).ToArray()
-    End Function
-
-    ''' <summary>The rows the report viewer shows for one table of the report.</summary>
-    Private Shared Function Shown(viewer As Control, table As String, index As Integer) As String()
-        Dim grid = viewer.Controls.Find(table, True).Single().Controls.OfType(Of DataGridView)().Single()
-        Return Column(grid, index)
     End Function
 
     ''' <summary>The dashboard's first timer tick puts the store's name up, which the reports pick StoreInfo by.</summary>
@@ -245,14 +228,14 @@ Public Class AccountsAndUsersTests
         Dim viewer = Ui(Function() Forms.frmAccounts.CrystalReportViewer1)
         Run(Sub() Forms.frmAccounts.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() Forms.frmAccounts.Panel1.Visible))
-        Assert.Equal({"100001", "100002"}, Ui(Function() Shown(viewer, "AccountRegister", 0)))
-        Assert.Equal({"Book Store"}, Ui(Function() Shown(viewer, "StoreInfo", 0)))
+        Assert.Equal({"100001", "100002"}, Ui(Function() Viewed(viewer, "AccountRegister", 0)))
+        Assert.Equal({"Book Store"}, Ui(Function() Viewed(viewer, "StoreInfo", 0)))
         Run(Sub()
                 Forms.frmAccounts.ToolStripButton3.PerformClick()
                 ClickRow(Forms.frmAccounts.dgrdAdmissionForm, RowOf(Forms.frmAccounts.dgrdAdmissionForm, 0, "100002"))
                 Forms.frmAccounts.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal({"100002"}, Ui(Function() Shown(viewer, "AccountRegister", 0)))
+        Assert.Equal({"100002"}, Ui(Function() Viewed(viewer, "AccountRegister", 0)))
     End Sub
 
     ' Vendor payments
@@ -347,14 +330,14 @@ Public Class AccountsAndUsersTests
         Run(Sub() Forms.frmMain.mnuVendorPayments.PerformClick())
         Dim viewer = Ui(Function() Forms.frmVendorPayment.CrystalReportViewer1)
         Run(Sub() Forms.frmVendorPayment.PrintAllToolStripMenuItem.PerformClick())
-        Assert.Equal({"10001", "10002"}, Ui(Function() Shown(viewer, "VendorPayment", 0)))
-        Assert.Equal({"Book Store"}, Ui(Function() Shown(viewer, "StoreInfo", 0)))
+        Assert.Equal({"10001", "10002"}, Ui(Function() Viewed(viewer, "VendorPayment", 0)))
+        Assert.Equal({"Book Store"}, Ui(Function() Viewed(viewer, "StoreInfo", 0)))
         Run(Sub()
                 Forms.frmVendorPayment.ToolStripButton3.PerformClick()
                 ClickRow(Forms.frmVendorPayment.dgrdVendors, RowOf(Forms.frmVendorPayment.dgrdVendors, 0, "10002"))
                 Forms.frmVendorPayment.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal({"10002"}, Ui(Function() Shown(viewer, "VendorPayment", 0)))
+        Assert.Equal({"10002"}, Ui(Function() Viewed(viewer, "VendorPayment", 0)))
     End Sub
 
     ' Users

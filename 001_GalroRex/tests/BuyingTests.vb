@@ -13,19 +13,9 @@ Public Class BuyingTests
         Execute("Insert Into Items values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11)", "I2", "Text", "Biology", "Std 6", "A5", "Orbit", "Jones", 20, 25, "10", 200, "")
     End Sub
 
-    ''' <summary>Makes a row current and clicks (or double-clicks) the grid, as a person does; on the UI thread.</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
-        Raise(grid, If(twice, "OnDoubleClick", "OnClick"), EventArgs.Empty)
-    End Sub
-
     ''' <summary>Presses Enter in a box; on the UI thread.</summary>
     Private Shared Sub PressEnter(box As TextBox)
         Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Picks the first row of the selector that a click opens as a dialog.</summary>
@@ -50,11 +40,6 @@ Public Class BuyingTests
         Assert.Contains("Added Successfully", Answer("OK"))
         Wait(saving)
     End Sub
-
-    ''' <summary>The rows of one table that a report viewer shows.</summary>
-    Private Shared Function ViewerRows(viewer As Control, table As String) As Integer
-        Return viewer.Controls.Find(table, True).Single().Controls.OfType(Of DataGridView)().Single().Rows.Count
-    End Function
 
     Private Sub RecordPurchase(no As String, vendor As String)
         Execute("insert into Purchase values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8)", no, "2024/03/0" & no.Last(), "V1", vendor, "1 Main St, Leeds", 225, 10, 5, 230)
@@ -174,13 +159,13 @@ Public Class BuyingTests
         Dim list = WaitFor(Of frmPurchase)()
         Run(Sub() list.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() list.Panel1.Visible))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "Purchase")))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "Purchase", 0).Length))
         Run(Sub()
                 ClickRow(list.dgrdItems, 0)
                 list.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "Purchase")))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseItem")))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "Purchase", 0).Length))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseItem", 0).Length))
     End Sub
 
     Private Sub RecordOrder(no As String, vendor As String)
@@ -281,13 +266,13 @@ Public Class BuyingTests
         Dim list = WaitFor(Of frmPurchaseOrder)()
         Run(Sub() list.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() list.Panel1.Visible))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseOrder")))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseOrder", 0).Length))
         Run(Sub()
                 ClickRow(list.dgrdItems, 0)
                 list.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseOrder")))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseOrderItem")))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseOrder", 0).Length))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseOrderItem", 0).Length))
     End Sub
 
     Private Sub RecordReturn(no As String, vendor As String)
@@ -374,12 +359,12 @@ Public Class BuyingTests
         Dim list = WaitFor(Of frmPurchaseReturn)()
         Run(Sub() list.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() list.Panel1.Visible))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseReturn")))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseReturn", 0).Length))
         Run(Sub()
                 ClickRow(list.dgrdItems, 0)
                 list.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseReturn")))
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "PurchaseReturnItem")))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseReturn", 0).Length))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "PurchaseReturnItem", 0).Length))
     End Sub
 End Class

@@ -5,18 +5,6 @@
 Public Class CatalogueTests
     Inherits ShopTest
 
-    ''' <summary>The values of one grid column, top to bottom; call it on the UI thread.</summary>
-    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
-
-    ''' <summary>Clicks or double-clicks a grid on its row, as a person does; call it on the UI thread.</summary>
-    Private Shared Sub Press(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Item(0, row)
-        Dim handler = GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        handler.Invoke(grid, New Object() {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Presses a form's Save and confirms it, as the Add and Edit forms all ask.</summary>
     Private Sub Save(button As Button)
         Dim saving = Start(Sub() button.PerformClick())
@@ -61,7 +49,7 @@ Public Class CatalogueTests
         Execute("Insert Into Category Values(@p0,@p1,@p2)", "10001", "Books", "Text books")
         LogIn()
         Run(Sub() Forms.frmMain.mnuItemTypes.PerformClick())
-        Dim editing = Start(Sub() Press(Forms.frmItemTypes.dgrdItemTypes, 0, twice:=True))
+        Dim editing = Start(Sub() ClickRow(Forms.frmItemTypes.dgrdItemTypes, 0, twice:=True))
         Dim dialog = WaitFor(Of frmItemTypesEdit)()
         Run(Sub()
                 Assert.Equal("10001", dialog.txtItemTypeId.Text)
@@ -80,7 +68,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuItemTypes.PerformClick())
         Dim deleting = Start(Sub()
-                                 Press(Forms.frmItemTypes.dgrdItemTypes, 1)
+                                 ClickRow(Forms.frmItemTypes.dgrdItemTypes, 1)
                                  Forms.frmItemTypes.btnDelete.PerformClick()
                              End Sub)
         Assert.Contains("Uniforms", Answer("Yes"))
@@ -127,7 +115,7 @@ Public Class CatalogueTests
         Execute("Insert Into Author Values(@p0,@p1,@p2)", "10001", "Ann Reed", "Leeds")
         LogIn()
         Run(Sub() Forms.frmMain.mnuAuthors.PerformClick())
-        Dim editing = Start(Sub() Press(Forms.frmAuthor.dgrdAuthor, 0, twice:=True))
+        Dim editing = Start(Sub() ClickRow(Forms.frmAuthor.dgrdAuthor, 0, twice:=True))
         Dim dialog = WaitFor(Of frmAuthorEdit)()
         Run(Sub()
                 Assert.Equal("10001", dialog.txtItemTypeId.Text)
@@ -146,7 +134,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuAuthors.PerformClick())
         Dim deleting = Start(Sub()
-                                 Press(Forms.frmAuthor.dgrdAuthor, 0)
+                                 ClickRow(Forms.frmAuthor.dgrdAuthor, 0)
                                  Forms.frmAuthor.btnDelete.PerformClick()
                              End Sub)
         Assert.Contains("Ann Reed", Answer("Yes"))
@@ -198,7 +186,7 @@ Public Class CatalogueTests
         Execute("Insert Into Publisher Values(@p0,@p1,@p2,@p3,@p4,@p5)", "10001", "Acorn Press", "1 High St", "Leeds", "0111", "UK")
         LogIn()
         Run(Sub() Forms.frmMain.mnuPublishers.PerformClick())
-        Dim editing = Start(Sub() Press(Forms.frmPublisher.dgrdPublisher, 0, twice:=True))
+        Dim editing = Start(Sub() ClickRow(Forms.frmPublisher.dgrdPublisher, 0, twice:=True))
         Dim dialog = WaitFor(Of frmPublisherEdit)()
         Run(Sub()
                 Assert.Equal({"10001", "Acorn Press", "1 High St", "Leeds", "0111", "UK"}, {dialog.txtPublisherNo.Text, dialog.txtPublisherName.Text, dialog.txtAddress.Text, dialog.txtCity.Text, dialog.txtPhone.Text, dialog.txtCountry.Text})
@@ -218,7 +206,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuPublishers.PerformClick())
         Dim deleting = Start(Sub()
-                                 Press(Forms.frmPublisher.dgrdPublisher, 1)
+                                 ClickRow(Forms.frmPublisher.dgrdPublisher, 1)
                                  Forms.frmPublisher.btnDelete.PerformClick()
                              End Sub)
         Assert.Contains("Birch Books", Answer("Yes"))
@@ -320,7 +308,7 @@ Public Class CatalogueTests
         AddItem("10001", "Books", "Maths 5", "5", "Birch Books", "Bob Hill")
         LogIn()
         Run(Sub() Forms.frmMain.mnuItems.PerformClick())
-        Dim editing = Start(Sub() Press(Forms.frmItems.dgrdItems, 0, twice:=True))
+        Dim editing = Start(Sub() ClickRow(Forms.frmItems.dgrdItems, 0, twice:=True))
         Dim dialog = WaitFor(Of frmItemsEdit)()
         Run(Sub()
                 Assert.Equal({"Books", "Bob Hill", "Birch Books"}, {dialog.cmbItemTypes.Text, dialog.cmbCompany.Text, dialog.cmbPublisher.Text})
@@ -344,7 +332,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuItems.PerformClick())
         Dim deleting = Start(Sub()
-                                 Press(Forms.frmItems.dgrdItems, 1)
+                                 ClickRow(Forms.frmItems.dgrdItems, 1)
                                  Forms.frmItems.btnDelete.PerformClick()
                              End Sub)
         Assert.Contains("English 5", Answer("Yes"))
@@ -365,7 +353,7 @@ Public Class CatalogueTests
         Assert.Equal({"10001", "10002", "10003"}, Ui(Function() Reported()))
         Run(Sub()
                 Forms.frmItems.ToolStripButton3.PerformClick()
-                Press(Forms.frmItems.dgrdItems, 1)
+                ClickRow(Forms.frmItems.dgrdItems, 1)
                 Forms.frmItems.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal({"10003"}, Ui(Function() Reported()))
@@ -400,7 +388,7 @@ Public Class CatalogueTests
         Assert.Equal("360", Ui(Function() dialog.txtSellingPrice.Text))
         ' Removes the second member again.
         Dim removing = Start(Sub()
-                                 Press(dialog.dgrdItem, 1)
+                                 ClickRow(dialog.dgrdItem, 1)
                                  dialog.btnRemove.PerformClick()
                              End Sub)
         Assert.Contains("Delete Selected Item", Answer("Yes"))

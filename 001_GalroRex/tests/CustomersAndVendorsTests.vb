@@ -10,23 +10,6 @@ Public Class CustomersAndVendorsTests
         Execute("Insert Into Vendor Values(@p0,@p1,@p2,@p3,@p4,@p5)", no, name, address, city, phone, amount)
     End Sub
 
-    ''' <summary>Clicks (or double-clicks) a grid row as a person does with the mouse.</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        Dim handler = GetType(Control).GetMethod(If(twice, "OnDoubleClick", "OnClick"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        handler.Invoke(grid, New Object() {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Column(grid As DataGridView, index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
-
-    ''' <summary>The rows of one table as the report viewer shows them.</summary>
-    Private Shared Function Shown(viewer As Control, table As String, index As Integer) As String()
-        Dim tabs = CType(viewer.Controls(0), TabControl)
-        Return Column(CType(tabs.TabPages(table).Controls(0), DataGridView), index)
-    End Function
-
     <Fact>
     Public Sub StudentsAreListedAndShowAllSortsThem()
         AddStudent("10002", "Nimal", "5", "0771")
@@ -218,8 +201,8 @@ Public Class CustomersAndVendorsTests
         Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
         Run(Sub() Forms.frmVendors.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() Forms.frmVendors.Panel1.Visible))
-        Assert.Equal({"10001", "10002"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
-        Assert.Equal({"Book Store"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "StoreInfo", 0)))
+        Assert.Equal({"10001", "10002"}, Ui(Function() Viewed(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
+        Assert.Equal({"Book Store"}, Ui(Function() Viewed(Forms.frmVendors.CrystalReportViewer1, "StoreInfo", 0)))
     End Sub
 
     <Fact>
@@ -230,6 +213,6 @@ Public Class CustomersAndVendorsTests
         Run(Sub() Forms.frmMain.mnuVendors.PerformClick())
         Run(Sub() ClickRow(Forms.frmVendors.dgrdVendors, 1))
         Run(Sub() Forms.frmVendors.PrintSelectedToolStripMenuItem.PerformClick())
-        Assert.Equal({"10002"}, Ui(Function() Shown(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
+        Assert.Equal({"10002"}, Ui(Function() Viewed(Forms.frmVendors.CrystalReportViewer1, "Vendor", 0)))
     End Sub
 End Class

@@ -58,17 +58,12 @@ Public Class ReportTests
         Return WaitFor(Of T)()
     End Function
 
-    Private Shared Function Column(viewer As Control, table As String, index As Integer) As String()
-        Dim grid = CType(CType(viewer.Controls(0), TabControl).TabPages(table).Controls(0), DataGridView)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
-    End Function
-
     ''' <summary>The rows that the screen's report viewer shows for one table, once the report is on show with the store's details.</summary>
     Private Function Shown(screen As Form, table As String, Optional index As Integer = 0) As String()
         Dim viewer = Ui(Function() screen.Controls.Find("CrystalReportViewer1", True).Single())
         Assert.True(Ui(Function() viewer.Parent.Visible), "The report is not on show")
-        Assert.Equal({"Book Store"}, Ui(Function() Column(viewer, "StoreInfo", 0)))
-        Return Ui(Function() Column(viewer, table, index))
+        Assert.Equal({"Book Store"}, Ui(Function() Viewed(viewer, "StoreInfo", 0)))
+        Return Ui(Function() Viewed(viewer, table, index))
     End Function
 
     ' Accounts

@@ -34,20 +34,10 @@ Public Class SellingTests
         Execute("Insert into DamageStockItem values(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", no, "I1", "Algebra", "2", 10, 20, "Torn")
     End Sub
 
-    ''' <summary>Makes a row current and clicks (or double-clicks) the grid, as a person does; on the UI thread.</summary>
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
-        grid.CurrentCell = grid.Rows(row).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
-        Raise(grid, If(twice, "OnDoubleClick", "OnClick"), EventArgs.Empty)
-    End Sub
-
     ''' <summary>Types a value in a box and presses Enter; on the UI thread.</summary>
     Private Shared Sub TypeAndEnter(box As TextBox, text As String)
         box.Text = text
         Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>Double-clicks a row of the selector that a click opens as a dialog.</summary>
@@ -67,11 +57,6 @@ Public Class SellingTests
         Next
         Wait(clicking)
         Return asked
-    End Function
-
-    ''' <summary>The rows of one table that a report viewer shows.</summary>
-    Private Shared Function ViewerRows(viewer As Control, table As String) As Integer
-        Return viewer.Controls.Find(table, True).Single().Controls.OfType(Of DataGridView)().Single().Rows.Count
     End Function
 
     ''' <summary>The rows a query gives, each as its values joined by |, amounts without trailing zeros.</summary>
@@ -106,7 +91,7 @@ Public Class SellingTests
         Confirm(Sub() add.btnAdd.PerformClick())
         Assert.Contains("Save", Confirm(Sub() add.btnSave.PerformClick(), "Added Successfully"))
         ' The invoice comes up on the add form.
-        Assert.Equal(2, Ui(Function() ViewerRows(add.CrystalReportViewer1, "SalesItem")))
+        Assert.Equal(2, Ui(Function() Viewed(add.CrystalReportViewer1, "SalesItem", 0).Length))
         Confirm(Sub() add.btnCancel.PerformClick())
         Wait(adding)
 
@@ -208,13 +193,13 @@ Public Class SellingTests
         Dim list = Ui(Function() Forms.frmSales)
         Run(Sub() list.PrintAllToolStripMenuItem.PerformClick())
         Assert.True(Ui(Function() list.Panel1.Visible))
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "Sales")))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "Sales", 0).Length))
         Run(Sub()
                 ClickRow(list.dgrdItems, 1)
                 list.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "Sales")))
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "SalesItem")))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "Sales", 0).Length))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "SalesItem", 0).Length))
     End Sub
 
     <Fact>
@@ -322,12 +307,12 @@ Public Class SellingTests
         Run(Sub() Forms.frmMain.mnuDamagedStock.PerformClick())
         Dim list = Ui(Function() Forms.frmDamageStock)
         Run(Sub() list.PrintAllToolStripMenuItem.PerformClick())
-        Assert.Equal(2, Ui(Function() ViewerRows(list.CrystalReportViewer1, "DamageStock")))
+        Assert.Equal(2, Ui(Function() Viewed(list.CrystalReportViewer1, "DamageStock", 0).Length))
         Run(Sub()
                 ClickRow(list.dgrdItems, 1)
                 list.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "DamageStock")))
-        Assert.Equal(1, Ui(Function() ViewerRows(list.CrystalReportViewer1, "DamageStockItem")))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "DamageStock", 0).Length))
+        Assert.Equal(1, Ui(Function() Viewed(list.CrystalReportViewer1, "DamageStockItem", 0).Length))
     End Sub
 End Class

@@ -95,4 +95,25 @@ Friend Module OnUiThread
                       Return text
                   End Function)
     End Function
+
+    ''' <summary>Makes a row current and clicks (or double-clicks) the grid, as a person does.</summary>
+    Public Sub ClickRow(grid As DataGridView, row As Integer, Optional twice As Boolean = False)
+        grid.CurrentCell = grid.Rows(row).Cells(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
+        Raise(grid, If(twice, "OnDoubleClick", "OnClick"), EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event through its own On... method.</summary>
+    Public Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>The texts of one column of a grid's rows.</summary>
+    Public Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+    End Function
+
+    ''' <summary>The texts of one column of the rows that a report viewer shows for one table.</summary>
+    Public Function Viewed(viewer As Control, table As String, index As Integer) As String()
+        Return Column(viewer.Controls.Find(table, True).Single().Controls.OfType(Of DataGridView)().Single(), index)
+    End Function
 End Module
