@@ -171,6 +171,29 @@ Public Class AccountsAndUsersTests
     End Sub
 
     <Fact>
+    Public Sub AnAmountThatIsNotANumberIsRefusedByTheDatabase()
+        LogIn()
+        Run(Sub() Forms.frmMain.mnuAccounts.PerformClick())
+        Dim adding = Start(Sub() Forms.frmAccounts.btnIncome.PerformClick())
+        Dim dialog = WaitFor(Of frmAccountsIncome)()
+        Run(Sub()
+                dialog.txtAccountNo.Text = "10001"
+                dialog.txtAccountName.Text = "Sales"
+                dialog.txtAmount.Text = "12x"
+                dialog.txtDescription.Text = "Book fair"
+            End Sub)
+        Dim saving = Start(Sub() dialog.btnSave.PerformClick())
+        Answer("Yes")
+        Assert.Contains("Error converting data type nvarchar to numeric.", Answer("OK"))
+        Wait(saving)
+        Assert.Equal(0, Query("Select * from AccountRegister").Rows.Count)
+        Dim closing = Start(Sub() dialog.btnClose.PerformClick())
+        Answer("Yes")
+        Wait(closing)
+        Wait(adding)
+    End Sub
+
+    <Fact>
     Public Sub AVoucherIsShownOnADoubleClick()
         AddIncome("100001", "May", "10001", "Sales", "300")
         LogIn()

@@ -18,6 +18,7 @@ Module SqlServer
                 conn.Open()
                 cmd.CommandText = File.ReadAllText(Path.Combine(folder, "BravaZa.sql"))
                 cmd.ExecuteNonQuery()
+                RefuseTextInDecimals(conn)
             End Using
         End If
         Dim ldf = Path.Combine(folder, "BravaZa_log.ldf")
@@ -32,6 +33,42 @@ Module SqlServer
             Dim t As New Thread(AddressOf session.Run) With {.IsBackground = True}
             t.Start()
         Loop
+    End Sub
+
+    ' SQL Server's answer to a text that it can't convert for a DECIMAL column (error 8114).
+    Const ConversionError = "Error converting data type nvarchar to numeric."
+
+    ' SQLite keeps any text in a DECIMAL column; SQL Server refuses one that isn't a number. Each
+    ' table with DECIMAL columns gets triggers that undo an INSERT or UPDATE leaving text in one.
+    Sub RefuseTextInDecimals(conn As SqliteConnection)
+        Dim tables As New List(Of String)
+        Using cmd = conn.CreateCommand()
+            cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'table'"
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    tables.Add(r.GetString(0))
+                End While
+            End Using
+        End Using
+        For Each table In tables
+            Dim checks As New List(Of String)
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = $"PRAGMA table_info([{table}])"
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        If r.GetString(2).ToUpperInvariant().StartsWith("DECIMAL") Then checks.Add($"typeof(NEW.[{r.GetString(1)}])")
+                    End While
+                End Using
+            End Using
+            If checks.Count = 0 Then Continue For
+            For Each action In {"INSERT", "UPDATE"}
+                Using cmd = conn.CreateCommand()
+                    cmd.CommandText = $"CREATE TRIGGER [{table}_{action}_Decimal] AFTER {action} ON [{table}] " &
+                        $"WHEN 'text' IN ({String.Join(", ", checks)}) BEGIN SELECT RAISE(ABORT, '{ConversionError}'); END"
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        Next
     End Sub
 
     Function OpenDatabase() As SqliteConnection
@@ -272,16 +309,16 @@ Module SqlServer
                 End Using
             Catch ex As Exception
                 reply.SetLength(mark)
-                Fail(ex.Message)
+                If ex.Message.Contains(ConversionError) Then Fail(ConversionError, 8114) Else Fail(ex.Message)
             End Try
         End Sub
 
-        Sub Fail(message As String)
+        Sub Fail(message As String, Optional number As Integer = 50000)
             Dim server = Encoding.Unicode.GetBytes("127.0.0.1")
             Dim text = Encoding.Unicode.GetBytes(message)
             w.Write(CByte(&HAA))
             w.Write(CShort(14 + text.Length + server.Length))
-            w.Write(50000)
+            w.Write(number)
             w.Write(New Byte() {1, 16})
             w.Write(CShort(message.Length))
             w.Write(text)
