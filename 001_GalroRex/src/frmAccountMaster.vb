@@ -21,6 +21,7 @@ Public Class frmAccountMaster
     Dim Flag As Boolean
 
     Private Sub frmAccountMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.AccountMasterTableAdapter.Fill(Me.BravaZaDataSet.AccountMaster)
 
 

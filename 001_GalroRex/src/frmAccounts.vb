@@ -13,6 +13,7 @@ Public Class frmAccounts
     Dim Flag As Boolean
 
     Private Sub frmAccounts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.AccountRegisterTableAdapter.Fill(Me.BravaZaDataSet.AccountRegister)
         ' Panel1 fills the same area as the grid and sits in front of it, so it stays hidden until
         ' a report is shown.

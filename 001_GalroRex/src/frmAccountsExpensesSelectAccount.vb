@@ -9,6 +9,7 @@ Public Class frmAccountsExpensesSelectAccount
     Dim Flag As Boolean
 
     Private Sub frmAccountsExpensesSelectAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Loads every account when the window opens; typing in either filter box replaces this
         ' list with a query result.
         Me.AccountMasterTableAdapter.Fill(Me.BravaZaDataSet.AccountMaster)

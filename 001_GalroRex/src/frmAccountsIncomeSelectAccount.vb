@@ -6,6 +6,7 @@ Public Class frmAccountsIncomeSelectAccount
     Dim Flag As Boolean
 
     Private Sub frmAccountsIncomeSelectAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Later typed filters replace this binding.
         Me.AccountMasterTableAdapter.Fill(Me.BravaZaDataSet.AccountMaster)
 

@@ -4,6 +4,7 @@ Public Class frmAuthor
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmAuthor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.AuthorTableAdapter.Fill(Me.BravaZaDataSet.Author)
 
     End Sub

@@ -12,6 +12,7 @@ Public Class frmCustomers
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.CustomerTableAdapter.Fill(Me.BravaZaDataSet.Customer)
 
     End Sub

@@ -3,6 +3,7 @@ Public Class frmDamageStockSelectItem
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmDamageStockSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
 
         ' AllowUserToAddRows is False, so RowCount has no blank new-row entry and equals the

@@ -10,6 +10,7 @@ Public Class frmExchangeSelectItem
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmExchangeSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Loads every item into the bound data set. The first search replaces the grid's
         ' DataSource with its own table, so this binding stops feeding the grid after that.
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)

@@ -33,6 +33,7 @@ Public Class frmItemTypes
     End Sub
 
     Private Sub frmItemTypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.CategoryTableAdapter.Fill(Me.BravaZaDataSet.Category)
 
     End Sub

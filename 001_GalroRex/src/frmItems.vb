@@ -14,6 +14,7 @@ Public Class frmItems
 
 
     Private Sub frmItems_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Only rows whose ItemCategory is not '--' are listed at start-up, while Show All lists
         ' every row. The grid takes a new DataTable here instead of ItemsBindingSource, and since
         ' AutoGenerateColumns is off, the query's column names must match each grid column's

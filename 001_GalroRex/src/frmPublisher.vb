@@ -4,6 +4,7 @@ Public Class frmPublisher
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmPublisher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.PublisherTableAdapter.Fill(Me.BravaZaDataSet.Publisher)
 
     End Sub

@@ -18,6 +18,7 @@ Public Class frmPurchase
     End Sub
 
     Private Sub frmPurchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' ClearBeforeFill is True, so this replaces the Purchase rows rather than appending to
         ' them.
         Me.PurchaseTableAdapter.Fill(Me.BravaZaDataSet.Purchase)

@@ -7,6 +7,7 @@ Public Class frmPurchaseAddSelectItem
     Dim Flag As Boolean
 
     Private Sub frmPurchaseAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Loads every item, so the full list shows before any filter text is typed.
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
 

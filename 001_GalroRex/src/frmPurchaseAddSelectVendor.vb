@@ -7,6 +7,7 @@ Public Class frmPurchaseAddSelectVendor
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmPurchaseAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
     End Sub
 

@@ -6,6 +6,7 @@ Public Class frmPurchaseOrder
     Dim Flag As Boolean
 
     Private Sub frmPurchaseOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.PurchaseOrderTableAdapter.Fill(Me.BravaZaDataSet.PurchaseOrder)
         ' The report panel starts hidden so the grid is visible on open.
         Panel1.Visible = False

@@ -8,6 +8,7 @@ Public Class frmPurchaseOrderAddSelectItem
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmPurchaseOrderAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Loads every item through the bound table adapter; the first search replaces this binding
         ' with its own table.
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)

@@ -3,6 +3,7 @@ Public Class frmPurchaseOrderAddSelectVendor
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmPurchaseOrderAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' The count label keeps its initial 0 until a filter runs.
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
 

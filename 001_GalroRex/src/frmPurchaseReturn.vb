@@ -9,6 +9,7 @@ Public Class frmPurchaseReturn
     Dim Flag As Boolean
 
     Private Sub frmPurchaseReturn_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.PurchaseReturnTableAdapter.Fill(Me.BravaZaDataSet.PurchaseReturn)
         Panel1.Visible = False
     End Sub

@@ -16,6 +16,7 @@ Public Class frmPurchaseReturnAddSelectItem
     Dim Flag As Boolean
 
     Private Sub frmPurchaseReturnAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
     End Sub
 

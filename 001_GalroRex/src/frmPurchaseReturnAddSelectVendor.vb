@@ -4,6 +4,7 @@ Public Class frmPurchaseReturnAddSelectVendor
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmPurchaseReturnAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ShowSearchBoxes(Me)
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
     End Sub
     Private Sub txtISBN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtISBN.Click

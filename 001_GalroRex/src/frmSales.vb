@@ -10,6 +10,7 @@ Public Class frmSales
     Dim Flag As Boolean
 
     Private Sub frmSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.SalesTableAdapter.Fill(Me.BravaZaDataSet.Sales)
         ' Panel1 and the grid both fill the same area, and Panel1 sits in front. Hiding it shows
         ' the grid; showing it covers the grid with the report until Close Report is pressed.

@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Public Class frmSalesAddSelectCustomers
     Private Sub frmSalesAddSelectCustomers_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' Loads every student so the full list shows before any filter is typed.
         Me.CustomerTableAdapter.Fill(Me.BravaZaDataSet.Customer)
 

@@ -5,6 +5,7 @@ Public Class frmSalesAddSelectItem
     Dim str As String
     Dim Flag As Boolean
     Private Sub frmSalesAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         ' This shows all items before any search is typed.
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
 

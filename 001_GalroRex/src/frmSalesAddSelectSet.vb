@@ -6,6 +6,7 @@ Public Class frmSalesAddSelectSet
     Dim Flag As Boolean
 
     Private Sub frmSalesAddSelectSet_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ShowSearchBoxes(Me)
         Me.ItemSetTableAdapter.Fill(Me.BravaZaDataSet.ItemSet)
 
     End Sub

@@ -7,6 +7,7 @@ Public Class frmUserAccount
     Dim Flag As Boolean
 
     Private Sub frmUserAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.UserAccountTableAdapter.Fill(Me.BravaZaDataSet.UserAccount)
 
     End Sub

@@ -17,6 +17,7 @@ Public Class frmVendorPayment
     ''' </summary>
     Dim Flag As Boolean
     Private Sub frmVendorPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.VendorPaymentTableAdapter.Fill(Me.BravaZaDataSet.VendorPayment)
         ' Panel1 fills the same area as the grid, so it stays hidden until a report is shown.
         Panel1.Visible = False

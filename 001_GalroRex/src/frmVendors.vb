@@ -16,6 +16,7 @@ Public Class frmVendors
     Dim Flag As Boolean
 
     Private Sub frmVendors_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
         Panel1.Visible = False
     End Sub

@@ -6,6 +6,7 @@ Public Class frmVendorsPaymentAddSelectVendor
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     Private Sub frmVendorsPaymentAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowSearchBoxes(Me)
         Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
 
     End Sub

@@ -246,6 +246,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuItems.PerformClick())
         Dim boxes = Ui(Function() New ToolStripTextBox() {Forms.frmItems.txtItemNo, Forms.frmItems.txtName, Forms.frmItems.txtBatchNo, Forms.frmItems.txtPublisher, Forms.frmItems.txtYear, Forms.frmItems.txtCategory})
+        Assert.True(Ui(Function() boxes.All(Function(b) b.Width >= 100)))
         Dim typed = {"1001", "Shi", "Ann", "Birch", "5", "Uni"}
         Dim found = {"10012", "10012", "10001", "10012", "10001", "10012"}
         For i = 0 To boxes.Length - 1

@@ -16,6 +16,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then ToolStripManager.Renderer = New Global.GalroRex.Module1.CaptionOverImageRenderer
             Me.MainForm = Global.GalroRex.frmLogin
         End Sub
     End Class
