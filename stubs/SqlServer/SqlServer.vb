@@ -41,30 +41,22 @@ Module SqlServer
     ' SQLite keeps any text in a DECIMAL column; SQL Server refuses one that isn't a number. Each
     ' table with DECIMAL columns gets triggers that undo an INSERT or UPDATE leaving text in one.
     Sub RefuseTextInDecimals(conn As SqliteConnection)
-        Dim tables As New List(Of String)
+        Dim checks As New List(Of (Table As String, Columns As String))
         Using cmd = conn.CreateCommand()
-            cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'table'"
+            cmd.CommandText = "SELECT m.name, group_concat('typeof(NEW.[' || c.name || '])', ', ') " &
+                "FROM sqlite_master m JOIN pragma_table_info(m.name) c " &
+                "WHERE m.type = 'table' AND upper(c.type) LIKE 'DECIMAL%' GROUP BY m.name"
             Using r = cmd.ExecuteReader()
                 While r.Read()
-                    tables.Add(r.GetString(0))
+                    checks.Add((r.GetString(0), r.GetString(1)))
                 End While
             End Using
         End Using
-        For Each table In tables
-            Dim checks As New List(Of String)
-            Using cmd = conn.CreateCommand()
-                cmd.CommandText = $"PRAGMA table_info([{table}])"
-                Using r = cmd.ExecuteReader()
-                    While r.Read()
-                        If r.GetString(2).ToUpperInvariant().StartsWith("DECIMAL") Then checks.Add($"typeof(NEW.[{r.GetString(1)}])")
-                    End While
-                End Using
-            End Using
-            If checks.Count = 0 Then Continue For
+        For Each check In checks
             For Each action In {"INSERT", "UPDATE"}
                 Using cmd = conn.CreateCommand()
-                    cmd.CommandText = $"CREATE TRIGGER [{table}_{action}_Decimal] AFTER {action} ON [{table}] " &
-                        $"WHEN 'text' IN ({String.Join(", ", checks)}) BEGIN SELECT RAISE(ABORT, '{ConversionError}'); END"
+                    cmd.CommandText = $"CREATE TRIGGER [{check.Table}_{action}_Decimal] AFTER {action} ON [{check.Table}] " &
+                        $"WHEN 'text' IN ({check.Columns}) BEGIN SELECT RAISE(ABORT, '{ConversionError}'); END"
                     cmd.ExecuteNonQuery()
                 End Using
             Next
