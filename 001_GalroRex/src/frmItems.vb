@@ -390,8 +390,8 @@ Public Class frmItems
             frmItemsEdit.txtItemNo.Text = dgrdItems.Item(0, currentRow).Value
             'Sets frmItemsEdit.txtItemNo.Text to the first column of the current row
 
-            frmItemsEdit.cmbItemTypes.Text = dgrdItems.Item(1, currentRow).Value
-            'Sets frmItemsEdit.cmbItemTypes.Text to the second column of the current row
+            frmItemsEdit.cmbItemTypes.Tag = dgrdItems.Item(1, currentRow).Value
+            'Hands frmItemsEdit the second column of the current row, the item type that its Load selects
 
             frmItemsEdit.txtName.Text = dgrdItems.Item(2, currentRow).Value
             'Sets frmItemsEdit.txtName.Text to the third column of the current row

@@ -15,8 +15,9 @@ Public Class frmItemsEdit
 
     Private Sub frmItemsEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Filling the bound tables moves each box to the first row, so the values frmItems set
-        ' are put back afterwards.
-        Dim itemType As String = cmbItemTypes.Text
+        ' are put back afterwards. The item type comes in the Tag, as the type list keeps only a
+        ' text that it holds.
+        Dim itemType As String = cmbItemTypes.Tag
         Dim publisher As String = cmbPublisher.Text
         Dim author As String = cmbCompany.Text
         Me.AuthorTableAdapter.Fill(Me.BravaZaDataSet.Author)

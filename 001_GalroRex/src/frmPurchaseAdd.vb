@@ -271,6 +271,7 @@ Public Class frmPurchaseAdd
                     ' address.
                     txtVendorName.Text = table.Rows(0)(1)
                     txtAddress.Text = table.Rows(0)(2) & ", " & table.Rows(0)(3)
+                    txtVendorAmount.Text = table.Rows(0)(5)
 
                     txtItemNo.Select()
                 End If
@@ -328,6 +329,7 @@ Public Class frmPurchaseAdd
                     ' vendor number.
                     txtVendorNo.Text = table.Rows(0)(0)
                     txtAddress.Text = table.Rows(0)(2) & ", " & table.Rows(0)(3)
+                    txtVendorAmount.Text = table.Rows(0)(5)
 
                     txtItemNo.Select()
                 End If

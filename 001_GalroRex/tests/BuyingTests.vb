@@ -54,7 +54,14 @@ Public Class BuyingTests
         Run(Sub() Forms.frmMain.mnuPurchases.PerformClick())
         Dim adding = Start(Sub() Forms.frmPurchase.btnAddNew.PerformClick())
         Dim add = WaitFor(Of frmPurchaseAdd)()
+        ' The vendor picked from the list is changed for one typed by number.
         PickFrom(Of frmPurchaseAddSelectVendor)(Sub() add.btnSelectVendor.PerformClick(), Function(f) f.dgrdItems)
+        Assert.Equal("Acme Books", Ui(Function() add.txtVendorName.Text))
+        Execute("Insert Into Vendor Values(@p0,@p1,@p2,@p3,@p4,@p5)", "V2", "Brill", "2 Low St", "York", "0904", 500)
+        Run(Sub()
+                add.txtVendorNo.Text = "V2"
+                PressEnter(add.txtVendorNo)
+            End Sub)
         ' One item picked from the list, one typed by number.
         PickFrom(Of frmPurchaseAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems)
         Run(Sub() add.txtSaleQty.Text = "10")
@@ -81,9 +88,9 @@ Public Class BuyingTests
         Assert.Equal(125D, CDec(lines.Rows(0)(2)))
         Assert.Equal(100D, CDec(lines.Rows(1)(2)))
         Dim header = Query("Select VendorNo, Amount, TotalAmount from Purchase where PurchaseNo='10001'")
-        Assert.Equal("V1", header.Rows(0)(0))
+        Assert.Equal("V2", header.Rows(0)(0))
         Assert.Equal({225D, 230D}, {CDec(header.Rows(0)(1)), CDec(header.Rows(0)(2))})
-        Assert.Equal(1230D, CDec(Query("Select Amount from Vendor where VendorNo='V1'").Rows(0)(0)))
+        Assert.Equal({1000D, 730D}, Query("Select Amount from Vendor order by VendorNo").Rows.Cast(Of DataRow)().Select(Function(r) CDec(r(0))).ToArray())
         Assert.Equal(1, Ui(Function() Forms.frmPurchase.dgrdItems.Rows.Count))
     End Sub
 

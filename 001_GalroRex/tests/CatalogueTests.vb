@@ -300,8 +300,9 @@ Public Class CatalogueTests
     End Sub
 
     <Fact>
-    Public Sub EditingAnItemKeepsItsOwnAuthorAndPublisher()
-        Execute("Insert Into Category Values(@p0,@p1,@p2)", "10001", "Books", "Text books")
+    Public Sub EditingAnItemKeepsItsOwnTypeAuthorAndPublisher()
+        Execute("Insert Into Category Values(@p0,@p1,@p2)", "10001", "Atlases", "Maps")
+        Execute("Insert Into Category Values(@p0,@p1,@p2)", "10002", "Books", "Text books")
         Execute("Insert Into Author Values(@p0,@p1,@p2)", "10001", "Ann Reed", "Leeds")
         Execute("Insert Into Author Values(@p0,@p1,@p2)", "10002", "Bob Hill", "York")
         Execute("Insert Into Publisher Values(@p0,@p1,@p2,@p3,@p4,@p5)", "10001", "Acorn Press", "1 High St", "Leeds", "0111", "UK")
