@@ -58,7 +58,7 @@ Public Class frmAccountMasterAdd
                 txtDescription.Text = "--"
             End If
 
-            ' The connection is a form field that stays open after a cancelled save, so it is
+            ' The connection is a form field that is closed again after each save attempt, so it is
             ' opened only when closed.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -86,6 +86,8 @@ Public Class frmAccountMasterAdd
             ' Any failure, from opening the database to the insert, is reported and the form stays
             ' open with its input.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
