@@ -251,7 +251,7 @@ Public Class frmAccounts
         Try
 
             Dim connect As String = My.Settings.BravaZaConnectionString
-            Dim ConnApos As New System.Data.SqlClient.SqlConnection(connect)
+            Using ConnApos As New System.Data.SqlClient.SqlConnection(connect)
             ConnApos.Open()
 
             Dim str1 As String
@@ -278,6 +278,7 @@ Public Class frmAccounts
             Panel1.Visible = True
 
             ConnApos.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -292,7 +293,7 @@ Public Class frmAccounts
             If Flag = True Then
 
                 Dim connect As String = My.Settings.BravaZaConnectionString
-                Dim ConnApos As New System.Data.SqlClient.SqlConnection(connect)
+                Using ConnApos As New System.Data.SqlClient.SqlConnection(connect)
                 ConnApos.Open()
                 Dim Ind As Integer
                 ' Only the current row's voucher is printed, matched on the voucher number in
@@ -316,6 +317,7 @@ Public Class frmAccounts
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
                 ConnApos.Close()
+                End Using
             Else
                 MsgBox("Please Select Record First", MsgBoxStyle.Critical)
             End If
