@@ -138,8 +138,8 @@ Public Class frmAccountsExpenses
                 txtChequeNo.Text = "N/A"
             End If
             If textfieldsValidations() = False Then
-                ' The connection lives on the form and is left open after saving; opening it only
-                ' when closed avoids an error on a second save.
+                ' The connection lives on the form and is closed after each save attempt; opening it
+                ' only when closed avoids an error if it is still open.
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
@@ -172,6 +172,8 @@ Public Class frmAccountsExpenses
             ' Any failure, including a rejected insert, is only reported; the dialog stays open
             ' with its entries.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
