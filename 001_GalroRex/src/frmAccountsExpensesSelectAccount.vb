@@ -85,7 +85,7 @@ Public Class frmAccountsExpensesSelectAccount
             ' columns.
             dgrdAccountMaster.DataSource = ds.Tables(0)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -106,9 +106,15 @@ Public Class frmAccountsExpensesSelectAccount
             ad.Fill(ds, "AccountMaster")
             dgrdAccountMaster.DataSource = ds.Tables(0)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
+    End Sub
+
+    Private Sub frmAccountsExpensesSelectAccount_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If conn.State <> ConnectionState.Closed Then
+            conn.Close()
+        End If
     End Sub
 
 End Class
