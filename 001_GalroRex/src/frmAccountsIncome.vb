@@ -97,14 +97,14 @@ Public Class frmAccountsIncome
             ' Saving goes ahead only when the validation function returns False, meaning all
             ' required fields are filled.
             If textfieldsValidations() = False Then
-                ' The connection is a form field kept between clicks, so it is opened only when it
-                ' is closed.
+                ' The connection is a form field, closed again after each save attempt, so it is
+                ' opened only when it is closed.
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 If MsgBox("Are you Sure To Save Record ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton1) = MsgBoxResult.Yes Then
                     ' Values are positional, so they must follow the column order of
                     ' AccountRegister: eleven columns, with the amount ninth and '0' tenth.
                     str = "Insert Into AccountRegister Values (@ReceiptNo,@Date,@Month,@AccountNo,@AccountName,'--','--','--',@Amount,'0',@Description)"
-                    Dim comm As New SqlCommand(Me.str, conn)
+                    Using comm As New SqlCommand(Me.str, conn)
                     comm.Parameters.AddWithValue("@ReceiptNo", txtReceiptNo.Text)
                     comm.Parameters.AddWithValue("@Date", txtDate.Text)
                     comm.Parameters.AddWithValue("@Month", txtMonth.Text)
@@ -116,6 +116,7 @@ Public Class frmAccountsIncome
                     comm.Parameters.AddWithValue("@Amount", txtAmount.Text)
                     comm.Parameters.AddWithValue("@Description", txtDescription.Text)
                     comm.ExecuteNonQuery()
+                    End Using
                     MsgBox("Record Saved Successfully !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     ' The form closes only after a successful insert; on an error it stays open
                     ' with the entries intact.
@@ -126,6 +127,8 @@ Public Class frmAccountsIncome
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
