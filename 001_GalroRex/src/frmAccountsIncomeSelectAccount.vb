@@ -75,6 +75,7 @@ Public Class frmAccountsIncomeSelectAccount
             Cmd.Fill(Da, "AccountMaster")
             Me.dgrdAccountMaster.DataSource = Da.Tables(0)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -94,6 +95,11 @@ Public Class frmAccountsIncomeSelectAccount
             Cmd.Fill(Da, "AccountMaster")
             Me.dgrdAccountMaster.DataSource = Da.Tables(0)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub frmAccountsIncomeSelectAccount_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class
