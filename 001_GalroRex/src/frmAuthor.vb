@@ -12,8 +12,8 @@ Public Class frmAuthor
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
         Try
             ' The connection is shared by all handlers. It is opened only when closed, because
-            ' opening an open connection throws. It stays open afterwards; only the delete path
-            ' closes it.
+            ' opening an open connection throws. It stays open afterwards until the delete path
+            ' or the closing of the form closes it.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
@@ -64,6 +64,10 @@ Public Class frmAuthor
                     comm.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
                     Me.AuthorTableAdapter.Fill(Me.BravaZaDataSet.Author)
+                    Dim Bound As DataTable = TryCast(dgrdAuthor.DataSource, DataTable)
+                    If Bound IsNot Nothing Then
+                        Bound.Rows.Remove(CType(dgrdAuthor.Rows(Idx).DataBoundItem, DataRowView).Row)
+                    End If
                     conn.Close()
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
@@ -90,14 +94,14 @@ Public Class frmAuthor
         Try
             Dim Idx As Integer = dgrdAuthor.CurrentRow.Index
             ' Columns 0, 1 and 2 are AuthorNo, AuthorName and City, in that order. Any error here
-            ' is swallowed without a message.
+            ' is shown in a message.
             frmAuthorEdit.txtItemTypeId.Text = CType(dgrdAuthor.Item(0, Idx).Value, String)
             frmAuthorEdit.txtName.Text = CType(dgrdAuthor.Item(1, Idx).Value, String)
             frmAuthorEdit.txtAdditionalNotes.Text = CType(dgrdAuthor.Item(2, Idx).Value, String)
             frmAuthorEdit.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -163,6 +167,10 @@ Public Class frmAuthor
         End Try
     End Sub
     
+
+    Private Sub frmAuthor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Closing asks for confirmation first.
