@@ -5,8 +5,8 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class frmCustomers
     ''' <summary>
-    ''' All handlers share this one connection. Each opens it only if it is closed, and only the
-    ''' delete handler closes it again.
+    ''' All handlers share this one connection. Each opens it only if it is closed, and the
+    ''' delete handler and closing the form close it again.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
@@ -15,6 +15,10 @@ Public Class frmCustomers
         ShowSearchBoxes(Me)
         Me.CustomerTableAdapter.Fill(Me.BravaZaDataSet.Customer)
 
+    End Sub
+
+    Private Sub frmCustomers_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
@@ -126,7 +130,9 @@ Public Class frmCustomers
                     com.Parameters.AddWithValue("@StudentNo", dgrdCustomers.Item(0, r).Value)
                     com.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
-                    ' This refills the designer-bound dataset so the deleted row leaves the list.
+                    ' This refills the designer-bound dataset, and drops the row from a filtered
+                    ' table when one is shown, so the deleted row leaves the list.
+                    If TypeOf dgrdCustomers.DataSource Is DataTable Then DirectCast(dgrdCustomers.Rows(r).DataBoundItem, DataRowView).Row.Delete()
                     Me.CustomerTableAdapter.Fill(Me.BravaZaDataSet.Customer)
                     conn.Close()
                     Flag = False
