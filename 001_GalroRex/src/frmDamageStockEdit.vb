@@ -13,6 +13,8 @@ Public Class frmDamageStockEdit
             dgrdItems.DataSource = ds2.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
