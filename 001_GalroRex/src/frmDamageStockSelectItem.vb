@@ -10,6 +10,9 @@ Public Class frmDamageStockSelectItem
         ' number of items.
         txtTotalItems.Text = dgrdItems.RowCount
     End Sub
+    Private Sub frmDamageStockSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
     Private Sub txtISBN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtISBN.Click
 
     End Sub
@@ -102,12 +105,15 @@ Public Class frmDamageStockSelectItem
 
     End Sub
     ''' <summary>
-    ''' Set by any click on the grid and never cleared, so Select works after the first click even
-    ''' if the grid is refilled later.
+    ''' Set by any click on the grid and cleared when the grid is refilled, so Select needs a click
+    ''' on the current results.
     ''' </summary>
     Dim Flag As Boolean
     Private Sub dgrdItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
         Flag = True
+    End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
     End Sub
 
 
@@ -115,7 +121,7 @@ Public Class frmDamageStockSelectItem
         Try
 
             Dim index As Integer
-            ' An empty grid has no current row, so this throws. The exception is ignored and the
+            ' An empty grid has no current row, so this throws. A message is shown and the
             ' dialog stays open.
             index = dgrdItems.CurrentRow.Index
             ' Indices follow the designer's column order, not the query's: 0 ItemNo, 2 ItemName, 7
@@ -129,7 +135,7 @@ Public Class frmDamageStockSelectItem
             Me.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
