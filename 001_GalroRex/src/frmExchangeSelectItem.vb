@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Public Class frmExchangeSelectItem
     ''' <summary>
     ''' All four searches share this one connection. It is opened on the first search and stays
-    ''' open, so each handler opens it only while it is Closed.
+    ''' open until the form closes, so each handler opens it only while it is Closed.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
@@ -15,6 +15,9 @@ Public Class frmExchangeSelectItem
         ' DataSource with its own table, so this binding stops feeding the grid after that.
         Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
 
+    End Sub
+    Private Sub frmExchangeSelectItem_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
     End Sub
     Private Sub txtISBN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtISBN.Click
 
@@ -135,6 +138,7 @@ Public Class frmExchangeSelectItem
             frmExchange.txtAuthor.Text = dgrdItems.Item(3, currentrowindex).Value
             Me.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
