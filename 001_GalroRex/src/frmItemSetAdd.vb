@@ -46,6 +46,18 @@ Public Class frmItemSetAdd
         Dim Result As Integer
         Result = MsgBox("Are You Sure To Close " & Me.Text & " ?", vbQuestion + vbYesNo)
         If Result = vbYes Then
+            Try
+                If conn.State = ConnectionState.Closed Then
+                    conn.Open()
+                End If
+                Dim cmd As New SqlCommand("Delete from Items_Item Where SetNo=@SetNo", conn)
+                cmd.Parameters.AddWithValue("@SetNo", txtSetNo.Text)
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
+            End Try
             Me.Close()
         End If
     End Sub
@@ -112,6 +124,8 @@ Public Class frmItemSetAdd
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
@@ -197,12 +211,13 @@ Public Class frmItemSetAdd
             End If
             Dim result As Integer = MsgBox("Are You Sure To Delete Selected Item From Item Set?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
             If result = MsgBoxResult.Yes Then
-                ' This matches on ItemNo only, so it removes every Items_Item row with that item
-                ' number, whatever its set number.
-                str = "Delete from Items_Item Where ItemNo=@ItemNo"
+                ' This matches on the set number and the item number, so only this set's row
+                ' is removed.
+                str = "Delete from Items_Item Where SetNo=@SetNo And ItemNo=@ItemNo"
 
 
                 cmd = New SqlCommand(str, conn)
+                cmd.Parameters.AddWithValue("@SetNo", txtSetNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.ExecuteNonQuery()
 
@@ -220,6 +235,8 @@ Public Class frmItemSetAdd
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
