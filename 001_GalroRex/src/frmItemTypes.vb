@@ -5,8 +5,8 @@ Public Class frmItemTypes
     Dim Flag As Boolean
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
         Try
-            ' The shared connection may still be open from an earlier handler, because only a
-            ' confirmed delete closes it.
+            ' The shared connection may still be open if an earlier delete failed before closing
+            ' it.
             If conn.State = ConnectionState.Closed Then conn.Open()
             str = "select * from Category"
             Dim da As New SqlDataAdapter(str, conn)
@@ -29,6 +29,8 @@ Public Class frmItemTypes
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -47,12 +49,13 @@ Public Class frmItemTypes
     End Sub
 
     Private Sub dgrdItemTypes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItemTypes.DoubleClick
+        If dgrdItemTypes.CurrentRow Is Nothing Then Exit Sub
         Dim index As Integer = dgrdItemTypes.CurrentRow.Index
         ' Cells 0, 1 and 2 are CategoryId, Category and Description, following the grid's column
         ' order.
         frmItemTypesEdit.txtItemTypeId.Text = dgrdItemTypes.Item(0, index).Value
         frmItemTypesEdit.txtName.Text = dgrdItemTypes.Item(1, index).Value
-        frmItemTypesEdit.txtAdditionalNotes.Text = dgrdItemTypes.Item(2, index).Value
+        frmItemTypesEdit.txtAdditionalNotes.Text = Convert.ToString(dgrdItemTypes.Item(2, index).Value)
         frmItemTypesEdit.ShowDialog()
     End Sub
 
@@ -78,6 +81,7 @@ Public Class frmItemTypes
                     cmds.Parameters.AddWithValue("@CategoryId", dgrdItemTypes.Item(0, index).Value)
                     cmds.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
+                    If TypeOf dgrdItemTypes.DataSource Is DataTable Then DirectCast(dgrdItemTypes.Rows(index).DataBoundItem, DataRowView).Row.Delete()
                     ' This refills the typed dataset, which the grid shows only while its
                     ' DataSource is still the binding source.
                     Me.CategoryTableAdapter.Fill(Me.BravaZaDataSet.Category)
@@ -120,6 +124,8 @@ Public Class frmItemTypes
             dgrdItemTypes.DataSource = ds.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -135,6 +141,8 @@ Public Class frmItemTypes
             dgrdItemTypes.DataSource = ds.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
