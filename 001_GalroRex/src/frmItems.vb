@@ -243,6 +243,9 @@ Public Class frmItems
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
                     'Shows a Message Box
 
+                    DirectCast(dgrdItems.Rows(currentRow).DataBoundItem, DataRowView).Row.Delete()
+                    'Removes the deleted record from the list shown in the datagridview
+
                     Me.ItemsTableAdapter.Fill(Me.BravaZaDataSet.Items)
                     'Sets ItemsTableAdapter to fill BravaZaDataSet.Items in the Telvonex Data Set
 
@@ -325,6 +328,7 @@ Public Class frmItems
                 Dim conStr As String = My.Settings.BravaZaConnectionString
                 Myconnection = New SqlConnection(conStr)
                 Myconnection.Open()
+                Try
 
                 Dim currentRow As Integer
                 currentRow = dgrdItems.CurrentRow.Index
@@ -346,7 +350,9 @@ Public Class frmItems
                 CrystalReportViewer1.ReportSource = RptFaculty
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
+                Finally
                 Myconnection.Close()
+                End Try
             Else
                 MsgBox("No Record Selected", MsgBoxStyle.Critical)
             End If
