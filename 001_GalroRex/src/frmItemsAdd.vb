@@ -95,7 +95,7 @@ Public Class frmItemsAdd
     Private Sub txtQtyAvailable_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyAvailable.TextChanged
         Try
             ' Stock value is cost times quantity, e.g. cost "12.5" and quantity "4" give 50. It is
-            ' recalculated only when the quantity changes. Empty or non-numeric text throws, and
+            ' recalculated when the cost or the quantity changes. Empty or non-numeric text throws, and
             ' the error is ignored, so the hidden box keeps its previous value.
             txtStockValue.Text = Val(txtCostPrice.Text * txtQtyAvailable.Text)
 
@@ -131,8 +131,8 @@ Public Class frmItemsAdd
             If Not textfieldsValidations() Then
                 If MsgBox(frmQuickLaunch.lblFullName.Text & ", Are You Sure To Save The Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                    ' Opens only if closed, because a failed insert skips the Close below and
-                    ' leaves the connection open.
+                    ' Opens only if closed; the Finally below closes the connection after every
+                    ' attempt.
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     ' No column list is given, so the twelve values must match the Items table's
                     ' column order exactly.
@@ -166,11 +166,13 @@ Public Class frmItemsAdd
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
     Private Sub txtCostPrice_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCostPrice.TextChanged
-
+        txtQtyAvailable_TextChanged(sender, e)
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
