@@ -52,7 +52,7 @@ Public Class frmItemsEdit
                 cmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("@AdditionalNotes", txtAdditionalNotes.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 MsgBox("Records Updated Successfully", MsgBoxStyle.Information)
                 ' Refills the item list on frmItems so it shows the saved values once this window
                 ' closes.
