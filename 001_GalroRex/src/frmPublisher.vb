@@ -10,7 +10,7 @@ Public Class frmPublisher
     End Sub
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
         Try
-            ' The shared connection is opened on demand and stays open. Only a delete closes it.
+            ' The shared connection is opened on demand and stays open until a delete or closing the form closes it.
             If conn.State = ConnectionState.Closed Then conn.Open()
             str = "select * from Publisher"
             Dim da As New SqlDataAdapter(str, conn)
@@ -50,9 +50,10 @@ Public Class frmPublisher
                     cmd.Parameters.AddWithValue("@PublisherNo", dgrdPublisher.Item(0, i).Value)
                     cmd.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
-                    ' The publisher list is refilled so the deleted row disappears from the bound
-                    ' data.
+                    ' The publisher list is refilled and rebound so the deleted row disappears from
+                    ' the grid.
                     Me.PublisherTableAdapter.Fill(BravaZaDataSet.Publisher)
+                    dgrdPublisher.DataSource = PublisherBindingSource
                     conn.Close()
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
@@ -89,7 +90,7 @@ Public Class frmPublisher
             frmPublisherEdit.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -146,5 +147,9 @@ Public Class frmPublisher
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         If MsgBox("Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then Me.Close()
+    End Sub
+
+    Private Sub frmPublisher_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class
