@@ -5,7 +5,7 @@ Imports System.Windows.Forms.ToolTip
 Public Class frmPurchaseOrderAdd
     ''' <summary>
     ''' One connection is shared by every handler here. Each handler opens it only if closed, and
-    ''' only a confirmed save closes it again.
+    ''' only a confirmed save or a confirmed cancel closes it again.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
@@ -126,9 +126,10 @@ Public Class frmPurchaseOrderAdd
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            ' Only an empty box or the exact text "0" is rejected. Any other text reaches the
-            ' insert as typed.
-            If txtSaleQty.Text = "" Or txtSaleQty.Text = "0" Then
+            ' Text that is not a number, or is zero or negative, is rejected. Other text reaches
+            ' the insert as typed.
+            Dim qty As Decimal
+            If Not Decimal.TryParse(txtSaleQty.Text, qty) OrElse qty <= 0 Then
                 MsgBox("Purchase Qty. Cannot Be Empty Or Zero!", MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -178,6 +179,7 @@ Public Class frmPurchaseOrderAdd
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         If MsgBox("Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            conn.Close()
             Me.Close()
         End If
     End Sub
