@@ -39,7 +39,9 @@ Public Class frmReportsDamageStock
 
                 rpt = New rptDamageStockAll
                 rpt.SetDataSource(ds)
+                Dim oldReport As Object = CrystalReportViewer1.ReportSource
                 CrystalReportViewer1.ReportSource = rpt
+                If TypeOf oldReport Is IDisposable Then DirectCast(oldReport, IDisposable).Dispose()
                 CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
                 cn.Close()
@@ -88,6 +90,8 @@ Public Class frmReportsDamageStock
                 cn.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If cn IsNot Nothing Then cn.Close()
             End Try
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -106,6 +110,7 @@ Public Class frmReportsDamageStock
 
             cn = New SqlClient.SqlConnection(connectionString)
             cn.Open()
+            Try
 
             ' BETWEEN includes both end dates; if the From date is later than the To date, no rows
             ' come back.
@@ -128,7 +133,9 @@ Public Class frmReportsDamageStock
             CrystalReportViewer1.ReportSource = rpt
             CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
-            cn.Close()
+            Finally
+                cn.Close()
+            End Try
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
