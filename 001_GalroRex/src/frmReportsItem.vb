@@ -13,7 +13,7 @@ Public Class frmReportsItem
 
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
             ' Every item, ordered by ItemNo, with no filter.
@@ -43,6 +43,7 @@ Public Class frmReportsItem
             ' filter boxes and covers them. ToolStripButton3 hides it again.
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -53,7 +54,7 @@ Public Class frmReportsItem
         Try
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
 
@@ -79,6 +80,7 @@ Public Class frmReportsItem
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -91,7 +93,7 @@ Public Class frmReportsItem
 
                 Dim str As String
                 str = My.Settings.BravaZaConnectionString
-                Dim conn As New SqlConnection(str)
+                Using conn As New SqlConnection(str)
                 conn.Open()
 
                 str = "SELECT * FROM Items where ItemName LIKE @Filter + '%'"
@@ -108,6 +110,7 @@ Public Class frmReportsItem
 
 
                 conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -125,7 +128,7 @@ Public Class frmReportsItem
 
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
 
@@ -150,6 +153,7 @@ Public Class frmReportsItem
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -172,7 +176,7 @@ Public Class frmReportsItem
 
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
             str = "SELECT * FROM Items Where Publisher LIKE @Filter + '%'"
@@ -194,6 +198,7 @@ Public Class frmReportsItem
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -212,7 +217,7 @@ Public Class frmReportsItem
 
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
             ' Standard is matched by prefix too, so "1" also matches "10" and "12".
@@ -234,6 +239,7 @@ Public Class frmReportsItem
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -245,7 +251,7 @@ Public Class frmReportsItem
 
             Dim str As String
             str = My.Settings.BravaZaConnectionString
-            Dim conn As New SqlConnection(str)
+            Using conn As New SqlConnection(str)
             conn.Open()
 
             ' The category filter is a prefix match like the others.
@@ -267,6 +273,7 @@ Public Class frmReportsItem
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
