@@ -25,7 +25,7 @@ Public Class frmReportsSales
                 ' server or database file has to be repeated in each of them.
                 Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-                Dim cnn2 As New SqlConnection(strconnstring)
+                Using cnn2 As New SqlConnection(strconnstring)
 
                 cnn2.Open()
 
@@ -62,6 +62,7 @@ Public Class frmReportsSales
                 Panel1.Visible = True
 
                 cnn2.Close()
+                End Using
 
             Catch ex As Exception
 
@@ -86,7 +87,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -113,6 +114,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -129,7 +131,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -160,6 +162,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -176,7 +179,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -208,6 +211,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -243,7 +247,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -271,6 +275,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -288,7 +293,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -317,6 +322,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -335,7 +341,7 @@ Public Class frmReportsSales
 
                 Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-                Dim cnn2 As New SqlConnection(strconnstring)
+                Using cnn2 As New SqlConnection(strconnstring)
 
                 cnn2.Open()
 
@@ -363,9 +369,11 @@ Public Class frmReportsSales
                 Panel1.Visible = True
 
                 cnn2.Close()
+                End Using
 
             Catch ex As Exception
 
+                MsgBox(ex.Message)
 
             End Try
 
@@ -385,7 +393,7 @@ Public Class frmReportsSales
 
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -416,6 +424,7 @@ Public Class frmReportsSales
             Panel1.Visible = True
 
             cnn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -434,7 +443,7 @@ Public Class frmReportsSales
 
                 Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-                Dim cnn2 As New SqlConnection(strconnstring)
+                Using cnn2 As New SqlConnection(strconnstring)
 
                 cnn2.Open()
 
@@ -462,9 +471,11 @@ Public Class frmReportsSales
                 Panel1.Visible = True
 
                 cnn2.Close()
+                End Using
 
             Catch ex As Exception
 
+                MsgBox(ex.Message)
 
             End Try
 
@@ -485,7 +496,7 @@ Public Class frmReportsSales
         Try
             Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-            Dim cnn2 As New SqlConnection(strconnstring)
+            Using cnn2 As New SqlConnection(strconnstring)
 
             cnn2.Open()
 
@@ -525,8 +536,11 @@ Public Class frmReportsSales
             CrystalReportViewer1.ReportSource = report
             CrystalReportViewer1.Show()
             Panel1.Visible = True
+            End Using
 
         Catch ex As Exception
+
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -541,7 +555,7 @@ Public Class frmReportsSales
 
                 Dim strconnstring As String = My.Settings.BravaZaConnectionString
 
-                Dim cnn2 As New SqlConnection(strconnstring)
+                Using cnn2 As New SqlConnection(strconnstring)
 
                 cnn2.Open()
 
@@ -575,9 +589,11 @@ Public Class frmReportsSales
                 CrystalReportViewer1.ReportSource = report
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
+                End Using
 
             Catch ex As Exception
 
+                MsgBox(ex.Message)
 
             End Try
 
