@@ -12,7 +12,7 @@ Public Class frmReportsVendorPayment
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
-            Dim con = New SqlConnection(str)
+            Using con As New SqlConnection(str)
 
             con.Open()
             traScripts = "SELECT * FROM VendorPayment ORDER BY PaymentId ASC"
@@ -39,6 +39,7 @@ Public Class frmReportsVendorPayment
             Me.Panel1.Visible = True
 
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -48,7 +49,7 @@ Public Class frmReportsVendorPayment
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
-            Dim con = New SqlConnection(str)
+            Using con As New SqlConnection(str)
 
             con.Open()
             ' Prefix match: "V1" also returns V10 and V12, and an empty box returns every row
@@ -74,17 +75,19 @@ Public Class frmReportsVendorPayment
             Me.Panel1.Visible = True
 
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
+        Try
         Dim str As String = My.Settings.BravaZaConnectionString
         Dim qryVendorPayment As String
         Dim qryPurchase As String
         Dim qryPurchaseReturn As String
-        Dim con = New SqlConnection(str)
+        Using con As New SqlConnection(str)
         con.Open()
         ' This report matches the vendor number exactly, unlike the prefix search above, so "V1"
         ' does not pull in V10.
@@ -120,14 +123,18 @@ Public Class frmReportsVendorPayment
         Me.CrystalReportViewer1.Show()
         Me.Panel1.Visible = True
         con.Close()
+        End Using
         Me.Panel1.Visible = True
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
             Dim traScripts As String
-            Dim con = New SqlConnection(str)
+            Using con As New SqlConnection(str)
 
             con.Open()
             ' Prefix match on Period as stored, so the typed month must match the start of that
@@ -153,6 +160,7 @@ Public Class frmReportsVendorPayment
             Me.Panel1.Visible = True
 
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
