@@ -139,9 +139,10 @@ Public Class frmSales
                     sqc1.ExecuteNonQuery()
 
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
-                    ' This refills the designer dataset. It does not reset the grid after a search
+                    ' This refills the designer dataset and rebinds the grid to it, in case a search
                     ' has swapped the grid's DataSource.
                     Me.SalesTableAdapter.Fill(Me.BravaZaDataSet.Sales)
+                    dgrdItems.DataSource = SalesBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
@@ -226,7 +227,7 @@ Public Class frmSales
                 Dim i As Integer
                 i = dgrdItems.CurrentRow.Index
                 Dim strconn As String = My.Settings.BravaZaConnectionString
-                Dim cn As New SqlClient.SqlConnection(strconn)
+                Using cn As New SqlClient.SqlConnection(strconn)
                 cn.Open()
                 Dim strSql As String = "SELECT * FROM Sales where SalesNo=@SalesNo"
                 Dim cmd As New Data.SqlClient.SqlDataAdapter(strSql, cn)
@@ -254,6 +255,7 @@ Public Class frmSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
                 CrystalReportViewer1.PrintReport()
+                End Using
             Else
                 MsgBox("No Records Selected!", MsgBoxStyle.Critical, "Error!")
             End If
