@@ -83,11 +83,10 @@ Public Class frmSalesAdd
             Else
 
                 ' With 10 in stock, 3 sold, cost 50 and sale price 80: 7 left, stock value 350,
-                ' amount 240. If the cost or sale price box is empty, the string multiply fails
-                ' and the catch leaves these boxes unchanged.
+                ' amount 240. An empty or non-numeric box counts as 0 through Val.
                 txtQtyLeft.Text = Val(txtQtyInStock.Text) - Val(txtSaleQty.Text)
-                txtStockValue.Text = Val(txtQtyLeft.Text * txtCostPrice.Text)
-                txtItemAmount.Text = Val(txtSaleQty.Text * txtSalePrice.Text)
+                txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCostPrice.Text)
+                txtItemAmount.Text = Val(txtSaleQty.Text) * Val(txtSalePrice.Text)
             End If
         Catch ex As Exception
 
@@ -221,9 +220,8 @@ Public Class frmSalesAdd
             dgrdItems.Item(5, R).Value = txtItemAmount.Text
             ' This is a running sum of line amounts, e.g. 240 + 160 = 400.
             txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
-            ' Total is reset to the gross amount. A discount already in txtDiscount is subtracted
-            ' again only when that box changes.
-            txtTotalAmount.Text = txtAmount.Text
+            ' The total is the gross amount less any discount already in txtDiscount.
+            txtTotalAmount.Text = Val(txtAmount.Text) - Val(txtDiscount.Text)
             txtItemNo.Text = ""
             txtMedicineName.Clear()
             txtQtyInStock.Clear()
@@ -351,6 +349,7 @@ Public Class frmSalesAdd
                 Dim Sqlconn As SqlClient.SqlConnection = New SqlClient.SqlConnection(myConnstring)
 
                 Sqlconn.Open()
+                Try
 
                 Dim myCommand As String
                 myCommand = "SELECT * FROM Sales where SalesNo=@SalesNo"
@@ -377,10 +376,12 @@ Public Class frmSalesAdd
                 rpt.SetDataSource(ds)
                 CrystalReportViewer1.ReportSource = rpt
                 CrystalReportViewer1.Show()
-                frmSales.CrystalReportViewer1.PrintReport()
+                CrystalReportViewer1.PrintReport()
 
 
-                Sqlconn.Close()
+                Finally
+                    Sqlconn.Close()
+                End Try
 
                 ' Clears every top-level text box, including the hidden helper boxes.
                 clearAllFields()
