@@ -29,6 +29,8 @@ Public Class frmSalesAddSelectCustomers
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -53,9 +55,9 @@ Public Class frmSalesAddSelectCustomers
 
             ' Cells are read by column index: 0 is StudentNo, 1 is StudentName, 2 is Std, which
             ' goes into txtAddress.
-            frmSalesAdd.txtCustomerNo.Text = dgrdItems.Item(0, j).Value
-            frmSalesAdd.txtCustomerName.Text = dgrdItems.Item(1, j).Value
-            frmSalesAdd.txtAddress.Text = dgrdItems.Item(2, j).Value
+            frmSalesAdd.txtCustomerNo.Text = Convert.ToString(dgrdItems.Item(0, j).Value)
+            frmSalesAdd.txtCustomerName.Text = Convert.ToString(dgrdItems.Item(1, j).Value)
+            frmSalesAdd.txtAddress.Text = Convert.ToString(dgrdItems.Item(2, j).Value)
             frmSales.txtItemNo.Select()
             Me.Close()
 
@@ -79,6 +81,8 @@ Public Class frmSalesAddSelectCustomers
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -88,9 +92,9 @@ Public Class frmSalesAddSelectCustomers
             If Flag = True Then
                 Dim j As Integer = dgrdItems.CurrentRow.Index
 
-                frmSalesAdd.txtCustomerNo.Text = dgrdItems.Item(0, j).Value
-                frmSalesAdd.txtCustomerName.Text = dgrdItems.Item(1, j).Value
-                frmSalesAdd.txtAddress.Text = dgrdItems.Item(2, j).Value
+                frmSalesAdd.txtCustomerNo.Text = Convert.ToString(dgrdItems.Item(0, j).Value)
+                frmSalesAdd.txtCustomerName.Text = Convert.ToString(dgrdItems.Item(1, j).Value)
+                frmSalesAdd.txtAddress.Text = Convert.ToString(dgrdItems.Item(2, j).Value)
                 frmSales.txtItemNo.Select()
                 Me.Close()
                 Flag = False
@@ -100,7 +104,7 @@ Public Class frmSalesAddSelectCustomers
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
