@@ -11,6 +11,10 @@ Public Class frmSalesAddSelectItem
 
     End Sub
 
+    Private Sub frmSalesAddSelectItem_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub txtISBN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtISBN.Click
 
     End Sub
@@ -136,7 +140,7 @@ Public Class frmSalesAddSelectItem
 
             Dim index As Integer
             ' If there is no current row, or a cell holds a database null, this throws and the
-            ' Catch leaves the form open without a message.
+            ' Catch shows the error and leaves the form open.
             index = dgrdItems.CurrentRow.Index
             ' Cells are read by position in the designer's column order: 0 ItemNo, 1 ItemCategory,
             ' 2 ItemName, 3 Standard, 7 CostPrice, 8 SellingPrice, 9 Quantity. Reordering the grid
@@ -153,6 +157,7 @@ Public Class frmSalesAddSelectItem
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
