@@ -30,6 +30,8 @@ Public Class frmSalesAddSelectSet
             txtTotalItems.Text = dgrdItems.RowCount
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
