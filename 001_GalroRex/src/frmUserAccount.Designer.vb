@@ -263,6 +263,7 @@ Partial Class frmUserAccount
         Me.DataGridViewTextBoxColumn10.HeaderText = "Password"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        Me.DataGridViewTextBoxColumn10.Visible = False
         '
         'btnAddNew
         '
