@@ -27,6 +27,10 @@ Public Class frmUserAccount
 
     End Sub
 
+    Private Sub frmUserAccount_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
         Try
             If conn.State = ConnectionState.Closed Then
@@ -65,6 +69,7 @@ Public Class frmUserAccount
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
 
                     Me.UserAccountTableAdapter.Fill(Me.BravaZaDataSet.UserAccount)
+                    dgrdUserAccount.DataSource = UserAccountBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
                 End If
@@ -90,14 +95,15 @@ Public Class frmUserAccount
 
     Private Sub dgrdUserAccount_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdUserAccount.DoubleClick
 
+        If dgrdUserAccount.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = dgrdUserAccount.CurrentRow.Index
 
-        frmUserEdit.txtUserName.Text = dgrdUserAccount(0, i).Value
-        frmUserEdit.txtFirstName.Text = dgrdUserAccount(1, i).Value
-        frmUserEdit.txtLastName.Text = dgrdUserAccount(2, i).Value
-        frmUserEdit.cboDesignation.Text = dgrdUserAccount(3, i).Value
-        frmUserEdit.txtPassword.Text = dgrdUserAccount(4, i).Value
-        frmUserEdit.txtConfirmPassword.Text = dgrdUserAccount(4, i).Value
+        frmUserEdit.txtUserName.Text = Convert.ToString(dgrdUserAccount(0, i).Value)
+        frmUserEdit.txtFirstName.Text = Convert.ToString(dgrdUserAccount(1, i).Value)
+        frmUserEdit.txtLastName.Text = Convert.ToString(dgrdUserAccount(2, i).Value)
+        frmUserEdit.cboDesignation.Text = Convert.ToString(dgrdUserAccount(3, i).Value)
+        frmUserEdit.txtPassword.Text = Convert.ToString(dgrdUserAccount(4, i).Value)
+        frmUserEdit.txtConfirmPassword.Text = Convert.ToString(dgrdUserAccount(4, i).Value)
 
         frmUserEdit.ShowDialog()
     End Sub
