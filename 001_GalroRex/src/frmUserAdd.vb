@@ -74,6 +74,10 @@ Public Class frmUserAdd
         btnSave.Enabled = False
     End Sub
 
+    Private Sub frmUserAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
 
         Try
@@ -166,9 +170,9 @@ Public Class frmUserAdd
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            str = "select * from UserAccount where UserName LIKE @UserName"
+            str = "select * from UserAccount where UserName=@UserName"
             Dim da = New SQLDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@UserName", txtUserName.Text & "%")
+            da.SelectCommand.Parameters.AddWithValue("@UserName", txtUserName.Text)
             Dim dt As DataTable = New DataTable()
             da.Fill(dt)
 
