@@ -97,7 +97,7 @@ Public Class frmVendorPayment
             frmVendorsPaymentEdit.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -179,6 +179,7 @@ Public Class frmVendorPayment
                     ' ClearBeforeFill is set, so this replaces the dataset's rows instead of
                     ' appending to them.
                     Me.VendorPaymentTableAdapter.Fill(Me.BravaZaDataSet.VendorPayment)
+                    dgrdVendors.DataSource = VendorPaymentBindingSource
                     ' Clearing the flag means another row click is needed before the next delete
                     ' or single print.
                     Flag = False
@@ -192,7 +193,7 @@ Public Class frmVendorPayment
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
