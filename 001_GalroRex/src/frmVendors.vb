@@ -71,6 +71,7 @@ Public Class frmVendors
         ' Address, City, PhoneNo, Amount. Because AutoGenerateColumns is off, these positions stay
         ' the same after a search swaps the grid's data source. Reordering the grid columns breaks
         ' this mapping.
+        If Me.dgrdVendors.CurrentRow Is Nothing Then Exit Sub
         i = Me.dgrdVendors.CurrentRow.Index
         frmVendorsEdit.txtVendorNo.Text = dgrdVendors(0, i).Value
         frmVendorsEdit.txtName.Text = dgrdVendors(1, i).Value
@@ -99,6 +100,7 @@ Public Class frmVendors
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
                     ' Refills the designer dataset so the deleted row leaves it.
                     Me.VendorTableAdapter.Fill(Me.BravaZaDataSet.Vendor)
+                    dgrdVendors.DataSource = VendorBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
                 End If
