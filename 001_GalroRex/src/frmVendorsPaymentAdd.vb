@@ -62,10 +62,13 @@ Public Class frmVendorsPaymentAdd
         If txtDescription.Text = "" Then
             txtDescription.Text = "--"
         End If
-        ' After the dialog, saving carries on to the amount checks even if no vendor was picked.
+        ' If no vendor is picked in the dialog, saving stops here.
         If txtVendorNo.Text = "" Then
             MsgBox("No Vendor Selected, Please Select Vendor First!", MsgBoxStyle.Critical)
             frmVendorsPaymentAddSelectVendor.ShowDialog()
+            If txtVendorNo.Text = "" Then
+                Exit Sub
+            End If
         End If
         If txtAmountPaid.Text = "" Then
             MsgBox("Please Enter Amount Paying", MsgBoxStyle.Critical)
@@ -136,9 +139,9 @@ Public Class frmVendorsPaymentAdd
                         Dim cmd3 As New SqlCommand(str, conn)
                         cmd3.Parameters.AddWithValue("@VoucherNo", CStr(voucherNo))
                         cmd3.Parameters.AddWithValue("@Date", dtpDate.Text)
-                        ' The month comes from the current clock, not from dtpDate, so a
-                        ' back-dated payment is filed under today's month.
-                        cmd3.Parameters.AddWithValue("@Month", Format(Now, "MMMM"))
+                        ' The month comes from dtpDate, so a back-dated payment is filed
+                        ' under the payment's month.
+                        cmd3.Parameters.AddWithValue("@Month", Format(dtpDate.Value, "MMMM"))
                         cmd3.Parameters.AddWithValue("@PaymentMode", cmbPaymentMode.Text)
                         cmd3.Parameters.AddWithValue("@VendorName", txtVendorName.Text)
                         cmd3.Parameters.AddWithValue("@ChequeNo", txtChequeNo.Text)
@@ -157,6 +160,7 @@ Public Class frmVendorsPaymentAdd
                     conn.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    conn.Close()
                 End Try
             Else
                 MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
