@@ -11,6 +11,10 @@ Public Class frmVendorsPaymentAddSelectVendor
 
     End Sub
 
+    Private Sub frmVendorsPaymentAddSelectVendor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub txtISBN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtISBN.Click
 
     End Sub
@@ -68,7 +72,7 @@ Public Class frmVendorsPaymentAddSelectVendor
             Me.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -105,7 +109,7 @@ Public Class frmVendorsPaymentAddSelectVendor
                 MsgBox("Please Select Record First!", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
