@@ -77,7 +77,7 @@ Public Class frmDamageStockAdd
             ElseIf txtQtyDamage.Text = "" Then
                 MsgBox("Please Enter Damage Qty.", MsgBoxStyle.Critical)
                 Exit Sub
-            ElseIf txtQtyDamage.Text = "0" Then
+            ElseIf Val(txtQtyDamage.Text) <= 0 Then
                 MsgBox("Damage Qty. Cannot Be Zero", MsgBoxStyle.Critical)
                 Exit Sub
             End If

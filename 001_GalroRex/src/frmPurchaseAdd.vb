@@ -104,7 +104,7 @@ Public Class frmPurchaseAdd
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", vbCritical + vbOKOnly)
                 Exit Sub
-            ElseIf txtSaleQty.Text = "" Or txtSaleQty.Text = "0" Then
+            ElseIf Val(txtSaleQty.Text) <= 0 Then
                 MsgBox("Please Enter Qty.", vbCritical + vbOKOnly)
                 txtSaleQty.Select()
                 Exit Sub

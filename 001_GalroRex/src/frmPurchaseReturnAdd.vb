@@ -69,8 +69,8 @@ Public Class frmPurchaseReturnAdd
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
                 Exit Sub
             End If
-            ' Only an exact "0" is rejected here, so other zero forms such as "00" still pass.
-            If txtSaleQty.Text = "" Or txtSaleQty.Text = "0" Then
+            ' Text that is empty, not a number, zero or negative is rejected.
+            If Val(txtSaleQty.Text) <= 0 Then
                 MsgBox("Please Enter Qty.", MsgBoxStyle.Critical)
                 Exit Sub
             End If

@@ -112,8 +112,8 @@ Public Class frmSalesAdd
             Exit Sub
         End If
 
-        ' Only an empty box or exactly "0" is rejected here.
-        If txtSaleQty.Text = "" Or txtSaleQty.Text = "0" Then
+        ' Text that is empty, not a number, zero or negative is rejected.
+        If Val(txtSaleQty.Text) <= 0 Then
             MsgBox("Please Enter Qty.", MsgBoxStyle.Critical)
             Exit Sub
         End If
