@@ -156,9 +156,8 @@ Public Class frmPurchaseAdd
 
                 ' Amount is a running sum of every line added on this form.
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
-                ' Total is reset to the subtotal here. Misc and discount count again only when one
-                ' of those boxes changes.
-                txtTotalAmount.Text = txtAmount.Text
+                ' The total keeps any misc and discount already typed.
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtMisc.Text) - Val(txtDiscount.Text)
 
                 ' Clearing these boxes fires their TextChanged handlers. The conversion errors on
                 ' empty text are caught there.
