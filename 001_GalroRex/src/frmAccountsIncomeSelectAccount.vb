@@ -19,6 +19,9 @@ Public Class frmAccountsIncomeSelectAccount
     Private Sub dgrdAccountMaster_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.Click
         Flag = True
     End Sub
+    Private Sub dgrdAccountMaster_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.DataSourceChanged
+        Flag = False
+    End Sub
 
     Private Sub dgrdAccountMaster_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountMaster.DoubleClick
         Try

@@ -114,12 +114,15 @@ Public Class frmExchangeSelectItem
 
     End Sub
     ''' <summary>
-    ''' Set by any click on the grid and cleared only after a successful Select. While it is False,
-    ''' Select shows a prompt instead.
+    ''' Set by any click on the grid and cleared after a successful Select or when the grid is
+    ''' refilled. While it is False, Select shows a prompt instead.
     ''' </summary>
     Dim Flag As Boolean
     Private Sub dgrdItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
         Flag = True
+    End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
     End Sub
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick

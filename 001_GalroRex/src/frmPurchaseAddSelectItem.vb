@@ -110,6 +110,9 @@ Public Class frmPurchaseAddSelectItem
         ' then.
         Flag = True
     End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
+    End Sub
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         ' With an empty grid there is no current row, so the exception is caught and the form

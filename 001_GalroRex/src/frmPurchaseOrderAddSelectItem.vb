@@ -144,12 +144,16 @@ Public Class frmPurchaseOrderAddSelectItem
 
     End Sub
     ''' <summary>
-    ''' Set only by a grid click and never cleared, so Select works after any click on the grid.
+    ''' Set only by a grid click and cleared when the grid is refilled, so Select needs a click on
+    ''' the current results.
     ''' </summary>
     Dim Flag As Boolean
 
     Private Sub dgrdItems_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
         Flag = True
+    End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
     End Sub
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick

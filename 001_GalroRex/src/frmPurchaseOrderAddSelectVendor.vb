@@ -49,6 +49,9 @@ Public Class frmPurchaseOrderAddSelectVendor
         ' Select only acts after a click somewhere on the grid.
         Flag = True
     End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
+    End Sub
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
             Dim get_row As Integer

@@ -10,8 +10,8 @@ Public Class frmPurchaseReturnAddSelectItem
     Dim conn As New SqlConnection(My.Settings.BravaZaConnectionString)
     Dim str As String
     ''' <summary>
-    ''' Set by any click on the grid and never reset, so Select refuses until the grid has been
-    ''' clicked once.
+    ''' Set by any click on the grid and reset when the grid is refilled, so Select refuses until
+    ''' the current results have been clicked.
     ''' </summary>
     Dim Flag As Boolean
 
@@ -108,6 +108,9 @@ Public Class frmPurchaseReturnAddSelectItem
 
     Private Sub dgrdItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
         Flag = True
+    End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
     End Sub
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick

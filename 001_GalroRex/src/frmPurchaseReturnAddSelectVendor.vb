@@ -44,6 +44,9 @@ Public Class frmPurchaseReturnAddSelectVendor
         Flag = True
 
     End Sub
+    Private Sub dgrdItems_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DataSourceChanged
+        Flag = False
+    End Sub
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
             Dim i As Integer
