@@ -148,8 +148,7 @@ Public Class frmAccountMaster
     End Sub
 
     ''' <summary>
-    ''' The grid is not reloaded here, so a deleted row stays visible until Show All or a filter
-    ''' runs again.
+    ''' The list is reloaded after a delete, so the deleted row leaves the grid.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
@@ -163,6 +162,8 @@ Public Class frmAccountMaster
                     Cmd.Parameters.AddWithValue("@AccountNo", dgrdAccountMaster.Item(0, mIndex).Value)
                     Cmd.ExecuteNonQuery()
                     MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
+                    Me.AccountMasterTableAdapter.Fill(Me.BravaZaDataSet.AccountMaster)
+                    dgrdAccountMaster.DataSource = AccountMasterBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)

@@ -229,11 +229,12 @@ Public Class frmAccounts
                 If (MsgBox("Are You Sure To Delete Record ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes) Then
                     str = "Delete From AccountRegister Where VoucherNo=@VoucherNo"
                     Dim cmd As New SqlCommand(str, conn)
-                    ' The voucher number in column 0 identifies the row to delete. The grid keeps
-                    ' showing that row until a filter or Show All reloads it.
+                    ' The voucher number in column 0 identifies the row to delete.
                     cmd.Parameters.AddWithValue("@VoucherNo", dgrdAdmissionForm.Item(0, StdId).Value)
                     cmd.ExecuteNonQuery()
                     MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
+                    Me.AccountRegisterTableAdapter.Fill(Me.BravaZaDataSet.AccountRegister)
+                    dgrdAdmissionForm.DataSource = AccountRegisterBindingSource
                     ' Clearing the flag means a further delete needs a fresh click on the grid.
                     Flag = False
                 Else

@@ -151,6 +151,7 @@ Public Class frmPurchase
 
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
                     Me.PurchaseTableAdapter.Fill(Me.BravaZaDataSet.Purchase)
+                    dgrdItems.DataSource = PurchaseBindingSource
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
                     Exit Sub

@@ -151,9 +151,10 @@ Public Class frmPurchaseOrder
                     cmd1.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
 
-                    ' This refills the typed dataset behind the BindingSource. A grid showing a
-                    ' filter or Show All table keeps that table.
+                    ' This refills the typed dataset behind the BindingSource and shows it again
+                    ' in place of a filter or Show All table.
                     Me.PurchaseOrderTableAdapter.Fill(Me.BravaZaDataSet.PurchaseOrder)
+                    dgrdItems.DataSource = PurchaseOrderBindingSource
 
                     conn.Close()
                 Else

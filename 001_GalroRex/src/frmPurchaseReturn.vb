@@ -195,6 +195,7 @@ Public Class frmPurchaseReturn
                     ' The bound dataset is refilled, and Flag is cleared so a further delete needs
                     ' a fresh click on the grid.
                     Me.PurchaseReturnTableAdapter.Fill(Me.BravaZaDataSet.PurchaseReturn)
+                    dgrdItems.DataSource = PurchaseReturnBindingSource
                     Flag = False
 
                 Else
