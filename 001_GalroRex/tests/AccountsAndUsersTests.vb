@@ -281,6 +281,7 @@ Public Class AccountsAndUsersTests
         Run(Sub()
                 dialog.txtAmountPaid.Text = "1200"
                 dialog.cmbPaymentMode.Text = "Cash"
+                dialog.dtpDate.Value = Today.AddMonths(-1)
             End Sub)
         Assert.Equal({"Abbott Books", "12 Main St, Leeds", "3800"}, Ui(Function() {dialog.txtVendorName.Text, dialog.txtAddress.Text, dialog.txtBalanceAmount.Text}))
         Dim saving = Start(Sub() dialog.btnSave.PerformClick())
@@ -291,8 +292,9 @@ Public Class AccountsAndUsersTests
         Assert.Equal({"10001", "Abbott Books", "5000", "1200", "3800", "Cash", "N/A"},
                      Texts(Query("Select VendorNo, VendorName, AmountToPay, AmountPaid, Balance, PaymentMode, ChequeNo from VendorPayment where PaymentId='10001'").Rows(0)))
         Assert.Equal(3800D, CDec(Query("Select Amount from Vendor where VendorNo='10001'").Rows(0)(0)))
-        Assert.Equal({"100001", "10002", "Purchase", "Abbott Books", "0", "1200", "Vendor Payment through Payment Id 10001"},
-                     Texts(Query("Select VoucherNo, AccountNo, AccountName, PaidTo, Income, Expenses, Description from AccountRegister").Rows(0)))
+        ' The voucher is filed under the month of the payment's date.
+        Assert.Equal({"100001", Format(Today.AddMonths(-1), "MMMM"), "10002", "Purchase", "Abbott Books", "0", "1200", "Vendor Payment through Payment Id 10001"},
+                     Texts(Query("Select VoucherNo, Period, AccountNo, AccountName, PaidTo, Income, Expenses, Description from AccountRegister").Rows(0)))
         Assert.Contains("10001", Ui(Function() Column(Forms.frmVendorPayment.dgrdVendors, 0)))
     End Sub
 
@@ -390,6 +392,9 @@ Public Class AccountsAndUsersTests
         Run(Sub() dialog.txtUserName.Text = "admin")
         Assert.False(Ui(Function() dialog.btnSave.Enabled))
         Assert.Contains("Not Available", Ui(Function() dialog.lblError.Text))
+        ' A name is taken only by an account of that very name, not by one it begins.
+        Run(Sub() dialog.txtUserName.Text = "adm")
+        Assert.True(Ui(Function() dialog.btnSave.Enabled))
         Run(Sub()
                 dialog.txtUserName.Text = "kamal"
                 dialog.txtFirstName.Text = "Kamal"

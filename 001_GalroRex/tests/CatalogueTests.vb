@@ -68,6 +68,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuItemTypes.PerformClick())
         Dim deleting = Start(Sub()
+                                 Forms.frmItemTypes.btnShowAll.PerformClick()
                                  ClickRow(Forms.frmItemTypes.dgrdItemTypes, 1)
                                  Forms.frmItemTypes.btnDelete.PerformClick()
                              End Sub)
@@ -75,6 +76,7 @@ Public Class CatalogueTests
         Answer("OK")
         Wait(deleting)
         Assert.Equal("Books", Query("Select * from Category").Rows.Cast(Of DataRow).Single()("Category"))
+        Assert.Equal({"Books"}, Ui(Function() Column(Forms.frmItemTypes.dgrdItemTypes, 1)))
     End Sub
 
     ' Authors
@@ -134,6 +136,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuAuthors.PerformClick())
         Dim deleting = Start(Sub()
+                                 Forms.frmAuthor.btnShowAll.PerformClick()
                                  ClickRow(Forms.frmAuthor.dgrdAuthor, 0)
                                  Forms.frmAuthor.btnDelete.PerformClick()
                              End Sub)
@@ -206,6 +209,7 @@ Public Class CatalogueTests
         LogIn()
         Run(Sub() Forms.frmMain.mnuPublishers.PerformClick())
         Dim deleting = Start(Sub()
+                                 Forms.frmPublisher.btnShowAll.PerformClick()
                                  ClickRow(Forms.frmPublisher.dgrdPublisher, 1)
                                  Forms.frmPublisher.btnDelete.PerformClick()
                              End Sub)
@@ -213,6 +217,7 @@ Public Class CatalogueTests
         Answer("OK")
         Wait(deleting)
         Assert.Equal("Acorn Press", Query("Select * from Publisher").Rows.Cast(Of DataRow).Single()("Publisher"))
+        Assert.Equal({"Acorn Press"}, Ui(Function() Column(Forms.frmPublisher.dgrdPublisher, 1)))
     End Sub
 
     ' Items
@@ -341,6 +346,7 @@ Public Class CatalogueTests
         Answer("OK")
         Wait(deleting)
         Assert.Equal("10001", Query("Select * from Items").Rows.Cast(Of DataRow).Single()("ItemNo"))
+        Assert.Equal({"10001"}, Ui(Function() Column(Forms.frmItems.dgrdItems, 0)))
     End Sub
 
     <Fact>
@@ -368,6 +374,7 @@ Public Class CatalogueTests
         Execute("Insert Into Items values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11)", "10001", "Books", "Maths 5", "5", "--", "Acorn Press", "Ann Reed", "80", "100", "10", "800", "--")
         Execute("Insert Into Items values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11)", "10002", "Books", "English 5", "5", "--", "Acorn Press", "Bob Hill", "40", "50", "10", "400", "--")
         Execute("Insert Into Items values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11)", "10003", "Books", "Science 5", "5", "--", "Acorn Press", "Bob Hill", "20", "30", "10", "200", "--")
+        Execute("Insert Into Items_Item values (@p0,@p1,@p2,@p3,@p4,@p5)", "9001", "10002", "English 5", "1", "50", "50")
         LogIn()
         Run(Sub() Forms.frmMain.mnuItemSets.PerformClick())
         Dim adding = Start(Sub() Forms.frmItemSet.btnAddNew.PerformClick())
@@ -407,5 +414,24 @@ Public Class CatalogueTests
         Assert.Equal(260D, CDec(saved("SellingPrice")))
         Assert.Equal({"10001", "10003"}, Query("Select * from Items_Item where SetNo='10004' ORDER BY ItemNo").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ItemNo"))).ToArray())
         Assert.Equal({"Class 5 Set"}, Ui(Function() Column(Forms.frmItemSet.dgrdItemSet, 1)))
+        Assert.Equal(1, Query("Select * from Items_Item where SetNo='9001'").Rows.Count)
+        ' A set that is cancelled keeps none of the members added to it.
+        Dim cancelling = Start(Sub() Forms.frmItemSet.btnAddNew.PerformClick())
+        Dim second = WaitFor(Of frmItemSetAdd)()
+        Dim picking2 = Start(Sub() second.btnSelect.PerformClick())
+        Dim picker2 = WaitFor(Of frmItemSetAddSelectItem)()
+        Run(Sub()
+                picker2.dgrdItems.CurrentCell = picker2.dgrdItems.Item(0, 0)
+                picker2.btnSelect.PerformClick()
+            End Sub)
+        Wait(picking2)
+        Dim adding3 = Start(Sub() second.btnAdd.PerformClick())
+        Answer("Yes")
+        Wait(adding3)
+        Dim closing = Start(Sub() second.btnCancel.PerformClick())
+        Answer("Yes")
+        Wait(closing)
+        Wait(cancelling)
+        Assert.Equal(0, Query("Select * from Items_Item where SetNo='10005'").Rows.Count)
     End Sub
 End Class

@@ -112,7 +112,10 @@ Public Class SellingTests
         Run(Sub() TypeAndEnter(add.txtCustomerNo, "10002"))
         Run(Sub() TypeAndEnter(add.txtItemNo, "300"))
         Assert.Equal({"Asha Rao", "Std 5 Set", "--"}, Ui(Function() {add.txtCustomerName.Text, add.txtMedicineName.Text, add.txtAuthor.Text}))
-        Run(Sub() add.txtSaleQty.Text = "2")
+        Run(Sub()
+                add.txtSaleQty.Text = "2"
+                add.txtDiscount.Text = "10"
+            End Sub)
         Confirm(Sub() add.btnAdd.PerformClick())
         Confirm(Sub() add.btnSave.PerformClick(), "Added Successfully")
         Confirm(Sub() add.btnCancel.PerformClick())
@@ -120,7 +123,8 @@ Public Class SellingTests
 
         Assert.Equal({38, 8}, {Stock("201"), Stock("202")})
         Assert.Equal({"300|Std 5|2|80"}, Rows("Select ItemNo, Std, Qty, ItemAmount from SalesItem where SalesItemNo='10001'"))
-        Assert.Equal({"Asha Rao|80"}, Rows("Select CustomerName, TotalAmount from Sales"))
+        ' A discount typed before the item is added still comes off the total.
+        Assert.Equal({"Asha Rao|80|10|70"}, Rows("Select CustomerName, Amount, Discount, TotalAmount from Sales"))
     End Sub
 
     <Fact>
