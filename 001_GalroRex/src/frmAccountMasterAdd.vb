@@ -69,11 +69,11 @@ Public Class frmAccountMasterAdd
                 ' With no column list, the values fill AccountMaster's columns in table order, so
                 ' the table must have exactly these three columns in this order.
                 str = "Insert Into AccountMaster Values(@AccountNo,@AccountName,@Description)"
-                Dim Vand As New SqlCommand(str, conn)
-                Vand.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
-                Vand.Parameters.AddWithValue("@AccountName", txtAccountName.Text)
-                Vand.Parameters.AddWithValue("@Description", txtDescription.Text)
-                Vand.ExecuteNonQuery()
+                Dim cmd As New SqlCommand(str, conn)
+                cmd.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
+                cmd.Parameters.AddWithValue("@AccountName", txtAccountName.Text)
+                cmd.Parameters.AddWithValue("@Description", txtDescription.Text)
+                cmd.ExecuteNonQuery()
                 MsgBox("Record Added Successfully!", MsgBoxStyle.Information)
                 ' Refills the account list's table so the new account shows there.
                 frmAccountMaster.AccountMasterTableAdapter.Fill(frmAccountMaster.BravaZaDataSet.AccountMaster)

@@ -49,7 +49,7 @@ Partial Class frmAccounts
         Me.txtMonth = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator
         Me.btnShowAll = New System.Windows.Forms.ToolStripButton
-        Me.dgrdAdmissionForm = New System.Windows.Forms.DataGridView
+        Me.dgrdAccountRegister = New System.Windows.Forms.DataGridView
         Me.AccountRegisterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.BravaZaDataSet = New GalroRex.BravaZaDataSet
         Me.AccountRegisterTableAdapter = New GalroRex.BravaZaDataSetTableAdapters.AccountRegisterTableAdapter
@@ -71,7 +71,7 @@ Partial Class frmAccounts
         Me.ToolStrip1.SuspendLayout()
         Me.ToolStrip3.SuspendLayout()
         Me.ToolStrip2.SuspendLayout()
-        CType(Me.dgrdAdmissionForm, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgrdAccountRegister, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AccountRegisterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BravaZaDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
@@ -273,20 +273,20 @@ Partial Class frmAccounts
         Me.btnShowAll.Text = "&Show All"
         Me.btnShowAll.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
         '
-        'dgrdAdmissionForm
+        'dgrdAccountRegister
         '
-        Me.dgrdAdmissionForm.AllowUserToAddRows = False
-        Me.dgrdAdmissionForm.AllowUserToDeleteRows = False
-        Me.dgrdAdmissionForm.AutoGenerateColumns = False
-        Me.dgrdAdmissionForm.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgrdAdmissionForm.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
-        Me.dgrdAdmissionForm.DataSource = Me.AccountRegisterBindingSource
-        Me.dgrdAdmissionForm.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.dgrdAdmissionForm.Location = New System.Drawing.Point(0, 107)
-        Me.dgrdAdmissionForm.Name = "dgrdAdmissionForm"
-        Me.dgrdAdmissionForm.ReadOnly = True
-        Me.dgrdAdmissionForm.Size = New System.Drawing.Size(918, 330)
-        Me.dgrdAdmissionForm.TabIndex = 29
+        Me.dgrdAccountRegister.AllowUserToAddRows = False
+        Me.dgrdAccountRegister.AllowUserToDeleteRows = False
+        Me.dgrdAccountRegister.AutoGenerateColumns = False
+        Me.dgrdAccountRegister.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdAccountRegister.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
+        Me.dgrdAccountRegister.DataSource = Me.AccountRegisterBindingSource
+        Me.dgrdAccountRegister.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdAccountRegister.Location = New System.Drawing.Point(0, 107)
+        Me.dgrdAccountRegister.Name = "dgrdAccountRegister"
+        Me.dgrdAccountRegister.ReadOnly = True
+        Me.dgrdAccountRegister.Size = New System.Drawing.Size(918, 330)
+        Me.dgrdAccountRegister.TabIndex = 29
         '
         'AccountRegisterBindingSource
         '
@@ -430,7 +430,7 @@ Partial Class frmAccounts
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(918, 437)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.dgrdAdmissionForm)
+        Me.Controls.Add(Me.dgrdAccountRegister)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.ToolStrip3)
@@ -443,7 +443,7 @@ Partial Class frmAccounts
         Me.ToolStrip3.PerformLayout()
         Me.ToolStrip2.ResumeLayout(False)
         Me.ToolStrip2.PerformLayout()
-        CType(Me.dgrdAdmissionForm, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgrdAccountRegister, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AccountRegisterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BravaZaDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
@@ -475,7 +475,7 @@ Partial Class frmAccounts
     Friend WithEvents txtMonth As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents btnShowAll As System.Windows.Forms.ToolStripButton
-    Friend WithEvents dgrdAdmissionForm As System.Windows.Forms.DataGridView
+    Friend WithEvents dgrdAccountRegister As System.Windows.Forms.DataGridView
     Friend WithEvents btnExpenses As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents VoucherNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -113,33 +113,33 @@ Public Class frmAccounts
         End Try
     End Sub
 
-    Private Sub dgrdAdmissionForm_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdAdmissionForm.CellContentClick
+    Private Sub dgrdAccountRegister_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdAccountRegister.CellContentClick
 
     End Sub
 
-    Private Sub dgrdAdmissionForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAdmissionForm.Click
+    Private Sub dgrdAccountRegister_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountRegister.Click
         Flag = True
     End Sub
 
-    Private Sub dgrdAdmissionForm_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAdmissionForm.DoubleClick
+    Private Sub dgrdAccountRegister_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdAccountRegister.DoubleClick
         Try
             Dim Ind As Integer
             ' Cells are read by position and must match the designer's column order, VoucherNo
             ' through Description. Reordering the grid columns shifts every field below. Any
             ' failure here is ignored and the details form is not opened.
-            Ind = dgrdAdmissionForm.CurrentRow.Index
-            frmAccountsDetails.txtReceiptNo.Text = dgrdAdmissionForm.Item(0, Ind).Value
-            frmAccountsDetails.txtDate.Text = (dgrdAdmissionForm.Item(1, Ind).Value)
-            frmAccountsDetails.txtMonth.Text = (dgrdAdmissionForm.Item(2, Ind).Value)
-            frmAccountsDetails.txtAccountNo.Text = dgrdAdmissionForm.Item(3, Ind).Value
-            frmAccountsDetails.txtAccountName.Text = dgrdAdmissionForm.Item(4, Ind).Value
-            frmAccountsDetails.cmbPaymentMode.Text = dgrdAdmissionForm.Item(5, Ind).Value
-            frmAccountsDetails.txtPaidTo.Text = dgrdAdmissionForm.Item(6, Ind).Value
-            frmAccountsDetails.txtChequeNo.Text = dgrdAdmissionForm.Item(7, Ind).Value
-            frmAccountsDetails.txtIncome.Text = dgrdAdmissionForm.Item(8, Ind).Value
+            Ind = dgrdAccountRegister.CurrentRow.Index
+            frmAccountsDetails.txtReceiptNo.Text = dgrdAccountRegister.Item(0, Ind).Value
+            frmAccountsDetails.txtDate.Text = (dgrdAccountRegister.Item(1, Ind).Value)
+            frmAccountsDetails.txtMonth.Text = (dgrdAccountRegister.Item(2, Ind).Value)
+            frmAccountsDetails.txtAccountNo.Text = dgrdAccountRegister.Item(3, Ind).Value
+            frmAccountsDetails.txtAccountName.Text = dgrdAccountRegister.Item(4, Ind).Value
+            frmAccountsDetails.cmbPaymentMode.Text = dgrdAccountRegister.Item(5, Ind).Value
+            frmAccountsDetails.txtPaidTo.Text = dgrdAccountRegister.Item(6, Ind).Value
+            frmAccountsDetails.txtChequeNo.Text = dgrdAccountRegister.Item(7, Ind).Value
+            frmAccountsDetails.txtIncome.Text = dgrdAccountRegister.Item(8, Ind).Value
             ' Column 9 is Expenses. It fills the Amount box.
-            frmAccountsDetails.txtAmount.Text = dgrdAdmissionForm.Item(9, Ind).Value
-            frmAccountsDetails.txtDescription.Text = dgrdAdmissionForm.Item(10, Ind).Value
+            frmAccountsDetails.txtAmount.Text = dgrdAccountRegister.Item(9, Ind).Value
+            frmAccountsDetails.txtDescription.Text = dgrdAccountRegister.Item(10, Ind).Value
             frmAccountsDetails.ShowDialog()
         Catch ex As Exception
 
@@ -161,7 +161,7 @@ Public Class frmAccounts
             cmd.Fill(ds, "AccountRegister")
             ' Rebinding replaces the previous source. The three filter boxes therefore do not
             ' combine, and the last one edited decides what is shown.
-            dgrdAdmissionForm.DataSource = ds.Tables(0)
+            dgrdAccountRegister.DataSource = ds.Tables(0)
 
         Catch ex As Exception
 
@@ -179,7 +179,7 @@ Public Class frmAccounts
             cmd.SelectCommand.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
             Dim ds As New DataSet
             cmd.Fill(ds, "AccountRegister")
-            dgrdAdmissionForm.DataSource = ds.Tables(0)
+            dgrdAccountRegister.DataSource = ds.Tables(0)
 
         Catch ex As Exception
 
@@ -197,7 +197,7 @@ Public Class frmAccounts
             cmd.SelectCommand.Parameters.AddWithValue("@AccountName", txtAccountName.Text)
             Dim ds As New DataSet
             cmd.Fill(ds, "AccountRegister")
-            dgrdAdmissionForm.DataSource = ds.Tables(0)
+            dgrdAccountRegister.DataSource = ds.Tables(0)
 
         Catch ex As Exception
 
@@ -211,7 +211,7 @@ Public Class frmAccounts
             Dim ds As New DataSet
             cmd.Fill(ds, "AccountRegister")
             ' Reloads the whole register, undoing any filter.
-            dgrdAdmissionForm.DataSource = ds.Tables(0)
+            dgrdAccountRegister.DataSource = ds.Tables(0)
 
         Catch ex As Exception
 
@@ -220,9 +220,9 @@ Public Class frmAccounts
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            Dim StdId As Integer
+            Dim Ind As Integer
             ' If no row is current, this throws and the message box below reports it.
-            StdId = dgrdAdmissionForm.CurrentRow.Index
+            Ind = dgrdAccountRegister.CurrentRow.Index
             If conn.State = ConnectionState.Closed Then conn.Open()
 
             If Flag = True Then
@@ -230,11 +230,11 @@ Public Class frmAccounts
                     str = "Delete From AccountRegister Where VoucherNo=@VoucherNo"
                     Dim cmd As New SqlCommand(str, conn)
                     ' The voucher number in column 0 identifies the row to delete.
-                    cmd.Parameters.AddWithValue("@VoucherNo", dgrdAdmissionForm.Item(0, StdId).Value)
+                    cmd.Parameters.AddWithValue("@VoucherNo", dgrdAccountRegister.Item(0, Ind).Value)
                     cmd.ExecuteNonQuery()
                     MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
                     Me.AccountRegisterTableAdapter.Fill(Me.BravaZaDataSet.AccountRegister)
-                    dgrdAdmissionForm.DataSource = AccountRegisterBindingSource
+                    dgrdAccountRegister.DataSource = AccountRegisterBindingSource
                     ' Clearing the flag means a further delete needs a fresh click on the grid.
                     Flag = False
                 Else
@@ -252,20 +252,20 @@ Public Class frmAccounts
         Try
 
             Dim connect As String = My.Settings.BravaZaConnectionString
-            Using ConnApos As New System.Data.SqlClient.SqlConnection(connect)
-            ConnApos.Open()
+            Using cn As New System.Data.SqlClient.SqlConnection(connect)
+            cn.Open()
 
             Dim str1 As String
             ' Vouchers are printed in ascending number order.
             str1 = "SELECT * FROM AccountRegister ORDER BY VoucherNo ASC"
-            Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, ConnApos)
+            Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
             Dim ds3 As New System.Data.DataSet
             ' The table names passed to Fill are the names the report looks up when SetDataSource
             ' binds the dataset, so they must match the report's tables.
             cmd1.Fill(ds3, "AccountRegister")
 
             str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, ConnApos)
+            Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
             ' The store details row is chosen by the company name shown on frmQuickLaunch. If
             ' nothing matches, the report gets an empty StoreInfo table.
             cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
@@ -278,7 +278,7 @@ Public Class frmAccounts
             ' This brings the report panel in front of the grid. ToolStripButton3 hides it again.
             Panel1.Visible = True
 
-            ConnApos.Close()
+            cn.Close()
             End Using
 
         Catch ex As Exception
@@ -294,21 +294,21 @@ Public Class frmAccounts
             If Flag = True Then
 
                 Dim connect As String = My.Settings.BravaZaConnectionString
-                Using ConnApos As New System.Data.SqlClient.SqlConnection(connect)
-                ConnApos.Open()
+                Using cn As New System.Data.SqlClient.SqlConnection(connect)
+                cn.Open()
                 Dim Ind As Integer
                 ' Only the current row's voucher is printed, matched on the voucher number in
                 ' column 0.
-                Ind = dgrdAdmissionForm.CurrentRow.Index
+                Ind = dgrdAccountRegister.CurrentRow.Index
                 Dim str1 As String
                 str1 = "SELECT * FROM AccountRegister Where VoucherNo=@VoucherNo"
-                Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, ConnApos)
-                cmd1.SelectCommand.Parameters.AddWithValue("@VoucherNo", dgrdAdmissionForm.Item(0, Ind).Value)
+                Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
+                cmd1.SelectCommand.Parameters.AddWithValue("@VoucherNo", dgrdAccountRegister.Item(0, Ind).Value)
                 Dim ds3 As New System.Data.DataSet
                 cmd1.Fill(ds3, "AccountRegister")
 
                 str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, ConnApos)
+                Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
                 cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
                 cmd2.Fill(ds3, "StoreInfo")
 
@@ -317,7 +317,7 @@ Public Class frmAccounts
                 CrystalReportViewer1.ReportSource = r
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
-                ConnApos.Close()
+                cn.Close()
                 End Using
             Else
                 MsgBox("Please Select Record First", MsgBoxStyle.Critical)

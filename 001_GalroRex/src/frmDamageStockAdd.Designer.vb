@@ -40,7 +40,7 @@ Partial Class frmDamageStockAdd
         Me.Label7 = New System.Windows.Forms.Label
         Me.txtItemDescription = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label
-        Me.txtMedicineName = New System.Windows.Forms.TextBox
+        Me.txtItemName = New System.Windows.Forms.TextBox
         Me.Label9 = New System.Windows.Forms.Label
         Me.txtDate = New System.Windows.Forms.TextBox
         Me.btnAdd = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
@@ -239,13 +239,13 @@ Partial Class frmDamageStockAdd
         Me.Label8.TabIndex = 824
         Me.Label8.Text = "Description :"
         '
-        'txtMedicineName
+        'txtItemName
         '
-        Me.txtMedicineName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMedicineName.Location = New System.Drawing.Point(128, 179)
-        Me.txtMedicineName.Name = "txtMedicineName"
-        Me.txtMedicineName.Size = New System.Drawing.Size(286, 21)
-        Me.txtMedicineName.TabIndex = 6
+        Me.txtItemName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtItemName.Location = New System.Drawing.Point(128, 179)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(286, 21)
+        Me.txtItemName.TabIndex = 6
         '
         'Label9
         '
@@ -589,7 +589,7 @@ Partial Class frmDamageStockAdd
         Me.Controls.Add(Me.txtDate)
         Me.Controls.Add(Me.txtItemDescription)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.txtMedicineName)
+        Me.Controls.Add(Me.txtItemName)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtQtyDamage)
         Me.Controls.Add(Me.Label7)
@@ -630,7 +630,7 @@ Partial Class frmDamageStockAdd
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents txtItemDescription As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents txtMedicineName As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents txtDate As System.Windows.Forms.TextBox
     Friend WithEvents btnAdd As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
@@ -639,7 +639,7 @@ Partial Class frmDamageStockAdd
     Friend WithEvents btnSave As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents ItemNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemTypesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BatchNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CostPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SellPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

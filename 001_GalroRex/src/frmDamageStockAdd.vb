@@ -49,7 +49,7 @@ Public Class frmDamageStockAdd
                 Else
                     ' Columns are read by position (2 name, 9 quantity, 7 cost price), so this
                     ' depends on the column order of the Items table.
-                    txtMedicineName.Text = ds.Rows(0).Item(2)
+                    txtItemName.Text = ds.Rows(0).Item(2)
                     txtQtyInStock.Text = ds.Rows(0).Item(9)
                     txtCostPrice.Text = ds.Rows(0).Item(7)
                 End If
@@ -108,7 +108,7 @@ Public Class frmDamageStockAdd
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+                cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
                 cmd.Parameters.AddWithValue("@QtyDamage", txtQtyDamage.Text)
                 cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtAmount.Text)
@@ -119,7 +119,7 @@ Public Class frmDamageStockAdd
                 row = dgrdItems.Rows.Add()
                 i = row.ToString
                 dgrdItems.Item(0, i).Value = Me.txtItemNo.Text
-                dgrdItems.Item(1, i).Value = Me.txtMedicineName.Text
+                dgrdItems.Item(1, i).Value = Me.txtItemName.Text
                 dgrdItems.Item(2, i).Value = Me.txtQtyDamage.Text
                 dgrdItems.Item(3, i).Value = Me.txtCostPrice.Text
                 dgrdItems.Item(4, i).Value = Me.txtAmount.Text
@@ -134,7 +134,7 @@ Public Class frmDamageStockAdd
                 ' empty. That compares 0 > 0, then the swallowed exception keeps the hidden fields
                 ' unchanged.
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtQtyDamage.Clear()
                 txtCostPrice.Clear()
@@ -195,7 +195,7 @@ Public Class frmDamageStockAdd
                 cmd.ExecuteNonQuery()
                 dgrdItems.Rows.Remove(dgrdItems.CurrentRow)
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtQtyDamage.Clear()
                 txtItemDescription.Clear()
@@ -207,7 +207,7 @@ Public Class frmDamageStockAdd
                 btnAdd.Enabled = True
                 btnRemove.Enabled = False
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtQtyDamage.Clear()
             End If

@@ -127,7 +127,7 @@ Public Class frmDamageStockSelectItem
             ' Indices follow the designer's column order, not the query's: 0 ItemNo, 2 ItemName, 7
             ' CostPrice, 9 Quantity. Reordering or inserting grid columns shifts these.
             frmDamageStockAdd.txtItemNo.Text = dgrdItems.Item(0, index).Value
-            frmDamageStockAdd.txtMedicineName.Text = dgrdItems.Item(2, index).Value
+            frmDamageStockAdd.txtItemName.Text = dgrdItems.Item(2, index).Value
             frmDamageStockAdd.txtCostPrice.Text = dgrdItems.Item(7, index).Value
             frmDamageStockAdd.txtQtyInStock.Text = dgrdItems.Item(9, index).Value
 
@@ -148,7 +148,7 @@ Public Class frmDamageStockSelectItem
                 index = dgrdItems.CurrentRow.Index
 
                 frmDamageStockAdd.txtItemNo.Text = dgrdItems.Item(0, index).Value
-                frmDamageStockAdd.txtMedicineName.Text = dgrdItems.Item(2, index).Value
+                frmDamageStockAdd.txtItemName.Text = dgrdItems.Item(2, index).Value
                 frmDamageStockAdd.txtCostPrice.Text = dgrdItems.Item(7, index).Value
                 frmDamageStockAdd.txtQtyInStock.Text = dgrdItems.Item(9, index).Value
 

@@ -39,7 +39,7 @@ Partial Class frmExchange
         Me.btnCancel = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.txtSalePrice = New System.Windows.Forms.TextBox()
-        Me.txtMedicineName = New System.Windows.Forms.TextBox()
+        Me.txtItemName = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.txtSaleQty = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -281,13 +281,13 @@ Partial Class frmExchange
         Me.txtSalePrice.Size = New System.Drawing.Size(141, 21)
         Me.txtSalePrice.TabIndex = 990
         '
-        'txtMedicineName
+        'txtItemName
         '
-        Me.txtMedicineName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMedicineName.Location = New System.Drawing.Point(146, 212)
-        Me.txtMedicineName.Name = "txtMedicineName"
-        Me.txtMedicineName.Size = New System.Drawing.Size(332, 21)
-        Me.txtMedicineName.TabIndex = 987
+        Me.txtItemName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtItemName.Location = New System.Drawing.Point(146, 212)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(332, 21)
+        Me.txtItemName.TabIndex = 987
         '
         'Label9
         '
@@ -756,7 +756,7 @@ Partial Class frmExchange
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.txtSalePrice)
-        Me.Controls.Add(Me.txtMedicineName)
+        Me.Controls.Add(Me.txtItemName)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtSaleQty)
         Me.Controls.Add(Me.Label7)
@@ -810,7 +810,7 @@ Partial Class frmExchange
     Friend WithEvents btnCancel As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents txtSalePrice As System.Windows.Forms.TextBox
-    Friend WithEvents txtMedicineName As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents txtSaleQty As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label

@@ -90,7 +90,7 @@ Public Class frmExchange
             ' btnAdd_Click.
             txtItemNo.Text = dgrdItems.Item(1, row).Value
             txtAuthor.Text = dgrdItems.Item(3, row).Value
-            txtMedicineName.Text = dgrdItems.Item(2, row).Value
+            txtItemName.Text = dgrdItems.Item(2, row).Value
             txtSaleQty.Text = dgrdItems.Item(4, row).Value
             txtSalePrice.Text = dgrdItems.Item(5, row).Value
             ' Runs after the txtSaleQty change handler has overwritten the amount, so the grid's
@@ -198,7 +198,7 @@ Public Class frmExchange
                     txtTotalAmount.Text = Val(txtAmount.Text) - Val(txtDiscount.Text)
                     txtPreviousBal.Text = Val(txtTotalAmount.Text) - Val(txtPreviousAmount.Text)
                     txtItemNo.Text = ""
-                    txtMedicineName.Clear()
+                    txtItemName.Clear()
                     txtQtyInStock.Clear()
                     txtSaleQty.Clear()
                     txtExchange.Clear()
@@ -234,7 +234,7 @@ Public Class frmExchange
                     Dim rw As Integer
                     rw = dgrdItems.CurrentRow.Index
                     dgrdItems.Item(1, rw).Value = txtItemNo.Text
-                    dgrdItems.Item(2, row).Value = txtMedicineName.Text
+                    dgrdItems.Item(2, row).Value = txtItemName.Text
                     dgrdItems.Item(3, rw).Value = txtAuthor.Text
                     dgrdItems.Item(4, rw).Value = txtExchangeTotal.Text
                     dgrdItems.Item(5, rw).Value = txtSalePrice.Text
@@ -249,7 +249,7 @@ Public Class frmExchange
                     txtPreviousBal.Text = Val(txtTotalAmount.Text) - Val(txtPreviousAmount.Text)
 
                     txtItemNo.Text = ""
-                    txtMedicineName.Clear()
+                    txtItemName.Clear()
                     txtQtyInStock.Clear()
                     txtSaleQty.Clear()
                     txtExchange.Clear()
@@ -262,7 +262,7 @@ Public Class frmExchange
             Else
                 MsgBox("The Process Was Cancelled", MsgBoxStyle.Information)
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtExchange.Clear()
@@ -334,7 +334,7 @@ Public Class frmExchange
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@SalesItemNo", txtSalesNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+                cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
                 cmd.Parameters.AddWithValue("@Author", txtAuthor.Text)
                 cmd.Parameters.AddWithValue("@Qty", txtSaleQty.Text)
                 cmd.Parameters.AddWithValue("@SalePrice", txtSalePrice.Text)
@@ -349,7 +349,7 @@ Public Class frmExchange
                 txtPreviousBal.Text = Val(txtTotalAmount.Text) - Val(txtPreviousAmount.Text)
 
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtExchange.Clear()
@@ -359,7 +359,7 @@ Public Class frmExchange
             Else
                 MsgBox("The Process Was Cancelled", MsgBoxStyle.Information)
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtExchange.Clear()
@@ -390,7 +390,7 @@ Public Class frmExchange
                     ' Items columns are read by position here, as the item picker reads them:
                     ' 0 ItemNo, 2 ItemName, 7 CostPrice, 8 SellingPrice, 9 Quantity, 3 Standard.
                     txtItemNo.Text = dt.Rows(0).Item(0)
-                    txtMedicineName.Text = dt.Rows(0).Item(2)
+                    txtItemName.Text = dt.Rows(0).Item(2)
                     txtCostPrice.Text = dt.Rows(0).Item(7)
                     txtSalePrice.Text = dt.Rows(0).Item(8)
                     txtQtyInStock.Text = dt.Rows(0).Item(9)

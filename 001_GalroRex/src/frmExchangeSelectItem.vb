@@ -134,7 +134,7 @@ Public Class frmExchangeSelectItem
             ' CostPrice, 8 SellingPrice and 9 Quantity. A NULL cell throws partway through,
             ' leaving the earlier fields already filled.
             frmExchange.txtItemNo.Text = dgrdItems.Item(0, currentrowindex).Value
-            frmExchange.txtMedicineName.Text = dgrdItems.Item(2, currentrowindex).Value
+            frmExchange.txtItemName.Text = dgrdItems.Item(2, currentrowindex).Value
             frmExchange.txtCostPrice.Text = dgrdItems.Item(7, currentrowindex).Value
             frmExchange.txtSalePrice.Text = dgrdItems.Item(8, currentrowindex).Value
             frmExchange.txtQtyInStock.Text = dgrdItems.Item(9, currentrowindex).Value
@@ -150,7 +150,7 @@ Public Class frmExchangeSelectItem
             If Flag = True Then
                 Dim currentrowindex As Integer = dgrdItems.CurrentRow.Index
                 frmExchange.txtItemNo.Text = dgrdItems.Item(0, currentrowindex).Value
-                frmExchange.txtMedicineName.Text = dgrdItems.Item(2, currentrowindex).Value
+                frmExchange.txtItemName.Text = dgrdItems.Item(2, currentrowindex).Value
                 frmExchange.txtCostPrice.Text = dgrdItems.Item(7, currentrowindex).Value
                 frmExchange.txtSalePrice.Text = dgrdItems.Item(8, currentrowindex).Value
                 frmExchange.txtQtyInStock.Text = dgrdItems.Item(9, currentrowindex).Value

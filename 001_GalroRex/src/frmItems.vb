@@ -277,9 +277,9 @@ Public Class frmItems
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             Dim Myconnection As SqlConnection
-            Dim datasetCustomers As DataSet
-            Dim daCustomers As SqlDataAdapter
-            Dim dsCustomers As SqlDataAdapter
+            Dim datasetItems As DataSet
+            Dim daItems As SqlDataAdapter
+            Dim daStoreInfo As SqlDataAdapter
             Dim sqlSelect As String
 
             Dim conStr As String = My.Settings.BravaZaConnectionString
@@ -288,19 +288,19 @@ Public Class frmItems
             Myconnection.Open()
 
             sqlSelect = "SELECT * FROM Items ORDER BY ItemNo ASC"
-            daCustomers = New SqlDataAdapter(sqlSelect, Myconnection)
-            datasetCustomers = New DataSet
-            daCustomers.Fill(datasetCustomers, "Items")
+            daItems = New SqlDataAdapter(sqlSelect, Myconnection)
+            datasetItems = New DataSet
+            daItems.Fill(datasetItems, "Items")
 
             ' StoreInfo is matched on the company name shown in frmQuickLaunch. If no store has
             ' that name, the report gets an empty StoreInfo table.
             sqlSelect = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            dsCustomers = New SqlDataAdapter(sqlSelect, Myconnection)
-            dsCustomers.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            dsCustomers.Fill(datasetCustomers, "StoreInfo")
+            daStoreInfo = New SqlDataAdapter(sqlSelect, Myconnection)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+            daStoreInfo.Fill(datasetItems, "StoreInfo")
 
             Dim RptAll As New rptItems
-            RptAll.SetDataSource(datasetCustomers)
+            RptAll.SetDataSource(datasetItems)
             CrystalReportViewer1.ReportSource = RptAll
             CrystalReportViewer1.Show()
             ' Panel1 is in front of the grid and fills the same area, so showing it hides the list
@@ -320,9 +320,9 @@ Public Class frmItems
         Try
             If Flag = True Then
                 Dim Myconnection As SqlConnection
-                Dim datasetCustomers As DataSet
-                Dim daCustomers As SqlDataAdapter
-                Dim dsCustomers As SqlDataAdapter
+                Dim datasetItems As DataSet
+                Dim daItems As SqlDataAdapter
+                Dim daStoreInfo As SqlDataAdapter
                 Dim sqlSelect As String
 
                 Dim conStr As String = My.Settings.BravaZaConnectionString
@@ -334,20 +334,20 @@ Public Class frmItems
                 currentRow = dgrdItems.CurrentRow.Index
 
                 sqlSelect = "SELECT * FROM Items Where ItemNo=@ItemNo"
-                daCustomers = New SqlDataAdapter(sqlSelect, Myconnection)
-                daCustomers.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(0, currentRow).Value)
-                datasetCustomers = New DataSet
-                daCustomers.Fill(datasetCustomers, "Items")
+                daItems = New SqlDataAdapter(sqlSelect, Myconnection)
+                daItems.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(0, currentRow).Value)
+                datasetItems = New DataSet
+                daItems.Fill(datasetItems, "Items")
 
                 sqlSelect = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                dsCustomers = New SqlDataAdapter(sqlSelect, Myconnection)
-                dsCustomers.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                dsCustomers.Fill(datasetCustomers, "StoreInfo")
+                daStoreInfo = New SqlDataAdapter(sqlSelect, Myconnection)
+                daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                daStoreInfo.Fill(datasetItems, "StoreInfo")
 
                 ' rptItemsSelected reads the same two table names as the Print All report.
-                Dim RptFaculty As New rptItemsSelected
-                RptFaculty.SetDataSource(datasetCustomers)
-                CrystalReportViewer1.ReportSource = RptFaculty
+                Dim RptSelected As New rptItemsSelected
+                RptSelected.SetDataSource(datasetItems)
+                CrystalReportViewer1.ReportSource = RptSelected
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
                 Finally

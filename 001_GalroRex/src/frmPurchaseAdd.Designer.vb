@@ -34,7 +34,7 @@ Partial Class frmPurchaseAdd
         Me.txtDate = New System.Windows.Forms.TextBox
         Me.txtSalePrice = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label
-        Me.txtMedicineName = New System.Windows.Forms.TextBox
+        Me.txtItemName = New System.Windows.Forms.TextBox
         Me.Label9 = New System.Windows.Forms.Label
         Me.txtSaleQty = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
@@ -42,7 +42,7 @@ Partial Class frmPurchaseAdd
         Me.Label5 = New System.Windows.Forms.Label
         Me.dgrdItems = New System.Windows.Forms.DataGridView
         Me.ItemNo = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.MedicineName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ItemName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Qty = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Reason = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ItemAmount = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -171,13 +171,13 @@ Partial Class frmPurchaseAdd
         Me.Label8.TabIndex = 885
         Me.Label8.Text = "Pur. Price :"
         '
-        'txtMedicineName
+        'txtItemName
         '
-        Me.txtMedicineName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMedicineName.Location = New System.Drawing.Point(138, 194)
-        Me.txtMedicineName.Name = "txtMedicineName"
-        Me.txtMedicineName.Size = New System.Drawing.Size(326, 21)
-        Me.txtMedicineName.TabIndex = 872
+        Me.txtItemName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtItemName.Location = New System.Drawing.Point(138, 194)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(326, 21)
+        Me.txtItemName.TabIndex = 872
         '
         'Label9
         '
@@ -239,7 +239,7 @@ Partial Class frmPurchaseAdd
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.MedicineName, Me.Qty, Me.Reason, Me.ItemAmount})
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.ItemName, Me.Qty, Me.Reason, Me.ItemAmount})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -270,13 +270,13 @@ Partial Class frmPurchaseAdd
         Me.ItemNo.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ItemNo.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
-        'MedicineName
+        'ItemName
         '
-        Me.MedicineName.HeaderText = "Item Name"
-        Me.MedicineName.Name = "MedicineName"
-        Me.MedicineName.ReadOnly = True
-        Me.MedicineName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.MedicineName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ItemName.HeaderText = "Item Name"
+        Me.ItemName.Name = "ItemName"
+        Me.ItemName.ReadOnly = True
+        Me.ItemName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.ItemName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Qty
         '
@@ -673,7 +673,7 @@ Partial Class frmPurchaseAdd
         Me.Controls.Add(Me.txtDate)
         Me.Controls.Add(Me.txtSalePrice)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.txtMedicineName)
+        Me.Controls.Add(Me.txtItemName)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtSaleQty)
         Me.Controls.Add(Me.Label7)
@@ -708,7 +708,7 @@ Partial Class frmPurchaseAdd
     Friend WithEvents txtDate As System.Windows.Forms.TextBox
     Friend WithEvents txtSalePrice As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents txtMedicineName As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents txtSaleQty As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -749,7 +749,7 @@ Partial Class frmPurchaseAdd
     Friend WithEvents txtVendorAmount As System.Windows.Forms.TextBox
     Friend WithEvents ItemNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemTypesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BatchNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CostPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SellPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -760,7 +760,7 @@ Partial Class frmPurchaseAdd
     Friend WithEvents btnSelectVendor As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents btnSelectItem As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents ItemNo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Reason As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemAmount As System.Windows.Forms.DataGridViewTextBoxColumn

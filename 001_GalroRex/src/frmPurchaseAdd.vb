@@ -47,7 +47,7 @@ Public Class frmPurchaseAdd
                 Else
                     ' Columns are read by position: 2 is the name, 9 the quantity, 7 the cost price.
                     ' Only the first matching row is used.
-                    txtMedicineName.Text = table.Rows(0)(2)
+                    txtItemName.Text = table.Rows(0)(2)
                     txtQtyInStock.Text = table.Rows(0)(9)
                     txtSalePrice.Text = table.Rows(0)(7)
                     txtSaleQty.Select()
@@ -136,7 +136,7 @@ Public Class frmPurchaseAdd
                 cmd3 = New SqlCommand(str, conn)
                 cmd3.Parameters.AddWithValue("@PurchaseNo", txtSalesNo.Text)
                 cmd3.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd3.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+                cmd3.Parameters.AddWithValue("@ItemName", txtItemName.Text)
                 cmd3.Parameters.AddWithValue("@Qty", txtSaleQty.Text)
                 cmd3.Parameters.AddWithValue("@Price", Val(txtSalePrice.Text))
                 cmd3.Parameters.AddWithValue("@Amount", Val(txtItemAmount.Text))
@@ -149,7 +149,7 @@ Public Class frmPurchaseAdd
                 ' Cell order follows the grid columns: item no, name, qty, price (column
                 ' "Reason"), amount.
                 dgrdItems.Item(0, rw).Value = txtItemNo.Text
-                dgrdItems.Item(1, rw).Value = txtMedicineName.Text
+                dgrdItems.Item(1, rw).Value = txtItemName.Text
                 dgrdItems.Item(2, rw).Value = txtSaleQty.Text
                 dgrdItems.Item(3, rw).Value = txtSalePrice.Text
                 dgrdItems.Item(4, rw).Value = txtItemAmount.Text
@@ -162,7 +162,7 @@ Public Class frmPurchaseAdd
                 ' Clearing these boxes fires their TextChanged handlers. The conversion errors on
                 ' empty text are caught there.
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtQtyLeft.Clear()

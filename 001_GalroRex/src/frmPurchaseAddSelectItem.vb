@@ -127,7 +127,7 @@ Public Class frmPurchaseAddSelectItem
             frmPurchaseAdd.txtItemNo.Text = dgrdItems.Item(0, row).Value
             frmPurchaseAdd.txtQtyInStock.Text = dgrdItems.Item(9, row).Value
             frmPurchaseAdd.txtSalePrice.Text = dgrdItems.Item(7, row).Value
-            frmPurchaseAdd.txtMedicineName.Text = dgrdItems.Item(2, row).Value
+            frmPurchaseAdd.txtItemName.Text = dgrdItems.Item(2, row).Value
             Me.Close()
         Catch ex As Exception
 
@@ -141,7 +141,7 @@ Public Class frmPurchaseAddSelectItem
                 frmPurchaseAdd.txtItemNo.Text = dgrdItems.Item(0, row).Value
                 frmPurchaseAdd.txtQtyInStock.Text = dgrdItems.Item(9, row).Value
                 frmPurchaseAdd.txtSalePrice.Text = dgrdItems.Item(7, row).Value
-                frmPurchaseAdd.txtMedicineName.Text = dgrdItems.Item(2, row).Value
+                frmPurchaseAdd.txtItemName.Text = dgrdItems.Item(2, row).Value
                 Me.Close()
             Else
                 MsgBox("Please Select Record First!", vbCritical)

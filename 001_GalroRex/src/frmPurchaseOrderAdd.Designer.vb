@@ -33,7 +33,7 @@ Partial Class frmPurchaseOrderAdd
         Me.btnSave = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
         Me.btnAdd = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
         Me.txtDate = New System.Windows.Forms.TextBox
-        Me.txtMedicineName = New System.Windows.Forms.TextBox
+        Me.txtItemName = New System.Windows.Forms.TextBox
         Me.Label9 = New System.Windows.Forms.Label
         Me.txtSaleQty = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
@@ -55,7 +55,7 @@ Partial Class frmPurchaseOrderAdd
         Me.btnSelectVendor = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.ItemNo = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.MedicineName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ItemName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Size = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Author = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Publisher = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -190,13 +190,13 @@ Partial Class frmPurchaseOrderAdd
         Me.txtDate.Size = New System.Drawing.Size(113, 21)
         Me.txtDate.TabIndex = 907
         '
-        'txtMedicineName
+        'txtItemName
         '
-        Me.txtMedicineName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMedicineName.Location = New System.Drawing.Point(139, 186)
-        Me.txtMedicineName.Name = "txtMedicineName"
-        Me.txtMedicineName.Size = New System.Drawing.Size(302, 21)
-        Me.txtMedicineName.TabIndex = 909
+        Me.txtItemName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtItemName.Location = New System.Drawing.Point(139, 186)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(302, 21)
+        Me.txtItemName.TabIndex = 909
         '
         'Label9
         '
@@ -259,7 +259,7 @@ Partial Class frmPurchaseOrderAdd
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.MedicineName, Me.Size, Me.Author, Me.Publisher, Me.Qty})
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.ItemName, Me.Size, Me.Author, Me.Publisher, Me.Qty})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -469,13 +469,13 @@ Partial Class frmPurchaseOrderAdd
         Me.ItemNo.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ItemNo.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
-        'MedicineName
+        'ItemName
         '
-        Me.MedicineName.HeaderText = "Item Name"
-        Me.MedicineName.Name = "MedicineName"
-        Me.MedicineName.ReadOnly = True
-        Me.MedicineName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.MedicineName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ItemName.HeaderText = "Item Name"
+        Me.ItemName.Name = "ItemName"
+        Me.ItemName.ReadOnly = True
+        Me.ItemName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.ItemName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Size
         '
@@ -540,7 +540,7 @@ Partial Class frmPurchaseOrderAdd
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnAdd)
         Me.Controls.Add(Me.txtDate)
-        Me.Controls.Add(Me.txtMedicineName)
+        Me.Controls.Add(Me.txtItemName)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtSaleQty)
         Me.Controls.Add(Me.Label7)
@@ -572,7 +572,7 @@ Partial Class frmPurchaseOrderAdd
     Friend WithEvents btnSave As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents btnAdd As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents txtDate As System.Windows.Forms.TextBox
-    Friend WithEvents txtMedicineName As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents txtSaleQty As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -596,7 +596,7 @@ Partial Class frmPurchaseOrderAdd
     Friend WithEvents PhoneNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemTypesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BatchNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CostPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SellPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -611,7 +611,7 @@ Partial Class frmPurchaseOrderAdd
     Friend WithEvents btnSelectVendor As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents ItemNo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Size As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Author As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Publisher As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -99,7 +99,7 @@ Public Class frmPurchaseOrderAdd
                     MsgBox("No Item Exists with This ISBN", MsgBoxStyle.Critical)
                 Else
                     ' Items columns are read by position: 2 ItemName, 6 Author, 5 Publisher.
-                    txtMedicineName.Text = dt.Rows(0).Item(2)
+                    txtItemName.Text = dt.Rows(0).Item(2)
                     txtQtyInStock.Text = dt.Rows(0).Item(6)
                     txtPublisher.Text = dt.Rows(0).Item(5)
                     txtSaleQty.Select()
@@ -142,18 +142,18 @@ Public Class frmPurchaseOrderAdd
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+                cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
                 cmd.Parameters.AddWithValue("@Size", txtSize.Text)
                 cmd.Parameters.AddWithValue("@QtyInStock", txtQtyInStock.Text)
                 cmd.Parameters.AddWithValue("@Publisher", txtPublisher.Text)
                 cmd.Parameters.AddWithValue("@SaleQty", txtSaleQty.Text)
                 cmd.ExecuteNonQuery()
                 ' Rows.Add returns the index of the new row. Cells 0 to 5 follow the grid column
-                ' order ItemNo, MedicineName, Size, Author, Publisher, Qty.
+                ' order ItemNo, ItemName, Size, Author, Publisher, Qty.
                 Dim X As Integer = dgrdItems.Rows.Add
                 Dim Row As Integer = X.ToString
                 dgrdItems.Item(0, Row).Value = txtItemNo.Text
-                dgrdItems.Item(1, Row).Value = txtMedicineName.Text
+                dgrdItems.Item(1, Row).Value = txtItemName.Text
                 dgrdItems.Item(2, Row).Value = txtSize.Text
                 ' The Author column takes txtQtyInStock, the box labelled "Author :".
                 dgrdItems.Item(3, Row).Value = txtQtyInStock.Text
@@ -162,7 +162,7 @@ Public Class frmPurchaseOrderAdd
                 ' Only the item fields are cleared. The order number and vendor stay, so further
                 ' lines go to the same order.
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtPublisher.Clear()

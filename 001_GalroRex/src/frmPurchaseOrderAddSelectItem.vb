@@ -168,7 +168,7 @@ Public Class frmPurchaseOrderAddSelectItem
             frmPurchaseOrderAdd.txtItemNo.Text = dgrdItems.Item(0, indexrow).Value
             frmPurchaseOrderAdd.txtQtyInStock.Text = dgrdItems.Item(6, indexrow).Value
             frmPurchaseOrderAdd.txtPublisher.Text = dgrdItems.Item(5, indexrow).Value
-            frmPurchaseOrderAdd.txtMedicineName.Text = dgrdItems.Item(2, indexrow).Value
+            frmPurchaseOrderAdd.txtItemName.Text = dgrdItems.Item(2, indexrow).Value
             frmPurchaseOrderAdd.txtSize.Text = dgrdItems.Item(4, indexrow).Value
 
             Me.Close()
@@ -187,7 +187,7 @@ Public Class frmPurchaseOrderAddSelectItem
                 frmPurchaseOrderAdd.txtItemNo.Text = dgrdItems.Item(0, indexrow).Value
                 frmPurchaseOrderAdd.txtQtyInStock.Text = dgrdItems.Item(6, indexrow).Value
                 frmPurchaseOrderAdd.txtPublisher.Text = dgrdItems.Item(5, indexrow).Value
-                frmPurchaseOrderAdd.txtMedicineName.Text = dgrdItems.Item(2, indexrow).Value
+                frmPurchaseOrderAdd.txtItemName.Text = dgrdItems.Item(2, indexrow).Value
                 frmPurchaseOrderAdd.txtSize.Text = dgrdItems.Item(4, indexrow).Value
 
                 Me.Close()

@@ -37,7 +37,7 @@ Partial Class frmPurchaseReturnAdd
         Me.txtDate = New System.Windows.Forms.TextBox()
         Me.txtSalePrice = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
-        Me.txtMedicineName = New System.Windows.Forms.TextBox()
+        Me.txtItemName = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.txtSaleQty = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -45,7 +45,7 @@ Partial Class frmPurchaseReturnAdd
         Me.Label5 = New System.Windows.Forms.Label()
         Me.dgrdItems = New System.Windows.Forms.DataGridView()
         Me.ItemNo = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.MedicineName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ItemName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Qty = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Reason = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ItemAmount = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -243,13 +243,13 @@ Partial Class frmPurchaseReturnAdd
         Me.Label8.TabIndex = 956
         Me.Label8.Text = "Pur. Price :"
         '
-        'txtMedicineName
+        'txtItemName
         '
-        Me.txtMedicineName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMedicineName.Location = New System.Drawing.Point(139, 189)
-        Me.txtMedicineName.Name = "txtMedicineName"
-        Me.txtMedicineName.Size = New System.Drawing.Size(326, 21)
-        Me.txtMedicineName.TabIndex = 944
+        Me.txtItemName.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtItemName.Location = New System.Drawing.Point(139, 189)
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(326, 21)
+        Me.txtItemName.TabIndex = 944
         '
         'Label9
         '
@@ -311,7 +311,7 @@ Partial Class frmPurchaseReturnAdd
         DataGridViewCellStyle7.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle7
         Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.MedicineName, Me.Qty, Me.Reason, Me.ItemAmount})
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemNo, Me.ItemName, Me.Qty, Me.Reason, Me.ItemAmount})
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle8.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -342,13 +342,13 @@ Partial Class frmPurchaseReturnAdd
         Me.ItemNo.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.ItemNo.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
-        'MedicineName
+        'ItemName
         '
-        Me.MedicineName.HeaderText = "Item Name"
-        Me.MedicineName.Name = "MedicineName"
-        Me.MedicineName.ReadOnly = True
-        Me.MedicineName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.MedicineName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.ItemName.HeaderText = "Item Name"
+        Me.ItemName.Name = "ItemName"
+        Me.ItemName.ReadOnly = True
+        Me.ItemName.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.ItemName.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'Qty
         '
@@ -586,7 +586,7 @@ Partial Class frmPurchaseReturnAdd
         Me.Controls.Add(Me.txtDate)
         Me.Controls.Add(Me.txtSalePrice)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.txtMedicineName)
+        Me.Controls.Add(Me.txtItemName)
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtSaleQty)
         Me.Controls.Add(Me.Label7)
@@ -623,7 +623,7 @@ Partial Class frmPurchaseReturnAdd
     Friend WithEvents txtDate As System.Windows.Forms.TextBox
     Friend WithEvents txtSalePrice As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents txtMedicineName As System.Windows.Forms.TextBox
+    Friend WithEvents txtItemName As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents txtSaleQty As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -631,7 +631,7 @@ Partial Class frmPurchaseReturnAdd
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
     Friend WithEvents ItemNo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MedicineName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Qty As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Reason As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ItemAmount As System.Windows.Forms.DataGridViewTextBoxColumn

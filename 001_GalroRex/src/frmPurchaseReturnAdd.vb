@@ -104,7 +104,7 @@ Public Class frmPurchaseReturnAdd
                 cmd = New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@ReturnNo", txtSalesNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+                cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
                 cmd.Parameters.AddWithValue("@Qty", txtSaleQty.Text)
                 cmd.Parameters.AddWithValue("@Price", Val(txtSalePrice.Text))
                 cmd.Parameters.AddWithValue("@ItemAmount", Val(txtItemAmount.Text))
@@ -114,7 +114,7 @@ Public Class frmPurchaseReturnAdd
                 x = dgrdItems.Rows.Add
                 Dim y As Integer = x.ToString
                 dgrdItems.Item(0, y).Value = txtItemNo.Text
-                dgrdItems.Item(1, y).Value = txtMedicineName.Text
+                dgrdItems.Item(1, y).Value = txtItemName.Text
                 dgrdItems.Item(2, y).Value = txtSaleQty.Text
                 dgrdItems.Item(3, y).Value = txtSalePrice.Text
                 dgrdItems.Item(4, y).Value = txtItemAmount.Text
@@ -125,7 +125,7 @@ Public Class frmPurchaseReturnAdd
 
                 'Remove Texts
                 txtItemNo.Text = ""
-                txtMedicineName.Clear()
+                txtItemName.Clear()
                 txtQtyInStock.Clear()
                 txtSaleQty.Clear()
                 txtQtyLeft.Clear()

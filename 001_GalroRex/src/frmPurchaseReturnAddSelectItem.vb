@@ -124,7 +124,7 @@ Public Class frmPurchaseReturnAddSelectItem
             frmPurchaseReturnAdd.txtItemNo.Text = dgrdItems.Item(0, i).Value.ToString()
             frmPurchaseReturnAdd.txtQtyInStock.Text = dgrdItems.Item(9, i).Value.ToString()
             frmPurchaseReturnAdd.txtSalePrice.Text = dgrdItems.Item(7, i).Value.ToString() 'db column no
-            frmPurchaseReturnAdd.txtMedicineName.Text = dgrdItems.Item(2, i).Value.ToString() 'db column no
+            frmPurchaseReturnAdd.txtItemName.Text = dgrdItems.Item(2, i).Value.ToString() 'db column no
             Me.Close()
         Catch ex As Exception
         End Try
@@ -138,7 +138,7 @@ Public Class frmPurchaseReturnAddSelectItem
                 frmPurchaseReturnAdd.txtItemNo.Text = dgrdItems.Item(0, i).Value.ToString()
                 frmPurchaseReturnAdd.txtQtyInStock.Text = dgrdItems.Item(9, i).Value.ToString()
                 frmPurchaseReturnAdd.txtSalePrice.Text = dgrdItems.Item(7, i).Value.ToString() 'db column no
-                frmPurchaseReturnAdd.txtMedicineName.Text = dgrdItems.Item(2, i).Value.ToString() 'db column no
+                frmPurchaseReturnAdd.txtItemName.Text = dgrdItems.Item(2, i).Value.ToString() 'db column no
                 Me.Close()
             Else
                 MsgBox("Please Select Record First!", MsgBoxStyle.Critical)

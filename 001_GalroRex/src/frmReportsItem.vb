@@ -32,10 +32,10 @@ Public Class frmReportsItem
             da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             da2.Fill(ds, "StoreInfo")
 
-            Dim rptStud As New rptItems 'report class we have created
+            Dim report As New rptItems 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             ' The viewer is hidden on Load, so it must be shown here as well as the panel, or the
             ' panel opens empty.
             Me.CrystalReportViewer1.Show()
@@ -73,10 +73,10 @@ Public Class frmReportsItem
             da2.Fill(ds, "StoreInfo")
 
             ' Only the item name filter uses rptItemsSelected. The other filters share rptItems.
-            Dim rptStud As New rptItemsSelected 'report class we have created
+            Dim report As New rptItemsSelected 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
@@ -146,10 +146,10 @@ Public Class frmReportsItem
             da2.Fill(ds, "StoreInfo")
 
 
-            Dim rptStud As New rptItems 'report class we have created
+            Dim report As New rptItems 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
@@ -191,10 +191,10 @@ Public Class frmReportsItem
             da2.Fill(ds, "StoreInfo")
 
 
-            Dim rptStud As New rptItems 'report class we have created
+            Dim report As New rptItems 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
@@ -232,10 +232,10 @@ Public Class frmReportsItem
             da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             da2.Fill(ds, "StoreInfo")
 
-            Dim rptStud As New rptItems 'report class we have created
+            Dim report As New rptItems 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()
@@ -266,10 +266,10 @@ Public Class frmReportsItem
             da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             da2.Fill(ds, "StoreInfo")
 
-            Dim rptStud As New rptItems 'report class we have created
+            Dim report As New rptItems 'report class we have created
 
-            rptStud.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = rptStud
+            report.SetDataSource(ds) 'binding dataset to report
+            Me.CrystalReportViewer1.ReportSource = report
             Me.CrystalReportViewer1.Show()
             Me.Panel1.Visible = True
             conn.Close()

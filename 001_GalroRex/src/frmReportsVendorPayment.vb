@@ -11,19 +11,19 @@ Public Class frmReportsVendorPayment
     Private Sub btnSales_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSales.Click
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
-            Dim traScripts As String
+            Dim strSQL As String
             Using con As New SqlConnection(str)
 
             con.Open()
-            traScripts = "SELECT * FROM VendorPayment ORDER BY PaymentId ASC"
-            Dim adpt As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM VendorPayment ORDER BY PaymentId ASC"
+            Dim adpt As New SqlDataAdapter(strSQL, con)
 
             Dim ds As New DataSet
             adpt.Fill(ds, "VendorPayment")
 
 
-            traScripts = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim StoreInfoAdapter As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+            Dim StoreInfoAdapter As New SqlDataAdapter(strSQL, con)
             ' The store row is chosen by the company name shown on frmQuickLaunch.
             StoreInfoAdapter.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             ' Both tables go into the same DataSet, and the names given to Fill are the table
@@ -48,22 +48,22 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
-            Dim traScripts As String
+            Dim strSQL As String
             Using con As New SqlConnection(str)
 
             con.Open()
             ' Prefix match: "V1" also returns V10 and V12, and an empty box returns every row
             ' whose VendorNo is not null.
-            traScripts = "SELECT * FROM VendorPayment Where VendorNo LIKE @VendorNo + '%' ORDER BY PaymentId ASC"
-            Dim adpt As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM VendorPayment Where VendorNo LIKE @VendorNo + '%' ORDER BY PaymentId ASC"
+            Dim adpt As New SqlDataAdapter(strSQL, con)
             adpt.SelectCommand.Parameters.AddWithValue("@VendorNo", txtVendorNo.Text)
 
             Dim ds As New DataSet
             adpt.Fill(ds, "VendorPayment")
 
 
-            traScripts = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim StoreInfoAdapter As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+            Dim StoreInfoAdapter As New SqlDataAdapter(strSQL, con)
             StoreInfoAdapter.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             StoreInfoAdapter.Fill(ds, "StoreInfo")
 
@@ -133,22 +133,22 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim str As String = My.Settings.BravaZaConnectionString
-            Dim traScripts As String
+            Dim strSQL As String
             Using con As New SqlConnection(str)
 
             con.Open()
             ' Prefix match on Period as stored, so the typed month must match the start of that
             ' text; an empty box returns every row whose Period is not null.
-            traScripts = "SELECT * FROM VendorPayment Where Period LIKE @Period + '%' ORDER BY PaymentId ASC"
-            Dim adpt As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM VendorPayment Where Period LIKE @Period + '%' ORDER BY PaymentId ASC"
+            Dim adpt As New SqlDataAdapter(strSQL, con)
             adpt.SelectCommand.Parameters.AddWithValue("@Period", txtMonth.Text)
 
             Dim ds As New DataSet
             adpt.Fill(ds, "VendorPayment")
 
 
-            traScripts = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim StoreInfoAdapter As New SqlDataAdapter(traScripts, con)
+            strSQL = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+            Dim StoreInfoAdapter As New SqlDataAdapter(strSQL, con)
             StoreInfoAdapter.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
             StoreInfoAdapter.Fill(ds, "StoreInfo")
 

@@ -49,7 +49,7 @@ Public Class frmSalesAdd
                     ' no, 2 name, 7 cost, 8 sale price, 9 quantity, 1 category ("--" for a set),
                     ' 3 standard. Reordering Items columns breaks this.
                     txtItemNo.Text = dt.Rows(0).Item(0)
-                    txtMedicineName.Text = dt.Rows(0).Item(2)
+                    txtItemName.Text = dt.Rows(0).Item(2)
                     txtCostPrice.Text = dt.Rows(0).Item(7)
                     txtSalePrice.Text = dt.Rows(0).Item(8)
                     txtQtyInStock.Text = dt.Rows(0).Item(9)
@@ -200,7 +200,7 @@ Public Class frmSalesAdd
             Dim cmdq As New SqlClient.SqlCommand(str, conn)
             cmdq.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
             cmdq.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-            cmdq.Parameters.AddWithValue("@ItemName", txtMedicineName.Text)
+            cmdq.Parameters.AddWithValue("@ItemName", txtItemName.Text)
             cmdq.Parameters.AddWithValue("@Std", txtStd.Text)
             cmdq.Parameters.AddWithValue("@Qty", txtSaleQty.Text)
             cmdq.Parameters.AddWithValue("@Price", Val(txtSalePrice.Text))
@@ -214,7 +214,7 @@ Public Class frmSalesAdd
             ' 5 Amount.
             dgrdItems.Item(0, R).Value = txtItemNo.Text
             dgrdItems.Item(2, R).Value = txtStd.Text
-            dgrdItems.Item(1, R).Value = txtMedicineName.Text
+            dgrdItems.Item(1, R).Value = txtItemName.Text
             dgrdItems.Item(3, R).Value = txtSaleQty.Text
             dgrdItems.Item(4, R).Value = txtSalePrice.Text
             dgrdItems.Item(5, R).Value = txtItemAmount.Text
@@ -223,7 +223,7 @@ Public Class frmSalesAdd
             ' The total is the gross amount less any discount already in txtDiscount.
             txtTotalAmount.Text = Val(txtAmount.Text) - Val(txtDiscount.Text)
             txtItemNo.Text = ""
-            txtMedicineName.Clear()
+            txtItemName.Clear()
             txtQtyInStock.Clear()
             txtSaleQty.Clear()
             txtAuthor.Clear()
@@ -233,7 +233,7 @@ Public Class frmSalesAdd
         Else
             MsgBox("The Process Was Cancelled", MsgBoxStyle.Information)
             txtItemNo.Text = ""
-            txtMedicineName.Clear()
+            txtItemName.Clear()
             txtQtyInStock.Clear()
             txtSaleQty.Clear()
             txtSalePrice.Clear()

@@ -149,7 +149,7 @@ Public Class frmSalesAddSelectItem
             ' 2 ItemName, 3 Standard, 7 CostPrice, 8 SellingPrice, 9 Quantity. Reordering the grid
             ' columns changes what is copied.
             frmSalesAdd.txtItemNo.Text = dgrdItems.Item(0, index).Value
-            frmSalesAdd.txtMedicineName.Text = dgrdItems.Item(2, index).Value
+            frmSalesAdd.txtItemName.Text = dgrdItems.Item(2, index).Value
             frmSalesAdd.txtCostPrice.Text = dgrdItems.Item(7, index).Value
             frmSalesAdd.txtSalePrice.Text = dgrdItems.Item(8, index).Value
             frmSalesAdd.txtQtyInStock.Text = dgrdItems.Item(9, index).Value
@@ -177,7 +177,7 @@ Public Class frmSalesAddSelectItem
                 ' These use the same column positions as the double-click handler, so keep both in
                 ' step.
                 frmSalesAdd.txtItemNo.Text = dgrdItems.Item(0, ind).Value
-                frmSalesAdd.txtMedicineName.Text = dgrdItems.Item(2, ind).Value
+                frmSalesAdd.txtItemName.Text = dgrdItems.Item(2, ind).Value
                 frmSalesAdd.txtCostPrice.Text = dgrdItems.Item(7, ind).Value
                 frmSalesAdd.txtSalePrice.Text = dgrdItems.Item(8, ind).Value
                 frmSalesAdd.txtQtyInStock.Text = dgrdItems.Item(9, ind).Value

@@ -139,7 +139,7 @@ Public Class AccountsAndUsersTests
         Wait(adding)
         Dim row = Query("Select AccountNo, AccountName, PaymentMode, PaidTo, ChequeNo, Income, Expenses, Description from AccountRegister where VoucherNo='100001'").Rows(0)
         Assert.Equal({"20001", "Rent", "Cash", "Landlord", "N/A", "0", "750", "May rent"}, Texts(row))
-        Assert.Contains("100001", Ui(Function() Column(Forms.frmAccounts.dgrdAdmissionForm, 0)))
+        Assert.Contains("100001", Ui(Function() Column(Forms.frmAccounts.dgrdAccountRegister, 0)))
     End Sub
 
     <Fact>
@@ -198,7 +198,7 @@ Public Class AccountsAndUsersTests
         AddIncome("100001", "May", "10001", "Sales", "300")
         LogIn()
         Run(Sub() Forms.frmMain.mnuAccounts.PerformClick())
-        Dim viewing = Start(Sub() ClickRow(Forms.frmAccounts.dgrdAdmissionForm, 0, twice:=True))
+        Dim viewing = Start(Sub() ClickRow(Forms.frmAccounts.dgrdAccountRegister, 0, twice:=True))
         Dim voucher = WaitFor(Of frmAccountsDetails)()
         Assert.Equal({"100001", "2024/05/01", "May", "10001", "Sales", "--", "--", "Takings"},
                      Ui(Function() {voucher.txtReceiptNo, voucher.txtDate, voucher.txtMonth, voucher.txtAccountNo, voucher.txtAccountName, voucher.cmbPaymentMode, voucher.txtPaidTo, voucher.txtDescription}.Select(Function(c) c.Text).ToArray()))
@@ -217,7 +217,7 @@ Public Class AccountsAndUsersTests
         AddIncome("100003", "May", "20001", "Rent", "500")
         LogIn()
         Run(Sub() Forms.frmMain.mnuAccounts.PerformClick())
-        Dim grid = Ui(Function() Forms.frmAccounts.dgrdAdmissionForm)
+        Dim grid = Ui(Function() Forms.frmAccounts.dgrdAccountRegister)
         Run(Sub() Forms.frmAccounts.txtMonth.Text = "Ma")
         Assert.Equal({"100001", "100003"}, Ui(Function() Column(grid, 0)))
         Run(Sub() Forms.frmAccounts.txtAccountNo.Text = "100")
@@ -232,7 +232,7 @@ Public Class AccountsAndUsersTests
         AddIncome("100002", "May", "10001", "Sales", "400")
         LogIn()
         Run(Sub() Forms.frmMain.mnuAccounts.PerformClick())
-        Dim grid = Ui(Function() Forms.frmAccounts.dgrdAdmissionForm)
+        Dim grid = Ui(Function() Forms.frmAccounts.dgrdAccountRegister)
         Run(Sub() ClickRow(grid, RowOf(grid, 0, "100002")))
         Dim deleting = Start(Sub() Forms.frmAccounts.btnDelete.PerformClick())
         Assert.Contains("Delete", Answer("Yes"))
@@ -255,7 +255,7 @@ Public Class AccountsAndUsersTests
         Assert.Equal({"Book Store"}, Ui(Function() Viewed(viewer, "StoreInfo", 0)))
         Run(Sub()
                 Forms.frmAccounts.ToolStripButton3.PerformClick()
-                ClickRow(Forms.frmAccounts.dgrdAdmissionForm, RowOf(Forms.frmAccounts.dgrdAdmissionForm, 0, "100002"))
+                ClickRow(Forms.frmAccounts.dgrdAccountRegister, RowOf(Forms.frmAccounts.dgrdAccountRegister, 0, "100002"))
                 Forms.frmAccounts.PrintSelectedToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal({"100002"}, Ui(Function() Viewed(viewer, "AccountRegister", 0)))

@@ -71,7 +71,7 @@ Public Class BuyingTests
                 PressEnter(add.txtItemNo)
                 add.txtSaleQty.Text = "5"
             End Sub)
-        Assert.Equal({"Biology", "10", "20.00"}, Ui(Function() {add.txtMedicineName.Text, add.txtQtyInStock.Text, add.txtSalePrice.Text}))
+        Assert.Equal({"Biology", "10", "20.00"}, Ui(Function() {add.txtItemName.Text, add.txtQtyInStock.Text, add.txtSalePrice.Text}))
         AddLine(Sub() add.btnAdd.PerformClick())
         Run(Sub()
                 add.txtMisc.Text = "10"
@@ -203,7 +203,7 @@ Public Class BuyingTests
                 PressEnter(add.txtItemNo)
                 add.txtSaleQty.Text = "2"
             End Sub)
-        Assert.Equal({"Biology", "Jones", "Orbit"}, Ui(Function() {add.txtMedicineName.Text, add.txtQtyInStock.Text, add.txtPublisher.Text}))
+        Assert.Equal({"Biology", "Jones", "Orbit"}, Ui(Function() {add.txtItemName.Text, add.txtQtyInStock.Text, add.txtPublisher.Text}))
         AddLine(Sub() add.btnAdd.PerformClick())
         Save(Sub() add.btnSave.PerformClick())
         Wait(adding)

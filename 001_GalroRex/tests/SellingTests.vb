@@ -111,7 +111,7 @@ Public Class SellingTests
         Dim add = OpenSalesAdd(adding)
         Run(Sub() TypeAndEnter(add.txtCustomerNo, "10002"))
         Run(Sub() TypeAndEnter(add.txtItemNo, "300"))
-        Assert.Equal({"Asha Rao", "Std 5 Set", "--"}, Ui(Function() {add.txtCustomerName.Text, add.txtMedicineName.Text, add.txtAuthor.Text}))
+        Assert.Equal({"Asha Rao", "Std 5 Set", "--"}, Ui(Function() {add.txtCustomerName.Text, add.txtItemName.Text, add.txtAuthor.Text}))
         Run(Sub()
                 add.txtSaleQty.Text = "2"
                 add.txtDiscount.Text = "10"
@@ -257,7 +257,7 @@ Public Class SellingTests
                 add.txtQtyDamage.Text = "2"
                 add.txtItemDescription.Text = "Torn"
             End Sub)
-        Assert.Equal({"Algebra", "40"}, Ui(Function() {add.txtMedicineName.Text, add.txtQtyInStock.Text}))
+        Assert.Equal({"Algebra", "40"}, Ui(Function() {add.txtItemName.Text, add.txtQtyInStock.Text}))
         Confirm(Sub() add.btnAdd.PerformClick())
         PickFrom(Of frmDamageStockSelectItem)(Sub() add.btnSelect.PerformClick(), Function(f) f.dgrdItems, 1)
         Run(Sub()
