@@ -101,9 +101,7 @@ Public Class frmItemSetAdd
                 ' grid shows only rows the database accepted.
                 cmd.ExecuteNonQuery()
                 conn.Close()
-                Dim idx As Integer
-                idx = dgrdItem.Rows.Add
-                result = idx.ToString()
+                result = dgrdItem.Rows.Add
                 dgrdItem.Item(0, result).Value = txtItemNo.Text
                 dgrdItem.Item(1, result).Value = txtItemName.Text
                 dgrdItem.Item(2, result).Value = txtItemQty.Text

@@ -143,8 +143,7 @@ Public Class frmPurchaseAdd
                 cmd3.ExecuteNonQuery()
 
                 ' Rows.Add returns the index of the new row.
-                Dim row As Integer = dgrdItems.Rows.Add
-                Dim rw As Integer = CInt(row.ToString)
+                Dim rw As Integer = dgrdItems.Rows.Add
 
                 ' Cell order follows the grid columns: item no, name, qty, price (column
                 ' "Reason"), amount.

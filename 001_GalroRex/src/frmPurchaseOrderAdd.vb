@@ -150,8 +150,7 @@ Public Class frmPurchaseOrderAdd
                 cmd.ExecuteNonQuery()
                 ' Rows.Add returns the index of the new row. Cells 0 to 5 follow the grid column
                 ' order ItemNo, ItemName, Size, Author, Publisher, Qty.
-                Dim X As Integer = dgrdItems.Rows.Add
-                Dim Row As Integer = X.ToString
+                Dim Row As Integer = dgrdItems.Rows.Add
                 dgrdItems.Item(0, Row).Value = txtItemNo.Text
                 dgrdItems.Item(1, Row).Value = txtItemName.Text
                 dgrdItems.Item(2, Row).Value = txtSize.Text

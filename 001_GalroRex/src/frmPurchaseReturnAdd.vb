@@ -63,7 +63,6 @@ Public Class frmPurchaseReturnAdd
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         'Add Items here
         Dim cmd1, cmd As SqlCommand
-        Dim x As Integer
         Try
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
@@ -111,8 +110,7 @@ Public Class frmPurchaseReturnAdd
                 cmd.ExecuteNonQuery()
 
                 'Fill the data to the Datagrid.
-                x = dgrdItems.Rows.Add
-                Dim y As Integer = x.ToString
+                Dim y As Integer = dgrdItems.Rows.Add
                 dgrdItems.Item(0, y).Value = txtItemNo.Text
                 dgrdItems.Item(1, y).Value = txtItemName.Text
                 dgrdItems.Item(2, y).Value = txtSaleQty.Text

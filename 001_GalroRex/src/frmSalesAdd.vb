@@ -208,8 +208,7 @@ Public Class frmSalesAdd
             cmdq.ExecuteNonQuery()
             conn.Close()
 
-            Dim iR As Integer = dgrdItems.Rows.Add
-            Dim R As Integer = iR.ToString
+            Dim R As Integer = dgrdItems.Rows.Add
             ' Column indexes follow the designer order: 0 item no, 1 name, 2 Std, 3 Qty, 4 Price,
             ' 5 Amount.
             dgrdItems.Item(0, R).Value = txtItemNo.Text
