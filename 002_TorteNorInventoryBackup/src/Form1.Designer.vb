@@ -23,41 +23,41 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.btnSales = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.btnBackup = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.btnRestore = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'btnSales
+        'btnBackup
         '
-        Me.btnSales.AnimationOpacityChange = 0.1R
-        Me.btnSales.BackColor = System.Drawing.Color.Transparent
-        Me.btnSales.ButtonText = "Backup"
-        Me.btnSales.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnSales.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnSales.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnSales.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnSales.ControlOpacity = 255
-        Me.btnSales.CornerRadius = 8
-        Me.btnSales.DrawHoverOverIcon = False
-        Me.btnSales.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSales.ForeColor = System.Drawing.Color.White
-        Me.btnSales.GlowColor = System.Drawing.Color.MidnightBlue
-        Me.btnSales.Icon = Nothing
-        Me.btnSales.IsAnimated = True
-        Me.btnSales.Location = New System.Drawing.Point(70, 85)
-        Me.btnSales.MaximumGlowOpacity = 0.8R
-        Me.btnSales.Name = "btnSales"
-        Me.btnSales.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.btnSales.NormalColors_2 = System.Drawing.Color.Navy
-        Me.btnSales.NormalColors_3 = System.Drawing.Color.Navy
-        Me.btnSales.NormalColors_4 = System.Drawing.Color.Navy
-        Me.btnSales.Size = New System.Drawing.Size(214, 64)
-        Me.btnSales.StartMenuIndex = 0
-        Me.btnSales.TabIndex = 7
-        Me.btnSales.TextCentered = True
-        Me.btnSales.TextDistanceFromBorder = 5
-        Me.btnSales.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.IconLeft_TextRight
+        Me.btnBackup.AnimationOpacityChange = 0.1R
+        Me.btnBackup.BackColor = System.Drawing.Color.Transparent
+        Me.btnBackup.ButtonText = "Backup"
+        Me.btnBackup.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnBackup.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnBackup.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnBackup.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnBackup.ControlOpacity = 255
+        Me.btnBackup.CornerRadius = 8
+        Me.btnBackup.DrawHoverOverIcon = False
+        Me.btnBackup.Font = New System.Drawing.Font("Segoe UI", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBackup.ForeColor = System.Drawing.Color.White
+        Me.btnBackup.GlowColor = System.Drawing.Color.MidnightBlue
+        Me.btnBackup.Icon = Nothing
+        Me.btnBackup.IsAnimated = True
+        Me.btnBackup.Location = New System.Drawing.Point(70, 85)
+        Me.btnBackup.MaximumGlowOpacity = 0.8R
+        Me.btnBackup.Name = "btnBackup"
+        Me.btnBackup.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnBackup.NormalColors_2 = System.Drawing.Color.Navy
+        Me.btnBackup.NormalColors_3 = System.Drawing.Color.Navy
+        Me.btnBackup.NormalColors_4 = System.Drawing.Color.Navy
+        Me.btnBackup.Size = New System.Drawing.Size(214, 64)
+        Me.btnBackup.StartMenuIndex = 0
+        Me.btnBackup.TabIndex = 7
+        Me.btnBackup.TextCentered = True
+        Me.btnBackup.TextDistanceFromBorder = 5
+        Me.btnBackup.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.IconLeft_TextRight
         '
         'btnRestore
         '
@@ -107,7 +107,7 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(357, 319)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.btnRestore)
-        Me.Controls.Add(Me.btnSales)
+        Me.Controls.Add(Me.btnBackup)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -118,7 +118,7 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents btnSales As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents btnBackup As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents btnRestore As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents Label1 As System.Windows.Forms.Label
 

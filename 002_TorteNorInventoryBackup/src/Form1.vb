@@ -1,5 +1,5 @@
 Public Class Form1
-    Private Sub btnSales_Click(sender As Object, e As EventArgs) Handles btnSales.Click
+    Private Sub btnBackup_Click(sender As Object, e As EventArgs) Handles btnBackup.Click
         Try
             ' Does nothing when the folder already exists, so each backup overwrites the previous
             ' one.
