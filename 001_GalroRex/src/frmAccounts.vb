@@ -253,32 +253,32 @@ Public Class frmAccounts
 
             Dim connect As String = My.Settings.BravaZaConnectionString
             Using cn As New System.Data.SqlClient.SqlConnection(connect)
-            cn.Open()
+                cn.Open()
 
-            Dim str1 As String
-            ' Vouchers are printed in ascending number order.
-            str1 = "SELECT * FROM AccountRegister ORDER BY VoucherNo ASC"
-            Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
-            Dim ds3 As New System.Data.DataSet
-            ' The table names passed to Fill are the names the report looks up when SetDataSource
-            ' binds the dataset, so they must match the report's tables.
-            cmd1.Fill(ds3, "AccountRegister")
+                Dim str1 As String
+                ' Vouchers are printed in ascending number order.
+                str1 = "SELECT * FROM AccountRegister ORDER BY VoucherNo ASC"
+                Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
+                Dim ds3 As New System.Data.DataSet
+                ' The table names passed to Fill are the names the report looks up when SetDataSource
+                ' binds the dataset, so they must match the report's tables.
+                cmd1.Fill(ds3, "AccountRegister")
 
-            str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
-            ' The store details row is chosen by the company name shown on frmQuickLaunch. If
-            ' nothing matches, the report gets an empty StoreInfo table.
-            cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            cmd2.Fill(ds3, "StoreInfo")
+                str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
+                ' The store details row is chosen by the company name shown on frmQuickLaunch. If
+                ' nothing matches, the report gets an empty StoreInfo table.
+                cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                cmd2.Fill(ds3, "StoreInfo")
 
-            Dim r As New rptAccounts()
-            r.SetDataSource(ds3)
-            CrystalReportViewer1.ReportSource = r
-            CrystalReportViewer1.Show()
-            ' This brings the report panel in front of the grid. ToolStripButton3 hides it again.
-            Panel1.Visible = True
+                Dim r As New rptAccounts()
+                r.SetDataSource(ds3)
+                CrystalReportViewer1.ReportSource = r
+                CrystalReportViewer1.Show()
+                ' This brings the report panel in front of the grid. ToolStripButton3 hides it again.
+                Panel1.Visible = True
 
-            cn.Close()
+                cn.Close()
             End Using
 
         Catch ex As Exception
@@ -295,29 +295,29 @@ Public Class frmAccounts
 
                 Dim connect As String = My.Settings.BravaZaConnectionString
                 Using cn As New System.Data.SqlClient.SqlConnection(connect)
-                cn.Open()
-                Dim Ind As Integer
-                ' Only the current row's voucher is printed, matched on the voucher number in
-                ' column 0.
-                Ind = dgrdAccountRegister.CurrentRow.Index
-                Dim str1 As String
-                str1 = "SELECT * FROM AccountRegister Where VoucherNo=@VoucherNo"
-                Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
-                cmd1.SelectCommand.Parameters.AddWithValue("@VoucherNo", dgrdAccountRegister.Item(0, Ind).Value)
-                Dim ds3 As New System.Data.DataSet
-                cmd1.Fill(ds3, "AccountRegister")
+                    cn.Open()
+                    Dim Ind As Integer
+                    ' Only the current row's voucher is printed, matched on the voucher number in
+                    ' column 0.
+                    Ind = dgrdAccountRegister.CurrentRow.Index
+                    Dim str1 As String
+                    str1 = "SELECT * FROM AccountRegister Where VoucherNo=@VoucherNo"
+                    Dim cmd1 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
+                    cmd1.SelectCommand.Parameters.AddWithValue("@VoucherNo", dgrdAccountRegister.Item(0, Ind).Value)
+                    Dim ds3 As New System.Data.DataSet
+                    cmd1.Fill(ds3, "AccountRegister")
 
-                str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
-                cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                cmd2.Fill(ds3, "StoreInfo")
+                    str1 = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    Dim cmd2 As New System.Data.SqlClient.SqlDataAdapter(str1, cn)
+                    cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    cmd2.Fill(ds3, "StoreInfo")
 
-                Dim r As New rptAccounts1()
-                r.SetDataSource(ds3)
-                CrystalReportViewer1.ReportSource = r
-                CrystalReportViewer1.Show()
-                Panel1.Visible = True
-                cn.Close()
+                    Dim r As New rptAccounts1()
+                    r.SetDataSource(ds3)
+                    CrystalReportViewer1.ReportSource = r
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
+                    cn.Close()
                 End Using
             Else
                 MsgBox("Please Select Record First", MsgBoxStyle.Critical)

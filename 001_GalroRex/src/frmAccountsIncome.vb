@@ -105,17 +105,17 @@ Public Class frmAccountsIncome
                     ' AccountRegister: eleven columns, with the amount ninth and '0' tenth.
                     str = "Insert Into AccountRegister Values (@ReceiptNo,@Date,@Month,@AccountNo,@AccountName,'--','--','--',@Amount,'0',@Description)"
                     Using comm As New SqlCommand(Me.str, conn)
-                    comm.Parameters.AddWithValue("@ReceiptNo", txtReceiptNo.Text)
-                    comm.Parameters.AddWithValue("@Date", txtDate.Text)
-                    comm.Parameters.AddWithValue("@Month", txtMonth.Text)
-                    comm.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
-                    comm.Parameters.AddWithValue("@AccountName", txtAccountName.Text)
-                    ' Amount and date are sent as text, so SQL Server does any conversion; text it
-                    ' cannot convert makes ExecuteNonQuery throw, and the catch shows that
-                    ' message.
-                    comm.Parameters.AddWithValue("@Amount", txtAmount.Text)
-                    comm.Parameters.AddWithValue("@Description", txtDescription.Text)
-                    comm.ExecuteNonQuery()
+                        comm.Parameters.AddWithValue("@ReceiptNo", txtReceiptNo.Text)
+                        comm.Parameters.AddWithValue("@Date", txtDate.Text)
+                        comm.Parameters.AddWithValue("@Month", txtMonth.Text)
+                        comm.Parameters.AddWithValue("@AccountNo", txtAccountNo.Text)
+                        comm.Parameters.AddWithValue("@AccountName", txtAccountName.Text)
+                        ' Amount and date are sent as text, so SQL Server does any conversion; text it
+                        ' cannot convert makes ExecuteNonQuery throw, and the catch shows that
+                        ' message.
+                        comm.Parameters.AddWithValue("@Amount", txtAmount.Text)
+                        comm.Parameters.AddWithValue("@Description", txtDescription.Text)
+                        comm.ExecuteNonQuery()
                     End Using
                     MsgBox("Record Saved Successfully !", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     ' The form closes only after a successful insert; on an error it stays open

@@ -330,28 +330,28 @@ Public Class frmItems
                 Myconnection.Open()
                 Try
 
-                Dim currentRow As Integer
-                currentRow = dgrdItems.CurrentRow.Index
+                    Dim currentRow As Integer
+                    currentRow = dgrdItems.CurrentRow.Index
 
-                sqlSelect = "SELECT * FROM Items Where ItemNo=@ItemNo"
-                daItems = New SqlDataAdapter(sqlSelect, Myconnection)
-                daItems.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(0, currentRow).Value)
-                datasetItems = New DataSet
-                daItems.Fill(datasetItems, "Items")
+                    sqlSelect = "SELECT * FROM Items Where ItemNo=@ItemNo"
+                    daItems = New SqlDataAdapter(sqlSelect, Myconnection)
+                    daItems.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(0, currentRow).Value)
+                    datasetItems = New DataSet
+                    daItems.Fill(datasetItems, "Items")
 
-                sqlSelect = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                daStoreInfo = New SqlDataAdapter(sqlSelect, Myconnection)
-                daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                daStoreInfo.Fill(datasetItems, "StoreInfo")
+                    sqlSelect = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    daStoreInfo = New SqlDataAdapter(sqlSelect, Myconnection)
+                    daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    daStoreInfo.Fill(datasetItems, "StoreInfo")
 
-                ' rptItemsSelected reads the same two table names as the Print All report.
-                Dim RptSelected As New rptItemsSelected
-                RptSelected.SetDataSource(datasetItems)
-                CrystalReportViewer1.ReportSource = RptSelected
-                CrystalReportViewer1.Show()
-                Panel1.Visible = True
+                    ' rptItemsSelected reads the same two table names as the Print All report.
+                    Dim RptSelected As New rptItemsSelected
+                    RptSelected.SetDataSource(datasetItems)
+                    CrystalReportViewer1.ReportSource = RptSelected
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
                 Finally
-                Myconnection.Close()
+                    Myconnection.Close()
                 End Try
             Else
                 MsgBox("No Record Selected", MsgBoxStyle.Critical)

@@ -112,27 +112,27 @@ Public Class frmReportsDamageStock
             cn.Open()
             Try
 
-            ' BETWEEN includes both end dates; if the From date is later than the To date, no rows
-            ' come back.
-            strSQL = "SELECT * FROM DamageStock Where AdjustmentDate BETWEEN @FromDate AND @ToDate"
-            da4 = New SqlClient.SqlDataAdapter(strSQL, cn)
-            ' Both bounds go in as the pickers' yyyy/MM/dd text, as in the single-date report.
-            da4.SelectCommand.Parameters.AddWithValue("@FromDate", dtpFrom.Text)
-            da4.SelectCommand.Parameters.AddWithValue("@ToDate", dtpTo.Text)
-            ds = New DataSet()
-            da4.Fill(ds, "DamageStock")
+                ' BETWEEN includes both end dates; if the From date is later than the To date, no rows
+                ' come back.
+                strSQL = "SELECT * FROM DamageStock Where AdjustmentDate BETWEEN @FromDate AND @ToDate"
+                da4 = New SqlClient.SqlDataAdapter(strSQL, cn)
+                ' Both bounds go in as the pickers' yyyy/MM/dd text, as in the single-date report.
+                da4.SelectCommand.Parameters.AddWithValue("@FromDate", dtpFrom.Text)
+                da4.SelectCommand.Parameters.AddWithValue("@ToDate", dtpTo.Text)
+                ds = New DataSet()
+                da4.Fill(ds, "DamageStock")
 
-            ' ********************* Company Information ********************************
-            strSQL = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            da3 = New SqlClient.SqlDataAdapter(strSQL, cn)
-            da3.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da3.Fill(ds, "StoreInfo")
+                ' ********************* Company Information ********************************
+                strSQL = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                da3 = New SqlClient.SqlDataAdapter(strSQL, cn)
+                da3.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da3.Fill(ds, "StoreInfo")
 
-            rpt = New rptDamageStockAll
-            rpt.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = rpt
-            CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
+                rpt = New rptDamageStockAll
+                rpt.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = rpt
+                CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
             Finally
                 cn.Close()
             End Try

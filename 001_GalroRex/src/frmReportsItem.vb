@@ -14,35 +14,35 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
-            ' Every item, ordered by ItemNo, with no filter.
-            str = "SELECT * FROM Items ORDER BY ItemNo ASC"
-            Dim da As New SqlDataAdapter(str, conn)
-            Dim ds As New DataSet
-            ' The name passed to Fill becomes the DataTable name inside ds. The report gets the
-            ' whole set, so "Items" and "StoreInfo" are what tell the two results apart.
-            da.Fill(ds, "Items")
+                ' Every item, ordered by ItemNo, with no filter.
+                str = "SELECT * FROM Items ORDER BY ItemNo ASC"
+                Dim da As New SqlDataAdapter(str, conn)
+                Dim ds As New DataSet
+                ' The name passed to Fill becomes the DataTable name inside ds. The report gets the
+                ' whole set, so "Items" and "StoreInfo" are what tell the two results apart.
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            ' The heading row is found by the company name shown on frmQuickLaunch, so that label
-            ' must hold the exact StoreName. With no match the StoreInfo table is empty and the
-            ' report heading has no store details.
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                ' The heading row is found by the company name shown on frmQuickLaunch, so that label
+                ' must hold the exact StoreName. With no match the StoreInfo table is empty and the
+                ' report heading has no store details.
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
-            Dim report As New rptItems 'report class we have created
+                Dim report As New rptItems 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            ' The viewer is hidden on Load, so it must be shown here as well as the panel, or the
-            ' panel opens empty.
-            Me.CrystalReportViewer1.Show()
-            ' Panel1 is docked to fill the form and was added first, so it sits in front of the
-            ' filter boxes and covers them. ToolStripButton3 hides it again.
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                ' The viewer is hidden on Load, so it must be shown here as well as the panel, or the
+                ' panel opens empty.
+                Me.CrystalReportViewer1.Show()
+                ' Panel1 is docked to fill the form and was added first, so it sits in front of the
+                ' filter boxes and covers them. ToolStripButton3 hides it again.
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -55,31 +55,31 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
 
-            ' The text is a prefix match: "Ma" matches "Maths" and "Manual". An empty box becomes
-            ' '%' and lists every row whose ItemName is not NULL. A typed % or _ still acts as a
-            ' LIKE wildcard.
-            str = "SELECT * FROM Items Where ItemName LIKE @Filter + '%'"
-            Dim da As New SqlDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@Filter", txtItemName.Text)
-            Dim ds As New DataSet
-            da.Fill(ds, "Items")
+                ' The text is a prefix match: "Ma" matches "Maths" and "Manual". An empty box becomes
+                ' '%' and lists every row whose ItemName is not NULL. A typed % or _ still acts as a
+                ' LIKE wildcard.
+                str = "SELECT * FROM Items Where ItemName LIKE @Filter + '%'"
+                Dim da As New SqlDataAdapter(str, conn)
+                da.SelectCommand.Parameters.AddWithValue("@Filter", txtItemName.Text)
+                Dim ds As New DataSet
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
-            ' Only the item name filter uses rptItemsSelected. The other filters share rptItems.
-            Dim report As New rptItemsSelected 'report class we have created
+                ' Only the item name filter uses rptItemsSelected. The other filters share rptItems.
+                Dim report As New rptItemsSelected 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            Me.CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                Me.CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -94,22 +94,22 @@ Public Class frmReportsItem
                 Dim str As String
                 str = My.Settings.BravaZaConnectionString
                 Using conn As New SqlConnection(str)
-                conn.Open()
+                    conn.Open()
 
-                str = "SELECT * FROM Items where ItemName LIKE @Filter + '%'"
-                Dim da As New SqlDataAdapter(str, conn)
-                da.SelectCommand.Parameters.AddWithValue("@Filter", txtItemName.Text)
-                Dim ds As New DataSet
-                da.Fill(ds, "Items")
-
-
-                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                Dim da2 As New SqlDataAdapter(str, conn)
-                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                da2.Fill(ds, "StoreInfo")
+                    str = "SELECT * FROM Items where ItemName LIKE @Filter + '%'"
+                    Dim da As New SqlDataAdapter(str, conn)
+                    da.SelectCommand.Parameters.AddWithValue("@Filter", txtItemName.Text)
+                    Dim ds As New DataSet
+                    da.Fill(ds, "Items")
 
 
-                conn.Close()
+                    str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    Dim da2 As New SqlDataAdapter(str, conn)
+                    da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    da2.Fill(ds, "StoreInfo")
+
+
+                    conn.Close()
                 End Using
 
             Catch ex As Exception
@@ -129,30 +129,30 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
 
-            ' txtManufacturer holds the Author filter and uses the same prefix rule as the item
-            ' name search.
-            str = "SELECT * FROM Items Where Author LIKE @Filter + '%'"
-            Dim da As New SqlDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@Filter", txtManufacturer.Text)
-            Dim ds As New DataSet
-            da.Fill(ds, "Items")
+                ' txtManufacturer holds the Author filter and uses the same prefix rule as the item
+                ' name search.
+                str = "SELECT * FROM Items Where Author LIKE @Filter + '%'"
+                Dim da As New SqlDataAdapter(str, conn)
+                da.SelectCommand.Parameters.AddWithValue("@Filter", txtManufacturer.Text)
+                Dim ds As New DataSet
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
 
-            Dim report As New rptItems 'report class we have created
+                Dim report As New rptItems 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            Me.CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                Me.CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -177,27 +177,27 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
-            str = "SELECT * FROM Items Where Publisher LIKE @Filter + '%'"
-            Dim da As New SqlDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@Filter", txtPublisher.Text)
-            Dim ds As New DataSet
-            da.Fill(ds, "Items")
+                str = "SELECT * FROM Items Where Publisher LIKE @Filter + '%'"
+                Dim da As New SqlDataAdapter(str, conn)
+                da.SelectCommand.Parameters.AddWithValue("@Filter", txtPublisher.Text)
+                Dim ds As New DataSet
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
 
-            Dim report As New rptItems 'report class we have created
+                Dim report As New rptItems 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            Me.CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                Me.CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -218,27 +218,27 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
-            ' Standard is matched by prefix too, so "1" also matches "10" and "12".
-            str = "SELECT * FROM Items Where Standard LIKE @Filter + '%'"
-            Dim da As New SqlDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@Filter", txtStd.Text)
-            Dim ds As New DataSet
-            da.Fill(ds, "Items")
+                ' Standard is matched by prefix too, so "1" also matches "10" and "12".
+                str = "SELECT * FROM Items Where Standard LIKE @Filter + '%'"
+                Dim da As New SqlDataAdapter(str, conn)
+                da.SelectCommand.Parameters.AddWithValue("@Filter", txtStd.Text)
+                Dim ds As New DataSet
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
-            Dim report As New rptItems 'report class we have created
+                Dim report As New rptItems 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            Me.CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                Me.CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -252,27 +252,27 @@ Public Class frmReportsItem
             Dim str As String
             str = My.Settings.BravaZaConnectionString
             Using conn As New SqlConnection(str)
-            conn.Open()
+                conn.Open()
 
-            ' The category filter is a prefix match like the others.
-            str = "SELECT * FROM Items Where ItemCategory LIKE @Filter + '%'"
-            Dim da As New SqlDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@Filter", txtCategory.Text)
-            Dim ds As New DataSet
-            da.Fill(ds, "Items")
+                ' The category filter is a prefix match like the others.
+                str = "SELECT * FROM Items Where ItemCategory LIKE @Filter + '%'"
+                Dim da As New SqlDataAdapter(str, conn)
+                da.SelectCommand.Parameters.AddWithValue("@Filter", txtCategory.Text)
+                Dim ds As New DataSet
+                da.Fill(ds, "Items")
 
-            str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-            Dim da2 As New SqlDataAdapter(str, conn)
-            da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-            da2.Fill(ds, "StoreInfo")
+                str = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                Dim da2 As New SqlDataAdapter(str, conn)
+                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                da2.Fill(ds, "StoreInfo")
 
-            Dim report As New rptItems 'report class we have created
+                Dim report As New rptItems 'report class we have created
 
-            report.SetDataSource(ds) 'binding dataset to report
-            Me.CrystalReportViewer1.ReportSource = report
-            Me.CrystalReportViewer1.Show()
-            Me.Panel1.Visible = True
-            conn.Close()
+                report.SetDataSource(ds) 'binding dataset to report
+                Me.CrystalReportViewer1.ReportSource = report
+                Me.CrystalReportViewer1.Show()
+                Me.Panel1.Visible = True
+                conn.Close()
             End Using
 
         Catch ex As Exception

@@ -27,41 +27,41 @@ Public Class frmReportsSales
 
                 Using cnn2 As New SqlConnection(strconnstring)
 
-                cnn2.Open()
+                    cnn2.Open()
 
-                Dim strsql As String
-                ' This is a prefix match: rows whose ItemName starts with the typed text. Empty
-                ' text gives the pattern '%', which matches every row with a non-null ItemName.
-                strsql = "SELECT * FROM SalesItem Where ItemName LIKE @ItemName + '%'"
+                    Dim strsql As String
+                    ' This is a prefix match: rows whose ItemName starts with the typed text. Empty
+                    ' text gives the pattern '%', which matches every row with a non-null ItemName.
+                    strsql = "SELECT * FROM SalesItem Where ItemName LIKE @ItemName + '%'"
 
-                Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-                dataadapter.SelectCommand.Parameters.AddWithValue("@ItemName", txtItemName.Text)
+                    Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter.SelectCommand.Parameters.AddWithValue("@ItemName", txtItemName.Text)
 
-                Dim ds As New DataSet
-                ' The names given to Fill become the DataTable names. SetDataSource pairs DataSet
-                ' tables with report tables by name, so these must stay in step with the report.
-                dataadapter.Fill(ds, "SalesItem")
+                    Dim ds As New DataSet
+                    ' The names given to Fill become the DataTable names. SetDataSource pairs DataSet
+                    ' tables with report tables by name, so these must stay in step with the report.
+                    dataadapter.Fill(ds, "SalesItem")
 
-                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-                Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-                ' The store header comes from the label on frmQuickLaunch. If no StoreInfo row has
-                ' that exact name, the StoreInfo table is empty, but the sales rows still load.
-                dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                    ' The store header comes from the label on frmQuickLaunch. If no StoreInfo row has
+                    ' that exact name, the StoreInfo table is empty, but the sales rows still load.
+                    dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-                dataCompany.Fill(ds, "StoreInfo")
+                    dataCompany.Fill(ds, "StoreInfo")
 
-                Dim report As New rptSalesItem
+                    Dim report As New rptSalesItem
 
-                ' The data is bound before the report is handed to the viewer, so the viewer
-                ' renders with this query's rows.
-                report.SetDataSource(ds)
-                CrystalReportViewer1.ReportSource = report
-                CrystalReportViewer1.Show()
-                ' Showing the panel covers the filters. ToolStripButton3 hides it again.
-                Panel1.Visible = True
+                    ' The data is bound before the report is handed to the viewer, so the viewer
+                    ' renders with this query's rows.
+                    report.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = report
+                    CrystalReportViewer1.Show()
+                    ' Showing the panel covers the filters. ToolStripButton3 hides it again.
+                    Panel1.Visible = True
 
-                cnn2.Close()
+                    cnn2.Close()
                 End Using
 
             Catch ex As Exception
@@ -89,31 +89,31 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
+                cnn2.Open()
 
-            Dim strsql As String
-            strsql = "SELECT * FROM Sales ORDER BY SalesNo ASC"
+                Dim strsql As String
+                strsql = "SELECT * FROM Sales ORDER BY SalesNo ASC"
 
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
 
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "Sales")
+                Dim ds As New DataSet
+                dataadapter.Fill(ds, "Sales")
 
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-            dataCompany.Fill(ds, "StoreInfo")
+                dataCompany.Fill(ds, "StoreInfo")
 
-            Dim report As New rptSalesInvoiceAll
+                Dim report As New rptSalesInvoiceAll
 
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
+                report.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = report
+                CrystalReportViewer1.Show()
+                Panel1.Visible = True
 
-            cnn2.Close()
+                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -133,35 +133,35 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
+                cnn2.Open()
 
-            Dim strsql As String
-            strsql = "SELECT * FROM Sales Where SalesDate=@SalesDate"
+                Dim strsql As String
+                strsql = "SELECT * FROM Sales Where SalesDate=@SalesDate"
 
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-            ' The picker's Text is sent, not its Value. It is formatted by CustomFormat yyyy/MM/dd
-            ' and compared with SalesDate by SQL Server's own conversion, so changing the picker's
-            ' format changes what is sent.
-            dataadapter.SelectCommand.Parameters.AddWithValue("@SalesDate", dtpdate.Text)
+                Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                ' The picker's Text is sent, not its Value. It is formatted by CustomFormat yyyy/MM/dd
+                ' and compared with SalesDate by SQL Server's own conversion, so changing the picker's
+                ' format changes what is sent.
+                dataadapter.SelectCommand.Parameters.AddWithValue("@SalesDate", dtpdate.Text)
 
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "Sales")
+                Dim ds As New DataSet
+                dataadapter.Fill(ds, "Sales")
 
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-            dataCompany.Fill(ds, "StoreInfo")
+                dataCompany.Fill(ds, "StoreInfo")
 
-            Dim report As New rptSalesInvoiceAll
+                Dim report As New rptSalesInvoiceAll
 
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
+                report.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = report
+                CrystalReportViewer1.Show()
+                Panel1.Visible = True
 
-            cnn2.Close()
+                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -181,36 +181,36 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
+                cnn2.Open()
 
-            Dim strsql As String
-            ' BETWEEN includes both ends. If From is later than To, no rows match.
-            strsql = "SELECT * FROM Sales Where SalesDate BETWEEN @FromDate AND @ToDate"
+                Dim strsql As String
+                ' BETWEEN includes both ends. If From is later than To, no rows match.
+                strsql = "SELECT * FROM Sales Where SalesDate BETWEEN @FromDate AND @ToDate"
 
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-            ' Both bounds are picker Text in the yyyy/MM/dd format, the same as the single-day
-            ' filter.
-            dataadapter.SelectCommand.Parameters.AddWithValue("@FromDate", dtpFrom.Text)
-            dataadapter.SelectCommand.Parameters.AddWithValue("@ToDate", dtpTo.Text)
+                Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                ' Both bounds are picker Text in the yyyy/MM/dd format, the same as the single-day
+                ' filter.
+                dataadapter.SelectCommand.Parameters.AddWithValue("@FromDate", dtpFrom.Text)
+                dataadapter.SelectCommand.Parameters.AddWithValue("@ToDate", dtpTo.Text)
 
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "Sales")
+                Dim ds As New DataSet
+                dataadapter.Fill(ds, "Sales")
 
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-            dataCompany.Fill(ds, "StoreInfo")
+                dataCompany.Fill(ds, "StoreInfo")
 
-            Dim report As New rptSalesInvoiceAll
+                Dim report As New rptSalesInvoiceAll
 
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
+                report.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = report
+                CrystalReportViewer1.Show()
+                Panel1.Visible = True
 
-            cnn2.Close()
+                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -249,32 +249,32 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
+                cnn2.Open()
 
-            Dim strsql As String
-            strsql = "SELECT * FROM SalesItem Where ItemName LIKE @ItemName + '%'"
+                Dim strsql As String
+                strsql = "SELECT * FROM SalesItem Where ItemName LIKE @ItemName + '%'"
 
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-            dataadapter.SelectCommand.Parameters.AddWithValue("@ItemName", txtItemName.Text)
+                Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                dataadapter.SelectCommand.Parameters.AddWithValue("@ItemName", txtItemName.Text)
 
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "SalesItem")
+                Dim ds As New DataSet
+                dataadapter.Fill(ds, "SalesItem")
 
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-            dataCompany.Fill(ds, "StoreInfo")
+                dataCompany.Fill(ds, "StoreInfo")
 
-            Dim report As New rptSalesItem
+                Dim report As New rptSalesItem
 
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
+                report.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = report
+                CrystalReportViewer1.Show()
+                Panel1.Visible = True
 
-            cnn2.Close()
+                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -295,57 +295,10 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
-
-            Dim strsql As String
-            ' Prefix match on CustomerName. Empty text lists every sale with a non-null name.
-            strsql = "SELECT * FROM Sales Where CustomerName LIKE @CustomerName + '%'"
-
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-            dataadapter.SelectCommand.Parameters.AddWithValue("@CustomerName", txtCustomerName.Text)
-
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "Sales")
-
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-
-            dataCompany.Fill(ds, "StoreInfo")
-
-            Dim report As New rptSalesInvoiceAll
-
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
-
-            cnn2.Close()
-            End Using
-
-        Catch ex As Exception
-
-            MsgBox(ex.Message)
-
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Enter in the student box runs the same query as CloudStartMenuButton5.
-    ''' </summary>
-    Private Sub txtCustomerName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
-
-            Try
-
-                Dim strconnstring As String = My.Settings.BravaZaConnectionString
-
-                Using cnn2 As New SqlConnection(strconnstring)
-
                 cnn2.Open()
 
                 Dim strsql As String
+                ' Prefix match on CustomerName. Empty text lists every sale with a non-null name.
                 strsql = "SELECT * FROM Sales Where CustomerName LIKE @CustomerName + '%'"
 
                 Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
@@ -369,6 +322,53 @@ Public Class frmReportsSales
                 Panel1.Visible = True
 
                 cnn2.Close()
+            End Using
+
+        Catch ex As Exception
+
+            MsgBox(ex.Message)
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Enter in the student box runs the same query as CloudStartMenuButton5.
+    ''' </summary>
+    Private Sub txtCustomerName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
+        If Asc(e.KeyChar) = 13 Then
+
+            Try
+
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
+
+                Using cnn2 As New SqlConnection(strconnstring)
+
+                    cnn2.Open()
+
+                    Dim strsql As String
+                    strsql = "SELECT * FROM Sales Where CustomerName LIKE @CustomerName + '%'"
+
+                    Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter.SelectCommand.Parameters.AddWithValue("@CustomerName", txtCustomerName.Text)
+
+                    Dim ds As New DataSet
+                    dataadapter.Fill(ds, "Sales")
+
+                    strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+
+                    Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                    dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+
+                    dataCompany.Fill(ds, "StoreInfo")
+
+                    Dim report As New rptSalesInvoiceAll
+
+                    report.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = report
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
+
+                    cnn2.Close()
                 End Using
 
             Catch ex As Exception
@@ -395,60 +395,13 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
-
-            Dim strsql As String
-            ' No '%' is appended here, so the LIKE only matches whole values, unless the user
-            ' types wildcard characters. The Enter-key path matches by prefix instead, so the two
-            ' can return different rows for the same text.
-            strsql = "SELECT * FROM SalesItem Where Std LIKE @Std"
-
-            Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
-            dataadapter.SelectCommand.Parameters.AddWithValue("@Std", txtManufacturer.Text)
-
-            Dim ds As New DataSet
-            dataadapter.Fill(ds, "SalesItem")
-
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-
-            Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
-            dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-
-            dataCompany.Fill(ds, "StoreInfo")
-
-            Dim report As New rptSalesItem
-
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
-
-            cnn2.Close()
-            End Using
-
-        Catch ex As Exception
-
-            MsgBox(ex.Message)
-
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Enter in the class box runs a prefix search on Std.
-    ''' </summary>
-    Private Sub txtManufacturer_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtManufacturer.KeyPress
-        If Asc(e.KeyChar) = 13 Then
-
-            Try
-
-                Dim strconnstring As String = My.Settings.BravaZaConnectionString
-
-                Using cnn2 As New SqlConnection(strconnstring)
-
                 cnn2.Open()
 
                 Dim strsql As String
-                strsql = "SELECT * FROM SalesItem Where Std LIKE @Std + '%'"
+                ' No '%' is appended here, so the LIKE only matches whole values, unless the user
+                ' types wildcard characters. The Enter-key path matches by prefix instead, so the two
+                ' can return different rows for the same text.
+                strsql = "SELECT * FROM SalesItem Where Std LIKE @Std"
 
                 Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
                 dataadapter.SelectCommand.Parameters.AddWithValue("@Std", txtManufacturer.Text)
@@ -471,6 +424,53 @@ Public Class frmReportsSales
                 Panel1.Visible = True
 
                 cnn2.Close()
+            End Using
+
+        Catch ex As Exception
+
+            MsgBox(ex.Message)
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Enter in the class box runs a prefix search on Std.
+    ''' </summary>
+    Private Sub txtManufacturer_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtManufacturer.KeyPress
+        If Asc(e.KeyChar) = 13 Then
+
+            Try
+
+                Dim strconnstring As String = My.Settings.BravaZaConnectionString
+
+                Using cnn2 As New SqlConnection(strconnstring)
+
+                    cnn2.Open()
+
+                    Dim strsql As String
+                    strsql = "SELECT * FROM SalesItem Where Std LIKE @Std + '%'"
+
+                    Dim dataadapter As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter.SelectCommand.Parameters.AddWithValue("@Std", txtManufacturer.Text)
+
+                    Dim ds As New DataSet
+                    dataadapter.Fill(ds, "SalesItem")
+
+                    strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+
+                    Dim dataCompany As New SqlDataAdapter(strsql, cnn2)
+                    dataCompany.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+
+                    dataCompany.Fill(ds, "StoreInfo")
+
+                    Dim report As New rptSalesItem
+
+                    report.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = report
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
+
+                    cnn2.Close()
                 End Using
 
             Catch ex As Exception
@@ -498,44 +498,44 @@ Public Class frmReportsSales
 
             Using cnn2 As New SqlConnection(strconnstring)
 
-            cnn2.Open()
+                cnn2.Open()
 
-            Dim strsql As String
-            ' The sale header is matched by prefix, so a partial number can bring in several
-            ' sales.
-            strsql = "SELECT * FROM Sales where SalesNo LIKE @SalesNo + '%'"
+                Dim strsql As String
+                ' The sale header is matched by prefix, so a partial number can bring in several
+                ' sales.
+                strsql = "SELECT * FROM Sales where SalesNo LIKE @SalesNo + '%'"
 
-            Dim dataadapter1 As New SqlDataAdapter(strsql, cnn2)
-            dataadapter1.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
+                Dim dataadapter1 As New SqlDataAdapter(strsql, cnn2)
+                dataadapter1.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
 
-            Dim ds As New DataSet
-            dataadapter1.Fill(ds, "Sales")
+                Dim ds As New DataSet
+                dataadapter1.Fill(ds, "Sales")
 
 
-            strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-            Dim dataadapter2 As New SqlDataAdapter(strsql, cnn2)
-            dataadapter2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                Dim dataadapter2 As New SqlDataAdapter(strsql, cnn2)
+                dataadapter2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-            dataadapter2.Fill(ds, "StoreInfo")
+                dataadapter2.Fill(ds, "StoreInfo")
 
-            ' The items are matched exactly: SalesItemNo must equal the full typed text. A partial
-            ' number can therefore show sale headers with no items.
-            strsql = "SELECT * FROM SalesItem where SalesItemNo= @SalesNo"
+                ' The items are matched exactly: SalesItemNo must equal the full typed text. A partial
+                ' number can therefore show sale headers with no items.
+                strsql = "SELECT * FROM SalesItem where SalesItemNo= @SalesNo"
 
-            Dim dataadapter3 As New SqlDataAdapter(strsql, cnn2)
-            ' A fresh adapter gets its own parameter, so reusing the name @SalesNo from the first
-            ' query does not clash.
-            dataadapter3.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
+                Dim dataadapter3 As New SqlDataAdapter(strsql, cnn2)
+                ' A fresh adapter gets its own parameter, so reusing the name @SalesNo from the first
+                ' query does not clash.
+                dataadapter3.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
 
-            dataadapter3.Fill(ds, "SalesItem")
+                dataadapter3.Fill(ds, "SalesItem")
 
-            Dim report As New rptSalesInvoice
+                Dim report As New rptSalesInvoice
 
-            report.SetDataSource(ds)
-            CrystalReportViewer1.ReportSource = report
-            CrystalReportViewer1.Show()
-            Panel1.Visible = True
+                report.SetDataSource(ds)
+                CrystalReportViewer1.ReportSource = report
+                CrystalReportViewer1.Show()
+                Panel1.Visible = True
             End Using
 
         Catch ex As Exception
@@ -557,38 +557,38 @@ Public Class frmReportsSales
 
                 Using cnn2 As New SqlConnection(strconnstring)
 
-                cnn2.Open()
+                    cnn2.Open()
 
-                Dim strsql As String
-                strsql = "SELECT * FROM Sales where SalesNo LIKE @SalesNo + '%'"
+                    Dim strsql As String
+                    strsql = "SELECT * FROM Sales where SalesNo LIKE @SalesNo + '%'"
 
-                Dim dataadapter1 As New SqlDataAdapter(strsql, cnn2)
-                dataadapter1.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
+                    Dim dataadapter1 As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter1.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
 
-                Dim ds As New DataSet
-                dataadapter1.Fill(ds, "Sales")
+                    Dim ds As New DataSet
+                    dataadapter1.Fill(ds, "Sales")
 
 
-                strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    strsql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
 
-                Dim dataadapter2 As New SqlDataAdapter(strsql, cnn2)
-                dataadapter2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    Dim dataadapter2 As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
 
-                dataadapter2.Fill(ds, "StoreInfo")
+                    dataadapter2.Fill(ds, "StoreInfo")
 
-                strsql = "SELECT * FROM SalesItem where SalesItemNo= @SalesNo"
+                    strsql = "SELECT * FROM SalesItem where SalesItemNo= @SalesNo"
 
-                Dim dataadapter3 As New SqlDataAdapter(strsql, cnn2)
-                dataadapter3.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
+                    Dim dataadapter3 As New SqlDataAdapter(strsql, cnn2)
+                    dataadapter3.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
 
-                dataadapter3.Fill(ds, "SalesItem")
+                    dataadapter3.Fill(ds, "SalesItem")
 
-                Dim report As New rptSalesInvoice
+                    Dim report As New rptSalesInvoice
 
-                report.SetDataSource(ds)
-                CrystalReportViewer1.ReportSource = report
-                CrystalReportViewer1.Show()
-                Panel1.Visible = True
+                    report.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = report
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
                 End Using
 
             Catch ex As Exception

@@ -228,33 +228,33 @@ Public Class frmSales
                 i = dgrdItems.CurrentRow.Index
                 Dim strconn As String = My.Settings.BravaZaConnectionString
                 Using cn As New SqlClient.SqlConnection(strconn)
-                cn.Open()
-                Dim strSql As String = "SELECT * FROM Sales where SalesNo=@SalesNo"
-                Dim cmd As New Data.SqlClient.SqlDataAdapter(strSql, cn)
-                cmd.SelectCommand.Parameters.AddWithValue("@SalesNo", dgrdItems.Item(0, i).Value)
-                Dim ds As Data.DataSet = New Data.DataSet
-                cmd.Fill(ds, "Sales")
+                    cn.Open()
+                    Dim strSql As String = "SELECT * FROM Sales where SalesNo=@SalesNo"
+                    Dim cmd As New Data.SqlClient.SqlDataAdapter(strSql, cn)
+                    cmd.SelectCommand.Parameters.AddWithValue("@SalesNo", dgrdItems.Item(0, i).Value)
+                    Dim ds As Data.DataSet = New Data.DataSet
+                    cmd.Fill(ds, "Sales")
 
-                strSql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
-                Dim cmd2 As Data.SqlClient.SqlDataAdapter = New Data.SqlClient.SqlDataAdapter(strSql, cn)
-                cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                cmd2.Fill(ds, "StoreInfo")
+                    strSql = "SELECT * FROM StoreInfo where StoreName= @StoreName"
+                    Dim cmd2 As Data.SqlClient.SqlDataAdapter = New Data.SqlClient.SqlDataAdapter(strSql, cn)
+                    cmd2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    cmd2.Fill(ds, "StoreInfo")
 
-                strSql = "SELECT * FROM SalesItem where SalesItemNo= @SalesItemNo"
-                Dim cmd1 As New Data.SqlClient.SqlDataAdapter(strSql, cn)
-                ' This loads the selected sale's items, where SalesItemNo equals the sale's
-                ' SalesNo.
-                cmd1.SelectCommand.Parameters.AddWithValue("@SalesItemNo", dgrdItems.Item(0, i).Value)
-                cmd1.Fill(ds, "SalesItem")
+                    strSql = "SELECT * FROM SalesItem where SalesItemNo= @SalesItemNo"
+                    Dim cmd1 As New Data.SqlClient.SqlDataAdapter(strSql, cn)
+                    ' This loads the selected sale's items, where SalesItemNo equals the sale's
+                    ' SalesNo.
+                    cmd1.SelectCommand.Parameters.AddWithValue("@SalesItemNo", dgrdItems.Item(0, i).Value)
+                    cmd1.Fill(ds, "SalesItem")
 
-                Dim rpt As New rptSalesInvoice
-                ' The dataset now holds Sales, StoreInfo and SalesItem tables for the
-                ' single-invoice report.
-                rpt.SetDataSource(ds)
-                CrystalReportViewer1.ReportSource = rpt
-                CrystalReportViewer1.Show()
-                Panel1.Visible = True
-                CrystalReportViewer1.PrintReport()
+                    Dim rpt As New rptSalesInvoice
+                    ' The dataset now holds Sales, StoreInfo and SalesItem tables for the
+                    ' single-invoice report.
+                    rpt.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = rpt
+                    CrystalReportViewer1.Show()
+                    Panel1.Visible = True
+                    CrystalReportViewer1.PrintReport()
                 End Using
             Else
                 MsgBox("No Records Selected!", MsgBoxStyle.Critical, "Error!")

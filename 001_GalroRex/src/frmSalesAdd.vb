@@ -350,32 +350,32 @@ Public Class frmSalesAdd
                 Sqlconn.Open()
                 Try
 
-                Dim myCommand As String
-                myCommand = "SELECT * FROM Sales where SalesNo=@SalesNo"
-                Dim daSales As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
-                daSales.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
-                Dim ds As DataSet = New DataSet()
-                ' The table names "Sales", "StoreInfo" and "SalesItem" must match the tables
-                ' rptSalesInvoice expects.
-                daSales.Fill(ds, "Sales")
+                    Dim myCommand As String
+                    myCommand = "SELECT * FROM Sales where SalesNo=@SalesNo"
+                    Dim daSales As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
+                    daSales.SelectCommand.Parameters.AddWithValue("@SalesNo", txtSalesNo.Text)
+                    Dim ds As DataSet = New DataSet()
+                    ' The table names "Sales", "StoreInfo" and "SalesItem" must match the tables
+                    ' rptSalesInvoice expects.
+                    daSales.Fill(ds, "Sales")
 
-                myCommand = "SELECT * FROM StoreInfo where StoreName=@StoreName"
-                Dim da2 As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
-                ' The store row is matched by the company name shown on frmQuickLaunch.
-                da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
-                da2.Fill(ds, "StoreInfo")
+                    myCommand = "SELECT * FROM StoreInfo where StoreName=@StoreName"
+                    Dim da2 As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
+                    ' The store row is matched by the company name shown on frmQuickLaunch.
+                    da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
+                    da2.Fill(ds, "StoreInfo")
 
-                myCommand = "SELECT * FROM SalesItem where SalesItemNo=@SalesItemNo"
-                Dim da3 As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
-                ' SalesItem rows are selected by SalesItemNo, compared against the sales number.
-                da3.SelectCommand.Parameters.AddWithValue("@SalesItemNo", txtSalesNo.Text)
-                da3.Fill(ds, "SalesItem")
+                    myCommand = "SELECT * FROM SalesItem where SalesItemNo=@SalesItemNo"
+                    Dim da3 As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(myCommand, Sqlconn)
+                    ' SalesItem rows are selected by SalesItemNo, compared against the sales number.
+                    da3.SelectCommand.Parameters.AddWithValue("@SalesItemNo", txtSalesNo.Text)
+                    da3.Fill(ds, "SalesItem")
 
-                Dim rpt As New rptSalesInvoice
-                rpt.SetDataSource(ds)
-                CrystalReportViewer1.ReportSource = rpt
-                CrystalReportViewer1.Show()
-                CrystalReportViewer1.PrintReport()
+                    Dim rpt As New rptSalesInvoice
+                    rpt.SetDataSource(ds)
+                    CrystalReportViewer1.ReportSource = rpt
+                    CrystalReportViewer1.Show()
+                    CrystalReportViewer1.PrintReport()
 
 
                 Finally
