@@ -115,9 +115,7 @@ Public Class frmAccountsExpensesSelectAccount
     End Sub
 
     Private Sub frmAccountsExpensesSelectAccount_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        If conn.State <> ConnectionState.Closed Then
-            conn.Close()
-        End If
+        conn.Close()
     End Sub
 
 End Class

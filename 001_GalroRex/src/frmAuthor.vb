@@ -64,10 +64,7 @@ Public Class frmAuthor
                     comm.ExecuteNonQuery()
                     MsgBox("The Record has Been Deleted Successfully", MsgBoxStyle.Information)
                     Me.AuthorTableAdapter.Fill(Me.BravaZaDataSet.Author)
-                    Dim Bound As DataTable = TryCast(dgrdAuthor.DataSource, DataTable)
-                    If Bound IsNot Nothing Then
-                        Bound.Rows.Remove(CType(dgrdAuthor.Rows(Idx).DataBoundItem, DataRowView).Row)
-                    End If
+                    If TypeOf dgrdAuthor.DataSource Is DataTable Then DirectCast(dgrdAuthor.Rows(Idx).DataBoundItem, DataRowView).Row.Delete()
                     conn.Close()
                 Else
                     MsgBox("Delete Procedure Was Cancelled", MsgBoxStyle.Exclamation)
