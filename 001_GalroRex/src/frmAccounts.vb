@@ -278,7 +278,6 @@ Public Class frmAccounts
                 ' This brings the report panel in front of the grid. ToolStripButton3 hides it again.
                 Panel1.Visible = True
 
-                cn.Close()
             End Using
 
         Catch ex As Exception
@@ -317,7 +316,6 @@ Public Class frmAccounts
                     CrystalReportViewer1.ReportSource = r
                     CrystalReportViewer1.Show()
                     Panel1.Visible = True
-                    cn.Close()
                 End Using
             Else
                 MsgBox("Please Select Record First", MsgBoxStyle.Critical)

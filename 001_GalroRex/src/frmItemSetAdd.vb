@@ -100,7 +100,6 @@ Public Class frmItemSetAdd
                 ' A failed insert jumps to the Catch before the grid or the total change, so the
                 ' grid shows only rows the database accepted.
                 cmd.ExecuteNonQuery()
-                conn.Close()
                 result = dgrdItem.Rows.Add
                 dgrdItem.Item(0, result).Value = txtItemNo.Text
                 dgrdItem.Item(1, result).Value = txtItemName.Text

@@ -157,7 +157,6 @@ Public Class frmItemsAdd
                     ' Reloads the item list so the new row shows there.
                     frmItems.ItemsTableAdapter.Fill(frmItems.BravaZaDataSet.Items)
                     Me.clearAllFields()
-                    conn.Close()
                     Me.Close()
                 Else
                     MsgBox("No Modifications Have Taken Place!", MsgBoxStyle.Information, "No Modifications!")

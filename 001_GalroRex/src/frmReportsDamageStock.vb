@@ -87,7 +87,6 @@ Public Class frmReportsDamageStock
                 CrystalReportViewer1.ReportSource = rpt
                 CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                cn.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally

@@ -42,7 +42,6 @@ Public Class frmReportsItem
                 ' Panel1 is docked to fill the form and was added first, so it sits in front of the
                 ' filter boxes and covers them. ToolStripButton3 hides it again.
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -79,7 +78,6 @@ Public Class frmReportsItem
                 Me.CrystalReportViewer1.ReportSource = report
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -109,7 +107,6 @@ Public Class frmReportsItem
                     da2.Fill(ds, "StoreInfo")
 
 
-                    conn.Close()
                 End Using
 
             Catch ex As Exception
@@ -152,7 +149,6 @@ Public Class frmReportsItem
                 Me.CrystalReportViewer1.ReportSource = report
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -197,7 +193,6 @@ Public Class frmReportsItem
                 Me.CrystalReportViewer1.ReportSource = report
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -238,7 +233,6 @@ Public Class frmReportsItem
                 Me.CrystalReportViewer1.ReportSource = report
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception
@@ -272,7 +266,6 @@ Public Class frmReportsItem
                 Me.CrystalReportViewer1.ReportSource = report
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                conn.Close()
             End Using
 
         Catch ex As Exception

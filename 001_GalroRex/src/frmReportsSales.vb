@@ -61,7 +61,6 @@ Public Class frmReportsSales
                     ' Showing the panel covers the filters. ToolStripButton3 hides it again.
                     Panel1.Visible = True
 
-                    cnn2.Close()
                 End Using
 
             Catch ex As Exception
@@ -113,7 +112,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -161,7 +159,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -210,7 +207,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -274,7 +270,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -321,7 +316,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -368,7 +362,6 @@ Public Class frmReportsSales
                     CrystalReportViewer1.Show()
                     Panel1.Visible = True
 
-                    cnn2.Close()
                 End Using
 
             Catch ex As Exception
@@ -423,7 +416,6 @@ Public Class frmReportsSales
                 CrystalReportViewer1.Show()
                 Panel1.Visible = True
 
-                cnn2.Close()
             End Using
 
         Catch ex As Exception
@@ -470,7 +462,6 @@ Public Class frmReportsSales
                     CrystalReportViewer1.Show()
                     Panel1.Visible = True
 
-                    cnn2.Close()
                 End Using
 
             Catch ex As Exception

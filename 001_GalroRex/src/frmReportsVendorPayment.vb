@@ -38,7 +38,6 @@ Public Class frmReportsVendorPayment
                 ' visible and the message box shows instead.
                 Me.Panel1.Visible = True
 
-                con.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -74,7 +73,6 @@ Public Class frmReportsVendorPayment
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
 
-                con.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -122,7 +120,6 @@ Public Class frmReportsVendorPayment
                 Me.CrystalReportViewer1.ReportSource = Rpt
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
-                con.Close()
             End Using
             Me.Panel1.Visible = True
         Catch ex As Exception
@@ -159,7 +156,6 @@ Public Class frmReportsVendorPayment
                 Me.CrystalReportViewer1.Show()
                 Me.Panel1.Visible = True
 
-                con.Close()
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
