@@ -120,6 +120,7 @@ Module SqlServer
                                 Rpc(msg)
                             End If
                         Case 6 : Done(&H20, 0, 0)
+                        Case 14 : Transaction(msg)
                         Case Else : Continue Do
                     End Select
                     Send(reply.ToArray())
@@ -197,7 +198,7 @@ Module SqlServer
 
         ' Values are sent with a length byte; for text that byte counts characters.
         Sub EnvChange(type As Byte, value As Byte(), old As Byte())
-            Dim unit = If(type = 7 OrElse type = 18, 1, 2)
+            Dim unit = If(type = 1 OrElse type = 4, 2, 1)
             w.Write(CByte(&HE3))
             w.Write(CShort(3 + value.Length + old.Length))
             w.Write(type)
@@ -205,6 +206,17 @@ Module SqlServer
             w.Write(value)
             w.Write(CByte(old.Length \ unit))
             w.Write(old)
+        End Sub
+
+        ' A transaction manager request: begin (5), commit (7) or roll back (8) the one transaction
+        ' that this session's SQLite connection holds. Its descriptor is always 1.
+        Sub Transaction(msg As Byte())
+            Dim id = BitConverter.GetBytes(1L)
+            Select Case BitConverter.ToUInt16(msg, BitConverter.ToInt32(msg, 0))
+                Case 5 : EnvChange(8, id, {}) : Execute("BEGIN", New List(Of SqliteParameter))
+                Case 7 : EnvChange(9, {}, id) : Execute("COMMIT", New List(Of SqliteParameter))
+                Case 8 : EnvChange(10, {}, id) : Execute("ROLLBACK", New List(Of SqliteParameter))
+            End Select
         End Sub
 
         Sub Done(status As Integer, command As Integer, count As Long)
