@@ -69,6 +69,8 @@ Public Class frmDamageStockAdd
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
+            ' The hidden results are worked out again for the item now in the boxes.
+            txtQtyDamage_TextChanged(sender, e)
             Dim i As Integer
             Dim row As Integer
             If txtItemNo.Text = "" Then
@@ -89,23 +91,23 @@ Public Class frmDamageStockAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
+                Dim tr = conn.BeginTransaction()
                 str = "Update Items set Quantity=@Quantity,StockValue=@StockValue where ItemNo=(@ItemNo)"
-                Dim c1 As New SqlCommand(str, conn)
+                Dim c1 As New SqlCommand(str, conn, tr)
                 ' Quantity and StockValue come from the hidden txtQtyLeft and txtStockValue, which
-                ' only txtQtyDamage_TextChanged fills. They must be current before this runs.
+                ' txtQtyDamage_TextChanged fills, at the latest at the start of this handler.
                 c1.Parameters.AddWithValue("@Quantity", txtQtyLeft.Text)
                 c1.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 c1.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                c1.ExecuteReader()
-                conn.Close()
+                c1.ExecuteNonQuery()
 
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' The update above and this insert are separate commands with no transaction. If
-                ' this insert throws, the stock reduction has already been written.
+                ' The update above and this insert share one transaction. If this insert throws,
+                ' the Catch closes the connection, which rolls the stock reduction back.
                 str = "Insert into DamageStockItem values(@AdjustmentId,@ItemNo,@ItemName,@QtyDamage,@CostPrice,@Amount,@Reason)"
-                Dim cmd As New SqlCommand(str, conn)
+                Dim cmd As New SqlCommand(str, conn, tr)
                 cmd.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
@@ -114,6 +116,7 @@ Public Class frmDamageStockAdd
                 cmd.Parameters.AddWithValue("@Amount", txtAmount.Text)
                 cmd.Parameters.AddWithValue("@Reason", txtItemDescription.Text)
                 cmd.ExecuteNonQuery()
+                tr.Commit()
                 conn.Close()
 
                 row = dgrdItems.Rows.Add()
@@ -145,6 +148,7 @@ Public Class frmDamageStockAdd
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            conn.Close()
         End Try
     End Sub
 

@@ -153,6 +153,12 @@ Public Class frmExchange
                 MsgBox("Please Enter Sale Price!", MsgBoxStyle.Critical)
                 Return
             End If
+            If Val(txtExchange.Text) <= 0 Or Val(txtExchange.Text) > Val(txtSaleQty.Text) Then
+                MsgBox("Please Enter A Return Qty. Not More Than The Qty. Sold", MsgBoxStyle.Critical)
+                Return
+            End If
+            ' The derived boxes are worked out again for the row and quantity now shown.
+            txtExchange_TextChanged(sender, e)
             Dim row As Integer
             Dim ans As MsgBoxResult
             ' With no row selected, CurrentRow is Nothing and the exception ends up in the message
@@ -161,7 +167,7 @@ Public Class frmExchange
             ans = MsgBox("Are You Sure To Return Items ? " & Chr(13) & "You Cannot Restore the Items Once You Return", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
             If ans = MsgBoxResult.Yes Then
                 ' A whole-line return happens only when the exchange quantity equals the sold
-                ' quantity; then the SalesItem row is deleted. Any other quantity goes to the else
+                ' quantity; then the SalesItem row is deleted. A smaller quantity goes to the else
                 ' branch, which keeps the row with the remaining count.
                 If Val(txtSaleQty.Text) = Val(txtExchange.Text) Then
                     If conn.State = ConnectionState.Closed Then
@@ -308,6 +314,8 @@ Public Class frmExchange
                 MsgBox("Please Enter Sale Price!", MsgBoxStyle.Critical)
                 Return
             End If
+            ' The derived boxes are worked out again for the item and quantity now shown.
+            txtSaleQty_TextChanged(sender, e)
             Dim ans As MsgBoxResult
             ans = MsgBox("Are You Sure To Add Items ? " & Chr(13) & "You Cannot Restore the Items Once You Add", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
             If ans = MsgBoxResult.Yes Then
@@ -315,15 +323,17 @@ Public Class frmExchange
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
+                ' The stock change and the new line share one transaction. If the insert throws,
+                ' the Catch closes the connection, which rolls the stock change back.
+                Dim tr = conn.BeginTransaction()
                 str = "Update Items set Quantity=@Quantity,StockValue=@StockValue where ItemNo=(@ItemNo)"
-                Dim cmd1 As New SqlCommand(str, conn)
+                Dim cmd1 As New SqlCommand(str, conn, tr)
                 ' Stock and stock value come from txtSaleQty_TextChanged, which is stock minus the
                 ' added quantity.
                 cmd1.Parameters.AddWithValue("@Quantity", txtQtyLeft.Text)
                 cmd1.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmd1.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                cmd1.ExecuteReader()
-                conn.Close()
+                cmd1.ExecuteNonQuery()
 
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
@@ -331,7 +341,7 @@ Public Class frmExchange
                 ' A positional insert, so SalesItem must have exactly these seven columns in this
                 ' order.
                 str = "Insert into SalesItem values(@SalesItemNo,@ItemNo,@ItemName,@Author,@Qty,@SalePrice,@ItemAmount)"
-                Dim cmd As New SqlCommand(str, conn)
+                Dim cmd As New SqlCommand(str, conn, tr)
                 cmd.Parameters.AddWithValue("@SalesItemNo", txtSalesNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.Parameters.AddWithValue("@ItemName", txtItemName.Text)
@@ -340,6 +350,7 @@ Public Class frmExchange
                 cmd.Parameters.AddWithValue("@SalePrice", txtSalePrice.Text)
                 cmd.Parameters.AddWithValue("@ItemAmount", txtItemAmount.Text)
                 cmd.ExecuteNonQuery()
+                tr.Commit()
                 conn.Close()
                 Amountreturn = Val(Amountreturn) + Val(txtAmountReturn.Text)
                 ' Added items raise the amount. The balance is then the extra due compared with
@@ -369,6 +380,7 @@ Public Class frmExchange
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            conn.Close()
         End Try
     End Sub
 

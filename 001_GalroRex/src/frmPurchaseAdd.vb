@@ -88,7 +88,7 @@ Public Class frmPurchaseAdd
 
     ''' <summary>
     ''' A price change recomputes only the item amount. Qty Left and the stock value change only
-    ''' when the quantity is edited.
+    ''' when the quantity is edited or the item is added.
     ''' </summary>
     Private Sub txtSalePrice_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSalePrice.TextChanged
 
@@ -100,6 +100,8 @@ Public Class frmPurchaseAdd
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
+            ' The derived boxes are worked out again for the item and quantity now shown.
+            txtSaleQty_TextChanged(sender, e)
 
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", vbCritical + vbOKOnly)
@@ -116,8 +118,8 @@ Public Class frmPurchaseAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' The quantity and stock value written here come from txtSaleQty_TextChanged, so
-                ' those boxes must hold the values computed for this item.
+                ' The quantity and stock value written here come from txtSaleQty_TextChanged, which
+                ' the start of this handler runs again for this item.
                 str = "Update Items set Quantity=@Quantity,StockValue=@StockValue where ItemNo=(@ItemNo)"
                 cmd = New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@Quantity", txtQtyLeft.Text)

@@ -64,6 +64,8 @@ Public Class frmPurchaseReturnAdd
         'Add Items here
         Dim cmd1, cmd As SqlCommand
         Try
+            ' The derived boxes are worked out again for the item and quantity now shown.
+            txtSaleQty_TextChanged(sender, e)
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
                 Exit Sub

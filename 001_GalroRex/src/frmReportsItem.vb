@@ -106,7 +106,12 @@ Public Class frmReportsItem
                     da2.SelectCommand.Parameters.AddWithValue("@StoreName", frmQuickLaunch.lblCompanyName.Text)
                     da2.Fill(ds, "StoreInfo")
 
-
+                    ' Enter shows the same report as the item name button.
+                    Dim report As New rptItemsSelected
+                    report.SetDataSource(ds)
+                    Me.CrystalReportViewer1.ReportSource = report
+                    Me.CrystalReportViewer1.Show()
+                    Me.Panel1.Visible = True
                 End Using
 
             Catch ex As Exception

@@ -107,6 +107,8 @@ Public Class frmSalesAdd
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' The derived boxes are worked out again for the item and quantity now shown.
+        txtSaleQty_TextChanged(sender, e)
         If txtItemNo.Text = "" Then
             MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
             Exit Sub
@@ -180,8 +182,7 @@ Public Class frmSalesAdd
                 Next
             Else
                 ' A single item uses the txtQtyLeft and txtStockValue computed in
-                ' txtSaleQty_TextChanged. The quantity must therefore be typed after the item was
-                ' loaded.
+                ' txtSaleQty_TextChanged, which the start of this handler runs again.
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 str = "Update Items set Quantity=@Quantity,StockValue=@StockValue where ItemNo=(@ItemNo)"
                 Dim cmd As New SqlClient.SqlCommand(str, conn)

@@ -82,10 +82,13 @@ Public Class frmVendorsPaymentAdd
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
+                    ' The payment, the vendor's balance and the register entry are saved in one
+                    ' transaction; a failure closes the connection, which rolls them all back.
+                    Dim tr = conn.BeginTransaction()
                     ' With no column list, the twelve values must stay in the same order as the
                     ' VendorPayment table's columns.
                     str = "Insert Into VendorPayment Values(@PaymentId,@Date,@Period,@VendorNo,@VendorName,@Address,@AmountToPay,@AmountPaid,@BalanceAmount,@PaymentMode,@ChequeNo,@Description)"
-                    Dim cmd As New SqlCommand(str, conn)
+                    Dim cmd As New SqlCommand(str, conn, tr)
                     cmd.Parameters.AddWithValue("@PaymentId", txtPaymentId.Text)
                     cmd.Parameters.AddWithValue("@Date", dtpDate.Text)
                     cmd.Parameters.AddWithValue("@Period", txtPeriod.Text)
@@ -102,14 +105,13 @@ Public Class frmVendorsPaymentAdd
                     ' The vendor's Amount is overwritten with the balance shown on the form, not
                     ' reduced by the paid amount.
                     str = "Update Vendor Set Amount=@Amount Where VendorNo=(@VendorNo)"
-                    Dim cmd1 As New SqlCommand(str, conn)
+                    Dim cmd1 As New SqlCommand(str, conn, tr)
                     cmd1.Parameters.AddWithValue("@Amount", txtBalanceAmount.Text)
                     cmd1.Parameters.AddWithValue("@VendorNo", txtVendorNo.Text)
-                    cmd1.ExecuteReader()
-                    conn.Close()
+                    cmd1.ExecuteNonQuery()
 
-                    ' The register entry has its own Try, so if it fails the message is shown but
-                    ' the payment row and the vendor update stay saved.
+                    ' The register entry has its own Try. If it fails, the message is shown, the
+                    ' payment row and the vendor update are rolled back, and nothing more is done.
                     Try
                         If conn.State = ConnectionState.Closed Then
                             conn.Open()
@@ -117,6 +119,7 @@ Public Class frmVendorsPaymentAdd
                         Dim voucherNo As Integer
                         str = "Select * from AccountRegister"
                         Dim da As New SqlDataAdapter(str, conn)
+                        da.SelectCommand.Transaction = tr
                         Dim ds As New DataTable
                         da.Fill(ds)
                         If ds.Rows.Count = 0 Then
@@ -125,6 +128,7 @@ Public Class frmVendorsPaymentAdd
                         Else
                             str = "Select * from AccountRegister ORDER BY VoucherNo DESC"
                             Dim da1 As New SqlDataAdapter(str, conn)
+                            da1.SelectCommand.Transaction = tr
                             Dim ds1 As New DataTable
                             da1.Fill(ds1)
 
@@ -136,7 +140,7 @@ Public Class frmVendorsPaymentAdd
                         ' With no column list, the order must match AccountRegister. The fixed
                         ' '0.00' goes in the column before the paid amount.
                         str = "Insert Into AccountRegister Values (@VoucherNo,@Date,@Month,'10002','Purchase',@PaymentMode,@VendorName,@ChequeNo,'0.00',@AmountPaid,@Description)"
-                        Dim cmd3 As New SqlCommand(str, conn)
+                        Dim cmd3 As New SqlCommand(str, conn, tr)
                         cmd3.Parameters.AddWithValue("@VoucherNo", CStr(voucherNo))
                         cmd3.Parameters.AddWithValue("@Date", dtpDate.Text)
                         ' The month comes from dtpDate, so a back-dated payment is filed
@@ -148,12 +152,15 @@ Public Class frmVendorsPaymentAdd
                         cmd3.Parameters.AddWithValue("@AmountPaid", txtAmountPaid.Text)
                         cmd3.Parameters.AddWithValue("@Description", "Vendor Payment through Payment Id " & txtPaymentId.Text)
                         cmd3.ExecuteNonQuery()
+                        tr.Commit()
                         conn.Close()
                         Me.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Critical)
+                        conn.Close()
+                        Exit Sub
                     End Try
-                    ' This is reached whether or not the register entry succeeded.
+                    ' This is reached only when the register entry succeeded.
                     MsgBox("Records Added Successfully", MsgBoxStyle.Information)
                     frmVendorPayment.VendorPaymentTableAdapter.Fill(frmVendorPayment.BravaZaDataSet.VendorPayment)
                     clearAllFields()

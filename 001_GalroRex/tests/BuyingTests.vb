@@ -66,10 +66,11 @@ Public Class BuyingTests
         PickFrom(Of frmPurchaseAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems)
         Run(Sub() add.txtSaleQty.Text = "10")
         AddLine(Sub() add.btnAdd.PerformClick())
+        ' Its quantity is typed before the number is looked up.
         Run(Sub()
                 add.txtItemNo.Text = "I2"
-                PressEnter(add.txtItemNo)
                 add.txtSaleQty.Text = "5"
+                PressEnter(add.txtItemNo)
             End Sub)
         Assert.Equal({"Biology", "10", "20.00"}, Ui(Function() {add.txtItemName.Text, add.txtQtyInStock.Text, add.txtSalePrice.Text}))
         AddLine(Sub() add.btnAdd.PerformClick())
@@ -295,8 +296,9 @@ Public Class BuyingTests
         Dim adding = Start(Sub() Forms.frmPurchaseReturn.btnAddNew.PerformClick())
         Dim add = WaitFor(Of frmPurchaseReturnAdd)()
         PickFrom(Of frmPurchaseReturnAddSelectVendor)(Sub() add.btnSelectVendor.PerformClick(), Function(f) f.dgrdItems)
-        PickFrom(Of frmPurchaseReturnAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems)
+        ' The quantity is typed before the item is picked.
         Run(Sub() add.txtSaleQty.Text = "4")
+        PickFrom(Of frmPurchaseReturnAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems)
         AddLine(Sub() add.btnAdd.PerformClick())
         Save(Sub() add.btnSave.PerformClick())
         Wait(adding)

@@ -201,6 +201,12 @@ Public Class ReportTests
                 screen.CloudStartMenuButton3.PerformClick()
             End Sub)
         Assert.Equal({"1002"}, Shown(screen, "Items"))
+        ' Enter in the name box shows the same report.
+        Run(Sub()
+                screen.txtItemName.Text = "Mat"
+                Raise(screen.txtItemName, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+            End Sub)
+        Assert.Equal({"1001"}, Shown(screen, "Items"))
     End Sub
 
     <Fact>

@@ -83,8 +83,10 @@ Public Class SellingTests
         Dim add = OpenSalesAdd(adding)
         Assert.Equal("10001", Ui(Function() add.txtSalesNo.Text))
         PickFrom(Of frmSalesAddSelectCustomers)(Sub() add.btnSelectCustomer.PerformClick(), Function(f) f.dgrdItems)
-        PickFrom(Of frmSalesAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems, 0)
+        ' A quantity typed for Biology stays when Algebra is picked instead.
+        PickFrom(Of frmSalesAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems, 1)
         Run(Sub() add.txtSaleQty.Text = "3")
+        PickFrom(Of frmSalesAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems, 0)
         Assert.Contains("Add Items", Confirm(Sub() add.btnAdd.PerformClick()))
         PickFrom(Of frmSalesAddSelectItem)(Sub() add.btnSelectItem.PerformClick(), Function(f) f.dgrdItems, 1)
         Run(Sub() add.txtSaleQty.Text = "2")
@@ -215,18 +217,28 @@ Public Class SellingTests
         Dim ex = Ui(Function() Forms.frmExchange)
         Run(Sub() TypeAndEnter(ex.txtSalesNo, "10001"))
         Assert.Equal("Asha Rao", Ui(Function() ex.txtCustomerName.Text))
-        ' One of the three Algebra comes back.
+        ' Remove with no return quantity is refused.
+        Run(Sub() ClickRow(ex.dgrdItems, 0))
+        Dim refusing = Start(Sub() ex.btnRemove.PerformClick())
+        Assert.Contains("Return Qty", Answer("OK"))
+        Wait(refusing)
+        ' One of the three Algebra comes back; the row is clicked again after the quantity.
         Run(Sub()
-                ClickRow(ex.dgrdItems, 0)
                 ex.txtExchange.Text = "1"
+                ClickRow(ex.dgrdItems, 0)
             End Sub)
         Assert.Contains("Return Items", Confirm(Sub() ex.btnRemove.PerformClick()))
-        ' A Biology typed by number, a Notebook picked from the list.
+        ' A Biology typed by number; a quantity that isn't a number is refused and leaves its stock.
         Run(Sub()
                 TypeAndEnter(ex.txtItemNo, "I2")
-                ex.txtSaleQty.Text = "1"
+                ex.txtSaleQty.Text = "1x"
             End Sub)
+        Confirm(Sub() ex.btnAdd.PerformClick(), "numeric")
+        Assert.Equal(10, Stock("I2"))
+        Run(Sub() ex.txtSaleQty.Text = "1")
         Confirm(Sub() ex.btnAdd.PerformClick())
+        ' A Notebook picked from the list after its quantity.
+        Run(Sub() ex.txtSaleQty.Text = "2")
         Dim picking = Start(Sub() ex.btnSelectItem.PerformClick())
         Dim picker = WaitFor(Of frmExchangeSelectItem)()
         Run(Sub()
@@ -234,7 +246,6 @@ Public Class SellingTests
                 picker.ToolStripButton1.PerformClick()
             End Sub)
         Wait(picking)
-        Run(Sub() ex.txtSaleQty.Text = "2")
         Confirm(Sub() ex.btnAdd.PerformClick())
         Confirm(Sub() ex.btnSave.PerformClick(), "Exchange Successfull")
         Assert.True(Ui(Function() ex.IsDisposed))
@@ -251,15 +262,20 @@ Public Class SellingTests
         Run(Sub() Forms.frmMain.mnuDamagedStock.PerformClick())
         Dim adding = Start(Sub() Forms.frmDamageStock.btnAddNew.PerformClick())
         Dim add = WaitFor(Of frmDamageStockAdd)()
-        ' One item typed by number, one picked from the list.
+        ' One item typed by number, after a quantity typed for another; one picked from the list.
         Run(Sub()
-                TypeAndEnter(add.txtItemNo, "I1")
+                TypeAndEnter(add.txtItemNo, "I2")
                 add.txtQtyDamage.Text = "2"
+                TypeAndEnter(add.txtItemNo, "I1")
                 add.txtItemDescription.Text = "Torn"
             End Sub)
         Assert.Equal({"Algebra", "40"}, Ui(Function() {add.txtItemName.Text, add.txtQtyInStock.Text}))
         Confirm(Sub() add.btnAdd.PerformClick())
         PickFrom(Of frmDamageStockSelectItem)(Sub() add.btnSelect.PerformClick(), Function(f) f.dgrdItems, 1)
+        ' A quantity that isn't a number is refused, and the stock stays as it was.
+        Run(Sub() add.txtQtyDamage.Text = "1x")
+        Confirm(Sub() add.btnAdd.PerformClick(), "numeric")
+        Assert.Equal(10, Stock("I2"))
         Run(Sub()
                 add.txtQtyDamage.Text = "1"
                 add.txtItemDescription.Text = "Wet"
